@@ -1,0 +1,55 @@
+Partial Public Class FrmC1C2_Attach
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label6 As Label
+    Friend WithEvents txtNameEmpyr1Inc As Material.Design.iText
+    Friend WithEvents txtYEmpyr1Inc As Material.Design.iTextNumber
+    Friend WithEvents Label7 As Label
+    Public WithEvents Label9 As Label
+    Public WithEvents Label19 As Label
+    Public WithEvents Label11 As Label
+    Public WithEvents Label18 As Label
+    Friend WithEvents txtYEmpyr3Spo As Material.Design.iTextNumber
+    Friend WithEvents txtYEmpyr3Inc As Material.Design.iTextNumber
+    Friend WithEvents txtYEmpyr2Spo As Material.Design.iTextNumber
+    Friend WithEvents txtYEmpyr2Inc As Material.Design.iTextNumber
+    Friend WithEvents txtYEmpyr1Spo As Material.Design.iTextNumber
+    Friend WithEvents txtNameEmpyr3Spo As Material.Design.iText
+    Friend WithEvents txtNameEmpyr3Inc As Material.Design.iText
+    Friend WithEvents txtNameEmpyr2Spo As Material.Design.iText
+    Friend WithEvents txtNameEmpyr2Inc As Material.Design.iText
+    Friend WithEvents txtNameEmpyr1Spo As Material.Design.iText
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Label16 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Label14 As Label
+    Friend WithEvents Label13 As Label
+    Friend WithEvents Label12 As Label
+    Public WithEvents txtSalaryInc As Material.Design.iTextCurrency
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label22 As Label
+    Public WithEvents txtPFInc As Material.Design.iTextCurrency
+    Public WithEvents txtLawInc As Material.Design.iTextCurrency
+    Public WithEvents txtTotalInc As Material.Design.iTextCurrency
+    Public WithEvents txtTotalAInc As Material.Design.iTextCurrency
+    Public WithEvents txtOterInc As Material.Design.iTextCurrency
+    Public WithEvents txtBalanceInc As Material.Design.iTextCurrency
+    Public WithEvents txtExpAge65Inc As Material.Design.iTextCurrency
+    Friend WithEvents ckbAverInc As Material.Design.iChkBox
+    Friend WithEvents ckbSaLastMInc As Material.Design.iChkBox
+    Public WithEvents txtSaInc As Material.Design.iTextCurrency
+    Friend WithEvents Label28 As Label
+    Friend WithEvents txtSaYearInc As Material.Design.iTextNumber
+    Public WithEvents txtSaBaseInc As Material.Design.iTextCurrency
+    Public WithEvents txtSaTotalInc As Material.Design.iTextCurrency
+    Friend WithEvents Label29 As Label
+    Friend WithEvents ckbAver2Inc As Material.Design.iChkBox
+    Friend WithEvents ckbPayFInc As Material.Design.iChkBox
+    Friend WithEvents txtSaYear2Inc As Material.Design.iTextNumber
+    Public WithEvents txtTotalExpInc As Material.Design.iTextCurrency
+    Public WithEvents txtExp2Inc As Material.Design.iTextCurrency
+    Public WithEvents txtBalancExp1Inc As Material.Design.iTextCurrency
+    Public WithEvents txtExp1Inc As Material.Design.iTextCurrency
+End Class

@@ -1,0 +1,92 @@
+Imports Material.DB
+
+Partial Public Class FrmC4_Sheet
+    Inherits System.Windows.Forms.Form
+
+    Private Sub setValue()
+        ' The second-to-last row holds the sheet data; exactly two rows clears the sheet instead.
+        Dim Row As Integer = dT.Rows.Count - 2
+        Dim i As Integer
+        Dim db As New SQLiteDatabase(Flag.DBPath)
+        If Tflag = "Inc" Then
+            iFld = taxPayerInc
+        ElseIf Tflag = "Spo" Then
+            iFld = taxPayerSpo
+        End If
+        If dT.Rows.Count - 2 <> 0 Then
+            iFld(0).Text = Util.ChkNull(dT.Rows(Row)(2))  'PND424.f424_Nid
+            iFld(1).Text = Util.ChkNull(dT.Rows(Row)(3)) 'PND424.f424_Nname
+            iFld(2).Text = Util.ChkNull(dT.Rows(Row)(4))  'PND424.f424_Baht1 
+            iFld(3).Text = Util.ChkNull(dT.Rows(Row)(5)) 'PND424.f424_Paid1'
+            iFld(4).Text = Util.ChkNull(dT.Rows(Row)(6))  'PND424.f424_Baht2 
+            iFld(5).Text = Util.ChkNull(dT.Rows(Row)(7))  'PND424.f424_Paid2 
+            iFld(6).Text = Util.ChkNull(dT.Rows(Row)(8))  'PND424.f424_Baht3
+            iFld(7).Text = Util.ChkNull(dT.Rows(Row)(9))  'PND424.f424_Paid3
+            iFld(8).Text = Util.ChkNull(dT.Rows(Row)(10))  'PND424.f424_Baht4
+            iFld(9).Text = Util.ChkNull(dT.Rows(Row)(11))  'PND424.f424_Paid4 
+            iFld(10).Text = Util.ChkNull(dT.Rows(Row)(12))  'PND424.f424_Baht5
+            iFld(11).Text = Util.ChkNull(dT.Rows(Row)(14))  'PND424.f424_Paid5
+            ' Each amount's 10% credit goes 19 slots later, e.g. 5,000 in field 2 gives 500 in
+            ' field 21. A zero or blank amount blanks both.
+            For i = 0 To 11
+                If iFld(i).ValueDbl <> 0 Then
+                    iFld(i).SetFormat()
+                    iFld(i + 19).Text = (iFld(i).ValueDbl * 0.1)
+                    iFld(i + 19).SetFormat()
+                Else
+                    iFld(i).Text = ""
+                    iFld(i + 19).Text = ""
+                End If
+            Next
+            iFld(12).Text = txtSumDivd.Text
+            iFld(31).Text = txtTaxPay.Text
+            ' The spouse id comes from the first row, not from the data row, and fills both fields
+            ' 34 and 35.
+            iFld(34).Text = Util.ChkNull(dT.Rows(0)(1))   'PND424.f424_Spid 
+            iFld(35).Text = iFld(34).Text
+            ' Order matters: 14 needs 12 and 13, 18 needs 14 and 17, 33 needs 31 and 32.
+            iFld(14).Text = iFld(12).ValueDbl - iFld(13).ValueDbl
+            iFld(15).Text = txtSumTaxCrd.ValueDbl
+            iFld(32).Text = iFld(15).ValueDbl
+            iFld(17).Text = iFld(15).ValueDbl - iFld(16).ValueDbl
+            iFld(18).Text = iFld(14).ValueDbl + iFld(17).ValueDbl
+            iFld(33).Text = iFld(31).ValueDbl + iFld(32).ValueDbl
+            If iFld(12).Text <> "" Then iFld(12).SetFormat()
+            If iFld(14).Text <> "" Then iFld(14).SetFormat()
+            If iFld(15).Text <> "" Then iFld(15).Setformat()
+            If iFld(17).Text <> "" Then iFld(17).setformat()
+            If iFld(18).Text <> "" Then iFld(18).SetFormat()
+            If iFld(31).Text <> "" Then iFld(31).SetFormat()
+            If iFld(32).Text <> "" Then iFld(32).SetFormat()
+            If iFld(33).Text <> "" Then iFld(33).SetFormat()
+            chkIncSpo()
+        Else
+            ' Fields 34 and 35 are left as they were.
+            For i = 0 To 33
+                If Tflag = "Inc" Then
+                    taxPayerInc(i).Text = ""
+                Else
+                    taxPayerSpo(i).Text = ""
+                End If
+            Next
+        End If
+    End Sub
+
+    Private Sub saveDB424()
+        Dim db As New SQLiteDatabase("Config.ini")
+        Dim Tsql As String
+        Tsql = " SELECT f424_Nid FROM PND424 "
+        db.SQLiteDatabase(Flag.DBPath)
+        AddcolTB424()
+        ' Every PND424 row is removed before the one new row is inserted. If Insert throws, the
+        ' table stays empty and the error is only written to the console.
+        db.ExecuteNonQuery("delete from PND424")
+        Try
+            AddcolTB424()
+            db.Insert("PND424", Tb424)
+        Catch ex As Exception
+            Console.WriteLine(ex)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class FrmC8LTFRMF
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class FrmSelect_Income
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class iControl1
+    Inherits System.Windows.Forms.UserControl
+
+End Class
