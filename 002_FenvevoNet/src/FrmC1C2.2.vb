@@ -5,8 +5,6 @@ Imports Material.DB
 Partial Public Class FrmC1C2
     Inherits System.Windows.Forms.Form
 
-    Dim DblSelectSpo As Decimal
-
     ' เก็บค่าเงิน 65 ปี
 
     Private Function SettingExpSaving() As Boolean

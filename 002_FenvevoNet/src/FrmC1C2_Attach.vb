@@ -11,13 +11,6 @@ Partial Public Class FrmC1C2_Attach
     ''' Integers zero, and the arrays, strings and dictionary Nothing.
     ''' </summary>
     Dim HaveError As Boolean
-    ''' <summary>
-    ''' taxPayer, taxPayerSpo and iFld stay Nothing until assigned, so indexing one before then
-    ''' throws NullReferenceException.
-    ''' </summary>
-    Dim taxPayer As Object()
-    Dim taxPayerSpo As Object()
-    Dim iFld As Object()
     Dim IndcSalInc As String
     Dim IndcSalSpo As String
     Dim IndcExpInc As String

@@ -450,7 +450,7 @@ Partial Public Class FrmC8LTFRMF
         If sender.TextLength > 0 Then Call DiffCal("ITextCurrency9", "RMF")
     End Sub
 
-    Private Sub iTextTax1_handle()
+    Private Sub iTextTax1_handle() Handles ITextTax1.Leave
         ITextTax1_Leave(False)
     End Sub
     Private Sub ITextTax1_Leave(Optional check As Boolean = False)
@@ -550,7 +550,7 @@ Partial Public Class FrmC8LTFRMF
         If sender.TextLength > 0 Then Call DiffCalSpo("ITextCurrency10", "RMF")
     End Sub
 
-    Private Sub iTextTax1Spo_handle()
+    Private Sub iTextTax1Spo_handle() Handles ITextTax1Spo.Leave
         ITextTax1Spo_Leave(False)
     End Sub
     Private Sub ITextTax1Spo_Leave(Optional check As Boolean = False)

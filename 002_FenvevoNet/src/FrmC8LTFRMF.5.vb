@@ -144,7 +144,7 @@ Partial Public Class FrmC8LTFRMF
         DiffLTFSpo("LTF")
         SumAmtSpo()
     End Sub
-    Private Sub iTextTax2Spo_handle()
+    Private Sub iTextTax2Spo_handle() Handles ITextTax2Spo.Leave
         ITextTax2Spo_Leave(False)
     End Sub
     Private Sub ITextTax2Spo_Leave(Optional ByVal check As Boolean = False)
@@ -210,7 +210,7 @@ Partial Public Class FrmC8LTFRMF
     Private Sub ITextCurrency19_Leave(sender As Object, e As System.EventArgs) Handles ITextCurrency19.Leave
         If sender.TextLength > 0 Then DiffCalSpo("ITextCurrency19", "LTF")
     End Sub
-    Private Sub iTextTax2_handle()
+    Private Sub iTextTax2_handle() Handles ITextTax2.Leave
         ITextTax2_Leave(False)
     End Sub
     Private Sub ITextTax2_Leave(Optional ByVal check As Boolean = False)

@@ -13,10 +13,6 @@ Partial Public Class FrmExten
     Private DblLoanWife As Decimal         'เบี้ยประกัน กู้ยืม คู่สมรส
     Private DblSocialPerson As Decimal     'เบี้ยประกัน สังคม บำนาน ส่วนตัว
     Private DblSocialWife As Decimal       'เบี้ยประกัน สังคม บำนาน คู่สมรส
-    Private BLeLoanWife As Boolean
-    Private BLeLTFWife As Boolean
-    Private BLeRMFWife As Boolean
-    Private BLeSocialWife As Boolean
 
     Private DblSaving As Decimal           'เบี้ยประกัน SAVING ของ จำเลย
     Private DblSavingSpo As Decimal        'เบี้ยประกัน SAVING ของภรรยา จำเลย

@@ -9,7 +9,6 @@ Partial Public Class FrmExten
     Dim DblSumWife, DblSumPerson, DblExpPerson, DblExpWife, DblPayPerson, DblPayWife As Decimal
     Dim Dbl401Person, Dbl401Wife, DblSelect, DblSelectSpo As Decimal
     Dim Dbl4028Person, Dbl4028Wife As Decimal
-    Private Str401_Spo As String
     Private TaxD_ChdNum As String
 
     Private Sub SelectData()
