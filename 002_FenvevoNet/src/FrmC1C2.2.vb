@@ -220,19 +220,19 @@ Partial Public Class FrmC1C2
 
         ' The extension switches are applied after loading. This blanks the stored amounts for
         ' extensions that are turned off, whatever the database holds.
-        _Find = (From Ext In Flag.ExListAll Where Ext.Exten = "ExC1").FirstOrDefault
+        _Find = (From Ext In Flag.ExListAll Where Ext.ChkBoxNM = "ChkC2").FirstOrDefault
         If Not _Find.Status Then
             txtGBKInc.Text = ""
             txtGBKSpo.Text = ""
         End If
 
-        _Find = (From Ext In Flag.ExListAll Where Ext.Exten = "ExC2").FirstOrDefault
+        _Find = (From Ext In Flag.ExListAll Where Ext.ChkBoxNM = "ChkC3").FirstOrDefault
         If Not _Find.Status Then
             txtTeachInc.Text = ""
             txtTeachSpo.Text = ""
         End If
 
-        _Find = (From Ext In Flag.ExListAll Where Ext.Exten = "ExC3").FirstOrDefault
+        _Find = (From Ext In Flag.ExListAll Where Ext.ChkBoxNM = "ChkC4").FirstOrDefault
         If Not _Find.Status Then
             txtLaborLawInc.Text = ""
             txtLaborLawSpo.Text = ""

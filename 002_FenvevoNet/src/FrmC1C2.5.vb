@@ -13,10 +13,6 @@ Partial Public Class FrmC1C2
     txtSaIncomeSpo.Leave, txtSaWth65Spo.Leave, txtSaWthSpo.Leave,
     txtPrvdFundSpo.Leave, txtGBKSpo.Leave, txtTeachSpo.Leave, txtLaborLawSpo.Leave,
     txtEtcIncomeSpo.Leave, txtEtcWthSpo.Leave, txtEtcWth65Spo.Leave
-        Dim R1 = Flag.NaviMenu.Where(Function(ds) ds.clvalue = "เงินจ่าย" _
-                                     Or ds.clvalue = "เงินฝากในปีภาษีนี้" _
-                                     Or ds.clvalue = "ประกันชีวิตแบบมีเงินคืน" _
-                                     Or ds.clvalue = "เบี้ยประกันสุขภาพ")
         ' ChkErr is reset on every leave, so it only reports a rule broken in this pass. Each
         ' branch that rejects an entry sets it to True, and W0031 does too even though it is only
         ' a warning.
@@ -26,10 +22,10 @@ Partial Public Class FrmC1C2
         Dim mIndex As Integer = getIndex(sender.Name)
         ' Every handled control name ends in "Inc" or "Spo". The suffix picks the message wording
         ' and which of the two field sets is unlocked or cleared.
-        Dim str3 As String = Right(sender.Name, 3)
-        ' The W0036 confirm path is only reached when NaviMenu holds a "401" row. Without one, a
-        ' zero amount is always rejected with E0172.
-        Dim fld3 = Flag.NaviMenu.Where(Function(du) du.clno = "401")
+        Dim str3 As String = Microsoft.VisualBasic.Right(sender.Name, 3)
+        ' The W0036 confirm path is only reached when 40(1) (NaviMenu index 1) is ticked. Without
+        ' it, a zero amount is always rejected with E0172.
+        Dim fld3 = Flag.NaviMenu.Where(Function(du) du.index = 1 And du.Status)
         Dim wSum As Decimal = iFld(5).ValueDbl + iFld(19).ValueDbl + iFld(6).ValueDbl + iFld(7).ValueDbl + txtExpSaveing.ValueDec
 
         Select Case mIndex
@@ -295,7 +291,7 @@ Partial Public Class FrmC1C2
                             iFld(mIndex).Focus()
                         Else
                             ' The side is read from the field's own name rather than from str3.
-                            Dim PredObj As String = Right(iFld(mIndex).Name, 3)
+                            Dim PredObj As String = Microsoft.VisualBasic.Right(iFld(mIndex).Name, 3)
                             ' The age-65 check runs only when Flag.InDisc is not 1. The sum of
                             ' slots 2 and 12 is always checked, and a failed check clears the
                             ' field just entered.
@@ -532,7 +528,7 @@ Partial Public Class FrmC1C2
         SetNullValIsZero(iFld(8))
         calC(mIndex)
         ' Only the "Inc" or "Spo" suffix is passed, so the side that was edited is processed.
-        txtNull(Right(sender.Name, 3))
+        txtNull(Microsoft.VisualBasic.Right(sender.Name, 3))
         ' chkBillion is called only for the base amounts in slots 0 and 10.
         If mIndex = 0 Or mIndex = 10 Then chkBillion(sender, e)
 

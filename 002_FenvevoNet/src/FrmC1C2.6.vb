@@ -62,8 +62,6 @@ Partial Public Class FrmC1C2
         Dim i = getIndex(sender.Name)
         Dim n = Microsoft.VisualBasic.Right(sender.Name, 3)
         Dim s As String = ""
-        Dim navi = From dv In NaviMenu
-                   Where dv.Content = ""
 
         ' Label passed to the ID check: taxpayer or spouse.
         If n = "Inc" Then
@@ -137,6 +135,22 @@ Partial Public Class FrmC1C2
         conn.Insert("PND4012", Tb4012)
 
     End Sub
+
+    ''' <summary>
+    ''' Called by FrmMain when the page is left: the chkExc/chkExc402 rules, then saveDb. The
+    ''' page's NaviMenu entries (40(1) and 40(2)) are Complete only when something was entered.
+    ''' </summary>
+    Public Function ValueValidating() As Boolean
+        Dim nvp = Flag.NaviMenu.Where(Function(x) x.FormName = FormName And x.Status)
+        chkPageInput()
+        If Not (chkExc() AndAlso chkExc402()) Then
+            For Each n In nvp : n.Complete = False : Next
+            Return False
+        End If
+        saveDb()
+        For Each n In nvp : n.Complete = pageInput : Next
+        Return True
+    End Function
 
     ''' <summary>
     ''' True when any element has text after trimming. An empty array, or one with only blank boxes,

@@ -62,7 +62,7 @@ Partial Public Class FrmC1C2_Attach
         If txtWthInc.Text <> "" Then TbC4Sheet.Add("WthGrty", txtWthInc.ValueDbl)
 
         If txtTaxAppdInc.Text <> "" Then TbC4Sheet.Add("AssGrty", txtTaxAppdInc.ValueDbl)
-        If txtTaxOvrInc.Text <> "" Then TbC4Sheet.Add("OvrGrty ", txtTaxOvrInc.ValueDbl)
+        If txtTaxOvrInc.Text <> "" Then TbC4Sheet.Add("OvrGrty", txtTaxOvrInc.ValueDbl)
 
         If txtTotRetAmtInc.Text <> "" Then TbC4Sheet.Add("TotRetirAmt", txtTotRetAmtInc.ValueDbl)
         If txtRetAmtInc.Text <> "" Then TbC4Sheet.Add("RetireAmt", txtRetAmtInc.ValueDbl)
@@ -131,10 +131,8 @@ Partial Public Class FrmC1C2_Attach
 
     Public Function ValueValidating() As Boolean
 
-        ' This query is deferred. Each Count or nvp(0) re-runs the filter over NaviMenu, so once
-        ' an item is marked Complete = True it drops out and nvp(0) then names the next incomplete
-        ' item.
-        Dim nvp = Flag.NaviMenu.Where(Function(x) x.Complete = False)
+        ' The page's own NaviMenu entry (FormName "FrmC1C2_Attach").
+        Dim nvp = Flag.NaviMenu.Where(Function(x) x.FormName = FormName)
 
         Dim db = New SQLiteDatabase(Flag.DBPath)
         ' Only the first row is read further down, so PND4012 needs at least one row whenever
@@ -150,7 +148,7 @@ Partial Public Class FrmC1C2_Attach
             nvp(0).Complete = False
         End If
 
-        ' When every menu item is already complete, none of the checks below run and the function
+        ' Without a NaviMenu entry for the page, none of the checks below run and the function
         ' returns the default False.
         If nvp.Count > 0 Then
 
@@ -245,5 +243,46 @@ Partial Public Class FrmC1C2_Attach
         End If
 
     End Function
+
+    ''' <summary>
+    ''' True when any text box of one side ("Inc" or "Spo") holds text.
+    ''' </summary>
+    Private Function chkPageInput(own As String) As Boolean
+        Dim arr As Object() = IIf(own = "Inc", taxPayer, taxPayerSpo)
+        Return arr.OfType(Of TextBox)().Any(Function(t) t.Text <> "")
+    End Function
+
+    ''' <summary>
+    ''' Each side with input needs its first employer (name and years), the total of part (ก), the
+    ''' salary base with its years and one box of each pair; a page without input fails too. A
+    ''' failure shows the page's code E0133 for that side.
+    ''' </summary>
+    Private Function chkfld() As Boolean
+        Dim anyInput As Boolean = False
+        For Each own As String In {"Inc", "Spo"}
+            If chkPageInput(own) Then
+                anyInput = True
+                iFld = IIf(own = "Inc", taxPayer, taxPayerSpo)
+                If iFld(0).Text = "" Or iFld(1).Text = "" Or iFld(11).Text = "" Or iFld(16).Text = "" Or iFld(17).Text = "" _
+                    Or Not (iFld(14).Checked Or iFld(15).Checked) Or Not (iFld(20).Checked Or iFld(22).Checked) Then
+                    Msg.Show("E0133", IIf(own = "Inc", "ของผู้มีเงินได้", "ของคู่สมรส"), "ข้อความปฏิเสธ")
+                    Return False
+                End If
+            End If
+        Next
+        If Not anyInput Then Msg.Show("E0133", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
+        Return anyInput
+    End Function
+
+    ''' <summary>
+    ''' Deletes and re-inserts the single EMPLOYER row from AddcolTBSheet, as FrmC1C2.saveDb does
+    ''' for PND4012.
+    ''' </summary>
+    Private Sub saveDb()
+        Dim conn As New SQLiteDatabase(Flag.DBPath)
+        conn.ExecuteNonQuery("delete From EMPLOYER")
+        AddcolTBSheet()
+        conn.Insert("EMPLOYER", TbC4Sheet)
+    End Sub
 
 End Class

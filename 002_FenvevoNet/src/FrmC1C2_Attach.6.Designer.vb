@@ -741,4 +741,333 @@ Partial Class FrmC1C2_Attach
         Me.Label29.AutoSize = True
     End Sub
 
+    Private Sub InitializeComponentPart5()
+        Me.Label29.Location = New System.Drawing.Point(401, 622)
+        Me.Label29.Name = "Label29"
+        Me.Label29.TabIndex = 0
+        Me.Label29.Text = "="
+        'txtNameEmpyr1Inc
+        Me.txtNameEmpyr1Inc.Location = New System.Drawing.Point(50, 88)
+        Me.txtNameEmpyr1Inc.Name = "txtNameEmpyr1Inc"
+        Me.txtNameEmpyr1Inc.Size = New System.Drawing.Size(257, 20)
+        Me.txtNameEmpyr1Inc.TabIndex = 1
+        Me.txtNameEmpyr1Inc.Tag = "inc"
+        'txtNameEmpyr2Inc
+        Me.txtNameEmpyr2Inc.Location = New System.Drawing.Point(50, 112)
+        Me.txtNameEmpyr2Inc.Name = "txtNameEmpyr2Inc"
+        Me.txtNameEmpyr2Inc.Size = New System.Drawing.Size(257, 20)
+        Me.txtNameEmpyr2Inc.TabIndex = 3
+        Me.txtNameEmpyr2Inc.Tag = "inc"
+        'txtNameEmpyr1Spo
+        Me.txtNameEmpyr1Spo.Location = New System.Drawing.Point(500, 88)
+        Me.txtNameEmpyr1Spo.Name = "txtNameEmpyr1Spo"
+        Me.txtNameEmpyr1Spo.Size = New System.Drawing.Size(257, 20)
+        Me.txtNameEmpyr1Spo.TabIndex = 24
+        Me.txtNameEmpyr1Spo.Tag = "spo"
+        'txtSalaryInc
+        Me.txtSalaryInc.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.txtSalaryInc.Location = New System.Drawing.Point(418, 222)
+        Me.txtSalaryInc.MaxLength = 13
+        Me.txtSalaryInc.Name = "txtSalaryInc"
+        Me.txtSalaryInc.ReadOnly = True
+        Me.txtSalaryInc.Size = New System.Drawing.Size(131, 21)
+        Me.txtSalaryInc.TabIndex = 7
+        Me.txtSalaryInc.Tag = "inc"
+        Me.txtSalaryInc.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        'txtPFInc
+        Me.txtPFInc.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.txtPFInc.Location = New System.Drawing.Point(418, 249)
+        Me.txtPFInc.MaxLength = 13
+        Me.txtPFInc.Name = "txtPFInc"
+        Me.txtPFInc.ReadOnly = True
+        Me.txtPFInc.Size = New System.Drawing.Size(131, 21)
+        Me.txtPFInc.TabIndex = 8
+        Me.txtPFInc.Tag = "inc"
+        Me.txtPFInc.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        'txtSalarySpo
+        Me.txtSalarySpo.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.txtSalarySpo.Location = New System.Drawing.Point(653, 222)
+        Me.txtSalarySpo.MaxLength = 13
+        Me.txtSalarySpo.Name = "txtSalarySpo"
+        Me.txtSalarySpo.ReadOnly = True
+        Me.txtSalarySpo.Size = New System.Drawing.Size(131, 21)
+        Me.txtSalarySpo.TabIndex = 30
+        Me.txtSalarySpo.Tag = "spox"
+        Me.txtSalarySpo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        'Label1
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label1.Location = New System.Drawing.Point(31, 10)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "ใบแนบ เงินได้ที่นายจ้างจ่ายให้ครั้งเดียวเพราะเหตุออกจากงาน"
+        'Label2
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label2.Location = New System.Drawing.Point(150, 40)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Text = "ผู้มีเงินได้"
+        'Label3
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label3.Location = New System.Drawing.Point(600, 40)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Text = "คู่สมรส"
+        'Label15
+        Me.Label15.AutoSize = True
+        Me.Label15.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label15.Location = New System.Drawing.Point(50, 64)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Text = "ชื่อนายจ้าง"
+        'Label16
+        Me.Label16.AutoSize = True
+        Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label16.Location = New System.Drawing.Point(296, 64)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Text = "จำนวนปี"
+        'Label10
+        Me.Label10.AutoSize = True
+        Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label10.Location = New System.Drawing.Point(500, 64)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Text = "ชื่อนายจ้าง"
+        'Label17
+        Me.Label17.AutoSize = True
+        Me.Label17.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label17.Location = New System.Drawing.Point(746, 64)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Text = "จำนวนปี"
+        'Label6
+        Me.Label6.AutoSize = True
+        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label6.Location = New System.Drawing.Point(31, 91)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Text = "1."
+        'Label7
+        Me.Label7.AutoSize = True
+        Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label7.Location = New System.Drawing.Point(31, 115)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Text = "2."
+        'Label8
+        Me.Label8.AutoSize = True
+        Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label8.Location = New System.Drawing.Point(31, 139)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Text = "3."
+        'Label12
+        Me.Label12.AutoSize = True
+        Me.Label12.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label12.Location = New System.Drawing.Point(481, 91)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Text = "1."
+        'Label13
+        Me.Label13.AutoSize = True
+        Me.Label13.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label13.Location = New System.Drawing.Point(481, 115)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Text = "2."
+        'Label14
+        Me.Label14.AutoSize = True
+        Me.Label14.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label14.Location = New System.Drawing.Point(481, 139)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Text = "3."
+        'Label4
+        Me.Label4.AutoSize = True
+        Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label4.Location = New System.Drawing.Point(440, 195)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Text = "ผู้มีเงินได้"
+        'Label5
+        Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label5.Location = New System.Drawing.Point(680, 195)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Text = "คู่สมรส"
+        'Label111
+        Me.Label111.AutoSize = True
+        Me.Label111.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label111.Location = New System.Drawing.Point(440, 522)
+        Me.Label111.Name = "Label111"
+        Me.Label111.Text = "ผู้มีเงินได้"
+        'Label112
+        Me.Label112.AutoSize = True
+        Me.Label112.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label112.Location = New System.Drawing.Point(680, 522)
+        Me.Label112.Name = "Label112"
+        Me.Label112.Text = "คู่สมรส"
+        'Label105
+        Me.Label105.AutoSize = True
+        Me.Label105.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label105.Location = New System.Drawing.Point(440, 822)
+        Me.Label105.Name = "Label105"
+        Me.Label105.Text = "ผู้มีเงินได้"
+        'Label106
+        Me.Label106.AutoSize = True
+        Me.Label106.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label106.Location = New System.Drawing.Point(680, 822)
+        Me.Label106.Name = "Label106"
+        Me.Label106.Text = "คู่สมรส"
+        'Label31
+        Me.Label31.AutoSize = True
+        Me.Label31.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label31.Location = New System.Drawing.Point(31, 225)
+        Me.Label31.Name = "Label31"
+        Me.Label31.Text = "1. เงินที่นายจ้างจ่ายให้ครั้งเดียว"
+        'Label32
+        Me.Label32.AutoSize = True
+        Me.Label32.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label32.Location = New System.Drawing.Point(31, 252)
+        Me.Label32.Name = "Label32"
+        Me.Label32.Text = "2. เงินสะสมกองทุนสำรองเลี้ยงชีพ"
+        'Label33
+        Me.Label33.AutoSize = True
+        Me.Label33.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label33.Location = New System.Drawing.Point(31, 359)
+        Me.Label33.Name = "Label33"
+        Me.Label33.Text = "3. เฉพาะส่วนที่เกินสิทธิตามกฎหมาย"
+        'Label34
+        Me.Label34.AutoSize = True
+        Me.Label34.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label34.Location = New System.Drawing.Point(31, 386)
+        Me.Label34.Name = "Label34"
+        Me.Label34.Text = "4. รวม (1. + 2. + 3.)"
+        'Label35
+        Me.Label35.AutoSize = True
+        Me.Label35.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label35.Location = New System.Drawing.Point(31, 413)
+        Me.Label35.Name = "Label35"
+        Me.Label35.Text = "5. อื่น ๆ"
+        'Label36
+        Me.Label36.AutoSize = True
+        Me.Label36.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label36.Location = New System.Drawing.Point(31, 440)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Text = "6. รวม (4. + 5.)"
+        'Label37
+        Me.Label37.AutoSize = True
+        Me.Label37.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label37.Location = New System.Drawing.Point(31, 467)
+        Me.Label37.Name = "Label37"
+        Me.Label37.Text = "7. หัก เงินได้ที่ได้รับยกเว้น"
+        'Label38
+        Me.Label38.AutoSize = True
+        Me.Label38.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label38.Location = New System.Drawing.Point(31, 495)
+        Me.Label38.Name = "Label38"
+        Me.Label38.Text = "8. คงเหลือ (6. - 7.)"
+        'Label39
+        Me.Label39.AutoSize = True
+        Me.Label39.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label39.Location = New System.Drawing.Point(31, 545)
+        Me.Label39.Name = "Label39"
+        Me.Label39.Text = "1. เงินเดือนค่าจ้าง"
+        'Label40
+        Me.Label40.AutoSize = True
+        Me.Label40.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label40.Location = New System.Drawing.Point(31, 594)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Text = "    จำนวนเงิน x จำนวนปีที่ทำงาน"
+        'Label41
+        Me.Label41.AutoSize = True
+        Me.Label41.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label41.Location = New System.Drawing.Point(31, 620)
+        Me.Label41.Name = "Label41"
+        Me.Label41.Text = "2. รวมเงินเดือน ฯลฯ"
+        'Label42
+        Me.Label42.AutoSize = True
+        Me.Label42.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label42.Location = New System.Drawing.Point(31, 644)
+        Me.Label42.Name = "Label42"
+        Me.Label42.Text = "3. เงินได้ตาม ก. 8. หรือ ข. 2. ที่ต่ำกว่า"
+        'Label43
+        Me.Label43.AutoSize = True
+        Me.Label43.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label43.Location = New System.Drawing.Point(31, 670)
+        Me.Label43.Name = "Label43"
+        Me.Label43.Text = "4. หัก ค่าใช้จ่าย x จำนวนปีที่ทำงาน"
+        'Label108
+        Me.Label108.AutoSize = True
+        Me.Label108.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label108.Location = New System.Drawing.Point(31, 715)
+        Me.Label108.Name = "Label108"
+        Me.Label108.Text = "    ค่าใช้จ่าย (ก)"
+        'Label109
+        Me.Label109.AutoSize = True
+        Me.Label109.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label109.Location = New System.Drawing.Point(31, 739)
+        Me.Label109.Name = "Label109"
+        Me.Label109.Text = "5. คงเหลือ (3. - 4.)"
+        'Label110
+        Me.Label110.AutoSize = True
+        Me.Label110.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label110.Location = New System.Drawing.Point(31, 764)
+        Me.Label110.Name = "Label110"
+        Me.Label110.Text = "6. หัก ค่าใช้จ่ายร้อยละ 50 ของ 5. (ข)"
+        'Label27
+        Me.Label27.AutoSize = True
+        Me.Label27.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Label27.Location = New System.Drawing.Point(31, 789)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Text = "7. รวมค่าใช้จ่าย"
+        'Label20
+        Me.Label20.AutoSize = True
+        Me.Label20.Location = New System.Drawing.Point(551, 595)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Text = "x"
+        'Label28
+        Me.Label28.AutoSize = True
+        Me.Label28.Location = New System.Drawing.Point(598, 595)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Text = "ปี"
+        'Label22
+        Me.Label22.AutoSize = True
+        Me.Label22.Location = New System.Drawing.Point(786, 595)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Text = "x"
+        'Label61
+        Me.Label61.AutoSize = True
+        Me.Label61.Location = New System.Drawing.Point(833, 595)
+        Me.Label61.Name = "Label61"
+        Me.Label61.Text = "ปี"
+        'Label103
+        Me.Label103.BackColor = System.Drawing.Color.DeepSkyBlue
+        Me.Label103.Location = New System.Drawing.Point(-7, 1021)
+        Me.Label103.Name = "Label103"
+        Me.Label103.Size = New System.Drawing.Size(895, 1)
+        Me.Label103.TabIndex = 13
+        'Panel2
+        Me.Panel2.Controls.Add(Me.IControlNaviUnder1)
+        Me.Panel2.Location = New System.Drawing.Point(3, 1207)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(857, 64)
+        Me.Panel2.TabIndex = 2
+        'IControlNaviUnder1
+        Me.IControlNaviUnder1.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.IControlNaviUnder1.ButtonReset = False
+        Me.IControlNaviUnder1.ClearAlertID = Nothing
+        Me.IControlNaviUnder1.Location = New System.Drawing.Point(-41, 14)
+        Me.IControlNaviUnder1.Name = "IControlNaviUnder1"
+        Me.IControlNaviUnder1.NextPage = Nothing
+        Me.IControlNaviUnder1.Size = New System.Drawing.Size(898, 36)
+        Me.IControlNaviUnder1.TabIndex = 90
+        'Timer1
+        Me.Timer1.Interval = 500
+        'FrmC1C2_Attach
+        Me.AutoScroll = True
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(220, Byte), Integer), CType(CType(249, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(1362, 652)
+        Me.Controls.Add(Me.FlowLayoutPanel1)
+        Me.Name = "FrmC1C2_Attach"
+        Me.FlowLayoutPanel1.ResumeLayout(False)
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel2.ResumeLayout(False)
+        Me.ResumeLayout(False)
+    End Sub
+
 End Class
