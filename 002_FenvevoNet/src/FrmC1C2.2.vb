@@ -82,10 +82,27 @@ Partial Public Class FrmC1C2
 
     Private Sub Frm_40C1C2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         InitializeComponent()
+        fldToArr()
 
         ' Saved values are loaded only in edit mode. Otherwise the form opens with the designer's
         ' empty fields.
         If Flag.Edit Then SetValueFld()
+    End Sub
+
+    ''' <summary>
+    ''' Each time the page comes to the front it takes the step 1 and 2 choices again: which of
+    ''' 40(1)/40(2) is ticked, the spouse's income type, the exemptions, and the attachment's total.
+    ''' </summary>
+    Private Sub FrmC1C2_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        uC1 = Flag.Income_1
+        uC2 = Flag.Income_2
+        getSpoIncomeType = Flag.SpoIncomeType
+        getUserDetail()
+        chkBasicInc()
+        SettingExpSaving()
+        SelectDataAttach()
+        GoAttach(txtSaIncomeInc.Name)
+        TimerAct.Enabled = True
     End Sub
 
     Private Sub FrmC1C2_Resize(sender As Object, e As EventArgs) Handles Me.Resize

@@ -101,12 +101,13 @@ Partial Public Class FrmC1C2
 
     End Sub
 
-    Private Sub Final_Summary(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Final_Summary(ByVal sender As Object, ByVal e As EventArgs) Handles txtEtcIncomeSpo.Leave, txtEtcWthSpo.Leave, txtEtcWth65Spo.Leave, txtWthPaySpo.Leave
 
         Dim chk65Spo As Boolean = True
         Dim tBalance As Double
 
-        If sender.tag = "Spo" Then
+        ' Only a spouse of income type 7 (40(2) alone); the other types get their totals from sumVal.
+        If sender.tag = "Spo" And getSpoIncomeType = 7 Then
 
             If sender Is txtEtcIncomeSpo Then
 

@@ -284,5 +284,125 @@ Partial Class FrmC1C2_Attach
         ckbAver2Spo.Enabled = IIf(txtSalarySpo.TextLength > 0, True, False)
     End Sub
 
+    ''' <summary>
+    ''' One Leave handler for the entries of both sides, as FrmC1C2.fldC1_Leave: getIndex → the
+    ''' slot's rule → calC → txtNull → chkBillion.
+    ''' </summary>
+    Private Sub fldAttach_Leave(sender As Object, e As EventArgs) Handles _
+    txtNameEmpyr1Inc.Leave, txtYEmpyr1Inc.Leave, txtNameEmpyr2Inc.Leave, txtYEmpyr2Inc.Leave, txtNameEmpyr3Inc.Leave, txtYEmpyr3Inc.Leave,
+    txtSalaryInc.Leave, txtPFInc.Leave, txtLawInc.Leave, txtOterInc.Leave, txtExpAge65Inc.Leave, txtSaInc.Leave, txtSaYearInc.Leave,
+    txtWthInc.Leave, txtRetAmtInc.Leave, txtOther1Inc.Leave, txtRet1Inc.Leave, txtOther2Inc.Leave, txtRet2Inc.Leave,
+    txtNameEmpyr1Spo.Leave, txtYEmpyr1Spo.Leave, txtNameEmpyr2Spo.Leave, txtYEmpyr2Spo.Leave, txtNameEmpyr3Spo.Leave, txtYEmpyr3Spo.Leave,
+    txtSalarySpo.Leave, txtPFSpo.Leave, txtLawSpo.Leave, txtOterSpo.Leave, txtExpAge65Spo.Leave, txtSaSpo.Leave, txtSaYearSpo.Leave,
+    txtWthSpo.Leave, txtRetAmtSpo.Leave, txtOther1Spo.Leave, txtRet1Spo.Leave, txtOther2Spo.Leave, txtRet2Spo.Leave
+        Dim mIndex As Integer = getIndex(sender.Name)
+        Dim own As String = Strings.Right(sender.Name, 3)
+        Dim ownText As String = IIf(own = "Inc", "ของผู้มีเงินได้", "ของคู่สมรส")
+
+        Select Case mIndex
+            Case 0, 2, 4, 36, 38 'ชื่อนายจ้าง, รายการอื่น ๆ
+                sender.Text = Trim(sender.Text)
+                ' An employer without a name keeps no years.
+                If mIndex < 6 And sender.Text = "" Then iFld(mIndex + 1).Text = ""
+            Case 1, 3, 5 'จำนวนปี
+                If iFld(mIndex - 1).Text = "" Then iFld(mIndex).Text = ""
+            Case 6, 7, 8, 10 'เงินได้ (ก)
+                If sender.Text <> "" And sender.ValueDec = 0 Then
+                    Msg.Show("E0172", ownText, "ข้อความปฏิเสธ")
+                    sender.Text = ""
+                End If
+            Case 12 'ยกเว้น 65 ปี
+                If iFld(12).ValueDec > iFld(11).ValueDec Then
+                    Msg.Show("E0053", ownText, "ข้อความปฏิเสธ")
+                    iFld(12).Text = ""
+                ElseIf iFld(12).Text <> "" Then
+                    ' The page's saved amount is left out of the 190,000 sum before the check.
+                    Dim db As New Material.DB.SQLiteDatabase(Flag.DBPath)
+                    db.ExecuteNonQuery("update EMPLOYER set " & IIf(own = "Inc", "eXAge65", "eXAge65Spo") & " = null")
+                    If Not If(own = "Inc", Util.ChkPerson65Amt(iFld(12).ValueDbl), Util.ChkWife65Amt(iFld(12).ValueDbl)) Then iFld(12).Text = ""
+                End If
+            Case 31 'ภาษีหัก ณ ที่จ่าย
+                If iFld(31).ValueDec > iFld(11).ValueDec Then
+                    Msg.Show("E0055", ownText, "ข้อความปฏิเสธ")
+                    iFld(31).Text = ""
+                    iFld(31).Focus()
+                End If
+        End Select
+
+        calC(own)
+        txtNull(own)
+        If Not (mIndex < 6 Or mIndex = 17 Or mIndex = 36 Or mIndex = 38) Then chkBillion(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' The two pairs of check boxes (14/15 salary base, 20/22 expense per year) each hold one
+    ''' choice: ticking one clears the other, then the side is worked out again.
+    ''' </summary>
+    Private Sub ckbPair_CheckedChanged(sender As Object, e As EventArgs) Handles _
+    ckbSaLastMInc.CheckedChanged, ckbAverInc.CheckedChanged, ckbPayFInc.CheckedChanged, ckbAver2Inc.CheckedChanged,
+    ckbSaLastMSpo.CheckedChanged, ckbAverSpo.CheckedChanged, ckbPayFSpo.CheckedChanged, ckbAver2Spo.CheckedChanged
+        ' The designer ticks the defaults before fldToArr has filled the slots.
+        If taxPayer(14) Is Nothing Then Exit Sub
+        Dim mIndex As Integer = getIndex(sender.Name)
+        If sender.Checked Then iFld(If(mIndex = 14, 15, If(mIndex = 15, 14, If(mIndex = 20, 22, 20)))).Checked = False
+        calC(Strings.Right(sender.Name, 3))
+    End Sub
+
+    ''' <summary>
+    ''' Works out the derived slots of one side: (ก) 9 = 6+7+8, 11 = 9+10, 13 = 11−12; (ข) 18 =
+    ''' salary base (+10 % when the 12-month average is chosen) × years, 19 = the lesser of 13 and
+    ''' 18, 23 = 7,000 or 3,500 × years (at most 19), 24 = 19−23, 25 = half of 24, 26 = 23+25; (ค)
+    ''' 27 = 13, 28 = 26, 29 = net, 30 = tax on 29, 32/33 = tax to pay/overpaid after 31;
+    ''' refunds 34 = 35+37+39. A slot whose inputs are all empty is left empty.
+    ''' </summary>
+    Private Sub calC(own As String)
+        iFld = IIf(own = "Inc", taxPayer, taxPayerSpo)
+        SetAmt(iFld(9), iFld(6).ValueDec + iFld(7).ValueDec + iFld(8).ValueDec, iFld(6).Text & iFld(7).Text & iFld(8).Text <> "")
+        SetAmt(iFld(11), iFld(9).ValueDec + iFld(10).ValueDec, iFld(9).Text & iFld(10).Text <> "")
+        SetAmt(iFld(13), iFld(11).ValueDec - iFld(12).ValueDec, iFld(11).Text <> "")
+
+        iFld(21).Text = iFld(17).Text
+        SetAmt(iFld(18), iFld(16).ValueDec * IIf(iFld(15).Checked, 1.1D, 1D) * iFld(17).ValueDbl, iFld(16).Text <> "" And iFld(17).Text <> "")
+        SetAmt(iFld(19), Math.Min(iFld(13).ValueDec, iFld(18).ValueDec), iFld(13).Text <> "" And iFld(18).Text <> "")
+
+        Dim bExp As Boolean = iFld(19).Text <> "" And (iFld(20).Checked Or iFld(22).Checked)
+        SetAmt(iFld(23), Math.Min(IIf(iFld(20).Checked, 7000D, 3500D) * iFld(17).ValueDbl, iFld(19).ValueDec), bExp)
+        SetAmt(iFld(24), iFld(19).ValueDec - iFld(23).ValueDec, bExp)
+        SetAmt(iFld(25), iFld(24).ValueDec * 0.5D, bExp)
+        SetAmt(iFld(26), iFld(23).ValueDec + iFld(25).ValueDec, bExp)
+        SetAmt(iFld(27), iFld(13).ValueDec, bExp)
+        SetAmt(iFld(28), iFld(26).ValueDec, bExp)
+        SetAmt(iFld(29), Math.Max(iFld(27).ValueDec - iFld(28).ValueDec, 0D), bExp)
+        SetAmt(iFld(30), TaxOnNet(iFld(29).ValueDec), bExp)
+
+        SetAmt(iFld(32), Math.Max(iFld(30).ValueDec - iFld(31).ValueDec, 0D), iFld(30).Text & iFld(31).Text <> "")
+        SetAmt(iFld(33), Math.Max(iFld(31).ValueDec - iFld(30).ValueDec, 0D), iFld(30).Text & iFld(31).Text <> "")
+        SetAmt(iFld(34), iFld(35).ValueDec + iFld(37).ValueDec + iFld(39).ValueDec, iFld(35).Text & iFld(37).Text & iFld(39).Text <> "")
+    End Sub
+
+    Private Sub SetAmt(fld As Object, amt As Decimal, show As Boolean)
+        If show Then
+            fld.Text = CStr(amt)
+            fld.SetFormat("#,##0.00")
+        ElseIf fld.Text <> "" Then
+            fld.Clear()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Tax on a net income by the bands of the tax pages (FrmCalTax90.CalNetNo8).
+    ''' </summary>
+    Private Function TaxOnNet(net As Decimal) As Decimal
+        Select Case net
+            Case Is <= 150000 : Return 0
+            Case Is <= 300000 : Return (net - 150000) * 0.05D
+            Case Is <= 500000 : Return 7500 + (net - 300000) * 0.1D
+            Case Is <= 750000 : Return 27500 + (net - 500000) * 0.15D
+            Case Is <= 1000000 : Return 65000 + (net - 750000) * 0.2D
+            Case Is <= 2000000 : Return 115000 + (net - 1000000) * 0.25D
+            Case Is <= 5000000 : Return 365000 + (net - 2000000) * 0.3D
+            Case Else : Return 1265000 + (net - 5000000) * 0.35D
+        End Select
+    End Function
 
 End Class
