@@ -133,7 +133,7 @@ Partial Public Class FrmSelect_Income
 
 
             If Flag.spo._incomeType = 3 Then
-                Dim qInc = From ii In Flag.NaviMenu Where ii.CodeInc.Length > 0
+                Dim qInc = From ii In Flag.NaviMenu Where ii.Status And ii.index <> 1
                 If qInc.Count = 0 Then
                     Msg.Show("E0539", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                     Return False
@@ -237,7 +237,7 @@ Partial Public Class FrmSelect_Income
 
                 For Each iCheck In (From iChk In PanelIncome.Controls.OfType(Of iChkBox)() Where iChk.CheckState = CheckState.Unchecked)
 
-                    Dim KeyRemoved = From inc In Flag.IncList Where inc.Value.Code.StartsWith(iCheck.CodeID)
+                    Dim KeyRemoved = From inc In Flag.IncList Where inc.Value.IncCode.StartsWith(iCheck.CodeID)
 
                     ' Keys are copied out before removing because the query is lazy over
                     ' Flag.IncList, and removing entries while it is being enumerated would throw.
@@ -289,7 +289,7 @@ Partial Public Class FrmSelect_Income
 
                 ' Entries are matched by menu text and updated in place, so a Complete value set
                 ' earlier survives unless the rule below resets it.
-                Dim q = From i In Flag.NaviMenu Where i.Text = ch.TagStr
+                Dim q = From i In Flag.NaviMenu Where i.MenuText = ch.TagStr
 
                 If q.Count = 0 Then
                     listNavi = New iControlNavi.Navi

@@ -34,7 +34,15 @@ Partial Public Class FrmStart
         Flag.I65Dic = New Dictionary(Of String, IncomeClass.x65)
         Flag.IncList.Clear()
     End Sub
+    ''' <summary>
+    ''' The start page comes to the front at start-up and after "เริ่มใหม่": a new return starts
+    ''' from an empty database.
+    ''' </summary>
+    Private Sub FrmStart_Activated(sender As Object, e As EventArgs)
+        ClearAllDB()
+    End Sub
     Private Sub FrmStart_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
         ' Controls are created here rather than in the constructor, so nothing that touches them
         ' may run before Load.
         Me.InitializeComponent()

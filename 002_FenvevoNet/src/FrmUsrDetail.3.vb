@@ -258,7 +258,7 @@ Partial Public Class FrmUsrDetail
             Flag.spo._id = txtPinSpo.Text
         End If
         If ComboNation.SelectedIndex >= 0 Then
-            Dim CodeCountry = From r In _Country Where r.name = ComboNation.Text
+            Dim CodeCountry = From r In _Country Where r._desc = ComboNation.Text
             If CodeCountry.Count > 0 Then
                 Flag.spo._nationId = CodeCountry(0)._code
             End If
@@ -380,7 +380,7 @@ Partial Public Class FrmUsrDetail
         ' nationality code. Only the first name match is used.
         Flag.spo._nationId = ""
         If ComboNation.SelectedIndex >= 0 Then
-            Dim CodeCountry = From r In _Country Where r.name = ComboNation.Text
+            Dim CodeCountry = From r In _Country Where r._desc = ComboNation.Text
             If CodeCountry.Count > 0 Then
                 Flag.spo._nationId = CodeCountry(0)._code
             End If

@@ -1,6 +1,5 @@
 Imports System.Security.Cryptography
 Imports Material.DB
-Imports System.IO.File
 Imports Fenvevo.Net.IncomeClass
 Imports Fenvevo.Net.IncomeClass.Income
 
@@ -328,10 +327,10 @@ Partial Public Class iControl1
                 ' IncList is every other item, so this item's earlier amount is left out of the
                 ' sums; SpoList(0) is this item's own entry and must exist.
                 Dim IncList = From xs In Flag.I65Dic
-                              Where xs.Value.ObjID <> Data._objID
+                              Where xs.Value._objID <> Data._objID
                               Select xs.Value
                 Dim SpoList = From xs In Flag.I65Dic
-                              Where xs.Value.ObjID = Data._objID
+                              Where xs.Value._objID = Data._objID
                               Select xs.Value
                 Dim InALL As Decimal = 0 : Dim SPAll As Decimal = 0
 

@@ -25,7 +25,7 @@ Partial Public Class iControl1
         Data.Spo.s_pin = ""
         If sender.TextLength = 13 Then
             Try
-                NidChk(sender.text, spo._id)
+                NidChk(sender.text, Flag.spo._id)
                 Data.Spo.s_pin = sender.Text
                 ' With a taxpayer rate above zero and an editable taxpayer ID box, the spouse ID
                 ' is copied into the taxpayer ID.
@@ -45,7 +45,7 @@ Partial Public Class iControl1
             End Try
         ElseIf sender.TextLength = 10 Then
             Try
-                NidChk(sender.text, spo._id)
+                NidChk(sender.text, Flag.spo._id)
                 Data.Spo.s_pin = sender.Text
             Catch exp As Exception
             End Try
@@ -55,7 +55,7 @@ Partial Public Class iControl1
     Private Sub txtNidInc_LostFocus(sender As Object, e As EventArgs) Handles txtNidInc.Leave, txtNidSpo.Leave
         If sender.TextLength > 0 Then
             Try
-                NidChk(sender.text, inc._id)
+                NidChk(sender.text, Flag.inc._id)
                 If ReverseObject(ReverseObject(sender)).ToDbl > 0 Then
                     If sender Is txtNidInc And txtNidSpo.Visible Then txtNidSpo.Text = txtNidInc.Text
                     If sender Is txtNidSpo And txtNidInc.Visible Then txtNidInc.Text = txtNidSpo.Text
@@ -83,8 +83,8 @@ Partial Public Class iControl1
                 If AllowSameId Then '1= ผู้มีเงินได้และคู่สมรสเป็นคนๆเดียวกัน ยกเว้นให้ว่างได้
                     If pin = ownPin Then Throw New Exception("E0081")
                 Else
-                    If pin = inc._id Then Throw New Exception("E0081" & ":ของผู้มีเงินได้")
-                    If pin = spo._id Then Throw New Exception("E0081" & ":ของคู่สมรส")
+                    If pin = Flag.inc._id Then Throw New Exception("E0081" & ":ของผู้มีเงินได้")
+                    If pin = Flag.spo._id Then Throw New Exception("E0081" & ":ของคู่สมรส")
                 End If
                 Return True
             Else
@@ -405,7 +405,7 @@ Partial Public Class iControl1
     ''' choice as the clicked box, after showing E0523.
     ''' </summary>
     Private Sub ChkBoxExpMouseup(sender As Object, e As EventArgs)
-        Dim linqmode = From x In xtest Where x.value._code = "300" Select x.value
+        Dim linqmode = From x In xtest Where x.Value.Data._code = "300" Select x.value
         Dim c As Integer = linqmode.Count()
         If c > 0 Then
             Msg.Show("E0523", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")

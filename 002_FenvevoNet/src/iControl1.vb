@@ -58,17 +58,17 @@ Partial Public Class iControl1
         ElseIf SFCode = "Non" Then
             Console.WriteLine("SFCode Is Non")
         Else
-            AddHandler ComboRateInc.SelectedIndexChanged, AddressOf ComboRateInc_Changed
-            AddHandler ComboRateSpo.SelectedIndexChanged, AddressOf ComboRateSpo_Changed
+            AddHandler ComboRateInc.SelectedIndexChanged, AddressOf ThinkAverageComboRate_1
+            AddHandler ComboRateSpo.SelectedIndexChanged, AddressOf ThinkAverageComboRate_2
         End If
 
         AddHandler ChkBoxIndc1.MouseUp, AddressOf ChkBoxExpMouseup
         AddHandler ChkBoxIndc2.MouseUp, AddressOf ChkBoxExpMouseup
         AddHandler ChkBoxIndc1.CheckedChanged, AddressOf ChkBoxExpChanged
         AddHandler ChkBoxIndc2.CheckedChanged, AddressOf ChkBoxExpChanged
-        AddHandler txt65Inc.GotFocus, AddressOf txt65Inc_GotFocus
-        AddHandler txt65Spo.GotFocus, AddressOf txt65Spo_GotFocus
-        AddHandler txtIncome.TextChanged, AddressOf txtIncome_Changed
+        AddHandler txt65Inc.GotFocus, AddressOf Update65
+        AddHandler txt65Spo.GotFocus, AddressOf Update65
+        AddHandler txtIncome.TextChanged, AddressOf incomeChaged
 
         ' Each key press stops the pending timer, so a Tick from an earlier keystroke cannot fire
         ' while the user is still typing.
@@ -79,8 +79,8 @@ Partial Public Class iControl1
         AddHandler txtExp.KeyDown, AddressOf TimerExp.Stop
         AddHandler txtExp.KeyUp, AddressOf Txt_KeyUp
 
-        AddHandler TimerIncome.Tick, AddressOf TimerIncome_Tick
-        AddHandler TimerWth.Tick, AddressOf TimerWth_Tick
+        AddHandler TimerIncome.Tick, AddressOf ThinkAverageIncome
+        AddHandler TimerWth.Tick, AddressOf ThinkAveragWth
         AddHandler ComboIncom.SelectedIndexChanged, AddressOf ComboIncomeWhenUsrSelect
 
     End Sub
@@ -90,21 +90,21 @@ Partial Public Class iControl1
     ''' </summary>
     Public Sub DestroyEvent()
 
-        RemoveHandler ComboRateInc.SelectedIndexChanged, AddressOf ComboRateInc_Changed
-        RemoveHandler ComboRateSpo.SelectedIndexChanged, AddressOf ComboRateSpo_Changed
+        RemoveHandler ComboRateInc.SelectedIndexChanged, AddressOf ThinkAverageComboRate_1
+        RemoveHandler ComboRateSpo.SelectedIndexChanged, AddressOf ThinkAverageComboRate_2
         RemoveHandler ChkBoxIndc1.CheckedChanged, AddressOf ChkBoxExpChanged
         RemoveHandler ChkBoxIndc2.CheckedChanged, AddressOf ChkBoxExpChanged
-        RemoveHandler txt65Inc.GotFocus, AddressOf txt65Inc_GotFocus
-        RemoveHandler txt65Spo.GotFocus, AddressOf txt65Spo_GotFocus
-        RemoveHandler txtIncome.TextChanged, AddressOf txtIncome_Changed
+        RemoveHandler txt65Inc.GotFocus, AddressOf Update65
+        RemoveHandler txt65Spo.GotFocus, AddressOf Update65
+        RemoveHandler txtIncome.TextChanged, AddressOf incomeChaged
 
         RemoveHandler txtIncome.KeyDown, AddressOf TimerIncome.Stop
         RemoveHandler txtIncome.KeyUp, AddressOf Txt_KeyUp
         RemoveHandler txtWth.KeyDown, AddressOf TimerWth.Stop
         RemoveHandler txtWth.KeyUp, AddressOf Txt_KeyUp
 
-        RemoveHandler TimerIncome.Tick, AddressOf TimerIncome_Tick
-        RemoveHandler TimerWth.Tick, AddressOf TimerWth_Tick
+        RemoveHandler TimerIncome.Tick, AddressOf ThinkAverageIncome
+        RemoveHandler TimerWth.Tick, AddressOf ThinkAveragWth
         RemoveHandler ComboIncom.SelectedIndexChanged, AddressOf ComboIncomeWhenUsrSelect
 
     End Sub

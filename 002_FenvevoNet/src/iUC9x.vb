@@ -125,10 +125,10 @@ Public Class iUC9x
                 If .SelectedIndex = 0 Then
                     txtYearInc.Clear() : If ComboRateSpo.SelectedIndex > 0 Then ClearBySite("Spo")
                 End If
-                ' The 65 exemption is editable only when this side has a share and inc._ageOver is
+                ' The 65 exemption is editable only when this side has a share and Flag.inc._ageOver is
                 ' set.
                 If .ToDbl > 0.0 Then
-                    txt65Inc.ReadOnly = Not inc._ageOver
+                    txt65Inc.ReadOnly = Not Flag.inc._ageOver
                     txtYearInc.ReadOnly = False
                 Else
                     txtYearInc.ReadOnly = True
@@ -150,7 +150,7 @@ Public Class iUC9x
                     txtYearSpo.Clear() : If ComboRateInc.SelectedIndex > 0 Then ClearBySite("Inc")
                 End If
                 If .ToDbl > 0.0 Then
-                    txt65Spo.ReadOnly = Not spo._ageOver
+                    txt65Spo.ReadOnly = Not Flag.spo._ageOver
                     txtYearSpo.ReadOnly = False
                 Else
                     txtYearSpo.ReadOnly = True
