@@ -13,12 +13,12 @@ Partial Public Class FrmSelect_Income
         InitializeComponent()
         Flag.NaviMenu = New List(Of iControlNavi.Navi)
 
-        For Each iCheckBox In (From iChk In PanelExp.Controls.OfType(Of iChkBox)() Where iChk.Name Like "ChkF*")
+        For Each iCheckBox In (From iChk In PanelIncome.Controls.OfType(Of iChkBox)() Where iChk.Name Like "ChkF*")
             AddHandler iCheckBox.MouseClick, AddressOf ReCheckClick
         Next
 
         '// Set Event Chk changed
-        listOfChkBoxIncome = (From iChk In PanelIncome.Controls.OfType(Of iChkBox)() Where iChk.Name Like "Chk[C]*").ToList()
+        listOfChkBoxIncome = (From iChk In PanelExp.Controls.OfType(Of iChkBox)() Where iChk.Name Like "Chk[C]*").ToList()
         For Each iCheckBox In listOfChkBoxIncome
             AddHandler iCheckBox.CheckStateChanged, AddressOf EnOrDisNewIncome
         Next
@@ -166,15 +166,16 @@ Partial Public Class FrmSelect_Income
 
 
             'Need Special Handle Case
-            Dim fPanel = From iPanel In MainPanel.Controls.OfType(Of Panel)() Where iPanel.Name Like "pnl*"
+            Dim fPanel = From iPanel In MainPanel.Controls.OfType(Of Panel)() Where iPanel Is PanelIncome
             If fPanel.Count > 0 Then
 
                 Dim c1c2 As Integer = 0
                 Dim FL As Integer = 0
                 Dim c42 As Integer = 0
 
-                ' Only the first panel named "pnl*" is inspected; unticked boxes in any other pnl
-                ' panel are not cleared here.
+                ' The unticked boxes of the income panel have their pages closed and their data
+                ' removed.
+
                 Dim iHack = From iCheck In fPanel.ElementAtOrDefault(0).Controls.OfType(Of iChkBox)() Where iCheck.CheckState = CheckState.Unchecked
 
                 ' Tags FrmC1C2, FrmC8LTFRMF and FrmC42 are each shared by two checkboxes, so their

@@ -57,7 +57,7 @@ Partial Public Class FrmUsrDetail
             If sender Is ChkBoxInSubSpo5 Then
                 Msg.Show("W1146", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
             End If
-            Dim iiChkBox = From c In Me.iChkBox Where CType(c.Key, System.Windows.Forms.CheckBox).Name <> sender
+            Dim iiChkBox = From c In Me.iChkBox Where CType(c.Key, System.Windows.Forms.CheckBox).Name <> sender.Name
             For Each ChkBox As KeyValuePair(Of Material.Design.iChkBox, String) In iiChkBox
                 If ChkBox.Key IsNot sender And CType(ChkBox.Key, System.Windows.Forms.CheckBox).CheckState = CheckState.Checked Then
                     CType(ChkBox.Key, System.Windows.Forms.CheckBox).CheckState = CheckState.Unchecked
@@ -73,7 +73,7 @@ Partial Public Class FrmUsrDetail
             Dim SubChkBox = From c In rChkBox Where c.Key.name = sender.Name
 
             If SubChkBox.Count > 0 Then
-                Dim SubChkBoxRemove = From c In Me.iChkBox Where CType(c.Key, System.Windows.Forms.CheckBox).Name <> sender
+                Dim SubChkBoxRemove = From c In Me.iChkBox Where CType(c.Key, System.Windows.Forms.CheckBox).Name <> sender.Name
                 For Each scb As KeyValuePair(Of Material.Design.iChkBox, String) In SubChkBoxRemove
                     CType(scb.Key, System.Windows.Forms.CheckBox).CheckState = CheckState.Unchecked
                 Next
@@ -85,7 +85,7 @@ Partial Public Class FrmUsrDetail
                 End If
             Next
         Else
-            Dim rChkBoxList = From c In Me.rChkBox Where CType(c.Key, System.Windows.Forms.CheckBox).Name <> sender
+            Dim rChkBoxList = From c In Me.rChkBox Where CType(c.Key, System.Windows.Forms.CheckBox).Name <> sender.Name
             For Each rChk As KeyValuePair(Of Material.Design.iChkBox, Material.Design.iChkBox) In rChkBoxList
                 If CType(rChk.Key, System.Windows.Forms.CheckBox).CheckState = CheckState.Checked Then
                     CType(rChk.Key, System.Windows.Forms.CheckBox).CheckState = CheckState.Unchecked
