@@ -9,7 +9,7 @@ Partial Public Class FrmExten
 
 
     ''' <summary>
-    ''' Builds or removes the rows for every Flag.ExList entry with this TypeCode, in ScreenSort
+    ''' Builds or removes the rows for every Flag.ExList entry with this TypeCode, in Index
     ''' order. A row is created only once per CodeID. Later calls put the existing row back in the
     ''' panel, so values already typed stay. New rows are added to the caller's list.
     ''' </summary>
@@ -18,7 +18,7 @@ Partial Public Class FrmExten
         Dim FlowSet = MainLayoutPanel
 
 
-        For Each item In Flag.ExList.Where(Function(p) p.TypeCode = TypeCode).OrderBy(Function(p) p.ScreenSort)
+        For Each item In Flag.ExList.Where(Function(p) p.Type = TypeCode).OrderBy(Function(p) p.Index)
             ' CodeID is the key for a row. A row is built only when none with that CodeID exists,
             ' so calling this again does not duplicate rows.
             Dim GetObjList = xList.Where(Function(p) p.ES.CodeID = item.CodeID)
@@ -47,13 +47,13 @@ Partial Public Class FrmExten
                         Objct.txtExpInc.Text = TaxD_InsAmt
                         Objct.txtExpSpo.Text = TaxD_InsAmtSpo
 
-                        AddHandler Objct.txtExpInc.Leave, AddressOf IncExpInsurance
-                        AddHandler Objct.txtExpSpo.Leave, AddressOf SpoExpInsurance
+                        AddHandler Objct.txtExpInc.Leave, AddressOf ChkMoneyInsurancePerson
+                        AddHandler Objct.txtExpSpo.Leave, AddressOf ChkMoneyInsuranceWife
                     End If
 
                     If Objct.ES.CodeID = "Bamnan" Then
-                        AddHandler Objct.txtExpInc.Leave, AddressOf IncExpBamnan
-                        AddHandler Objct.txtExpSpo.Leave, AddressOf SpoExpBamnan
+                        AddHandler Objct.txtExpInc.Leave, AddressOf ChkMoneyBamnanPerson
+                        AddHandler Objct.txtExpSpo.Leave, AddressOf ChkMoneyBamnanWife
                         Objct.txtExpInc.Text = TaxD_RetireInsAmt
                         ' Formatting is applied only when a saved amount was loaded. An empty
                         ' field is left as it is.
@@ -63,8 +63,8 @@ Partial Public Class FrmExten
                     End If
 
                     If Objct.ES.CodeID = "saving" Then
-                        AddHandler Objct.txtExpInc.Leave, AddressOf IncExpSaving
-                        AddHandler Objct.txtExpSpo.Leave, AddressOf SpoExpSaving
+                        AddHandler Objct.txtExpInc.Leave, AddressOf ChkSaving
+                        AddHandler Objct.txtExpSpo.Leave, AddressOf ChkSavingSpo
                         Objct.txtExpInc.Text = TaxD_Saving
                         If Objct.txtExpInc.TextLength > 0 Then Objct.txtExpInc.SetFormat("#,##0.00")
                         Objct.txtExpSpo.Text = TaxD_SavingSpo
@@ -131,8 +131,8 @@ Partial Public Class FrmExten
                         Objct.txtExpSpo.Text = TaxD_RmfAmtSpo
                         If Objct.txtExpInc.TextLength > 0 Then Objct.txtExpInc.SetFormat("#,##0.00")
                         If Objct.txtExpSpo.TextLength > 0 Then Objct.txtExpSpo.SetFormat("#,##0.00")
-                        AddHandler Objct.txtExpInc.Leave, AddressOf IncExpRmf
-                        AddHandler Objct.txtExpSpo.Leave, AddressOf SpoExpRmf
+                        AddHandler Objct.txtExpInc.Leave, AddressOf ChkRMFPerson
+                        AddHandler Objct.txtExpSpo.Leave, AddressOf ChkRMFWife
                     End If
                     If Objct.ES.CodeID = "LTF" Then
 
@@ -140,8 +140,8 @@ Partial Public Class FrmExten
                         Objct.txtExpSpo.Text = TaxD_LtfAmtSpo
                         If Objct.txtExpInc.TextLength > 0 Then Objct.txtExpInc.SetFormat("#,##0.00")
                         If Objct.txtExpSpo.TextLength > 0 Then Objct.txtExpSpo.SetFormat("#,##0.00")
-                        AddHandler Objct.txtExpInc.Leave, AddressOf IncExpLTF
-                        AddHandler Objct.txtExpSpo.Leave, AddressOf SpoExpLTF
+                        AddHandler Objct.txtExpInc.Leave, AddressOf ChkLTFPerson
+                        AddHandler Objct.txtExpSpo.Leave, AddressOf ChkLTFWife
                     End If
 
                     If Objct.ES.CodeID = "HomeLoan" Then
@@ -149,8 +149,8 @@ Partial Public Class FrmExten
                         If TaxD_Loan <> "" Then Objct.txtExpInc.SetFormat("#,##0.00")
                         Objct.txtExpSpo.Text = TaxD_LoanSpo
                         If TaxD_LoanSpo <> "" Then Objct.txtExpSpo.SetFormat("#,##0.00")
-                        AddHandler Objct.txtExpInc.Leave, AddressOf IncExpHomeLoan
-                        AddHandler Objct.txtExpSpo.Leave, AddressOf SpoExpHomeLoan
+                        AddHandler Objct.txtExpInc.Leave, AddressOf ChkLoanPerson
+                        AddHandler Objct.txtExpSpo.Leave, AddressOf ChkLoanWife
                         If Flag.spo._incomeType = 7 Then '*** 3เลตา
                             Objct.VisibleAllTxtF2 = False
                         End If
@@ -163,8 +163,8 @@ Partial Public Class FrmExten
                         If Objct.txtExpInc.TextLength > 0 Then Objct.txtExpInc.SetFormat("#,##0.00")
                         If Objct.txtExpSpo.TextLength > 0 Then Objct.txtExpSpo.SetFormat("#,##0.00")
 
-                        AddHandler Objct.txtExpInc.Leave, AddressOf IncExpSsfAmt
-                        AddHandler Objct.txtExpSpo.Leave, AddressOf SpoExpSsfAmt
+                        AddHandler Objct.txtExpInc.Leave, AddressOf ChkSocialPerson
+                        AddHandler Objct.txtExpSpo.Leave, AddressOf ChkSocialWife
                         If Flag.spo._incomeType = 7 Then '*** 3เลตา
                             Objct.VisibleAllTxtF2 = False
                         End If
@@ -189,7 +189,7 @@ Partial Public Class FrmExten
                             If TaxD_InsAmtSpo <> "" Then Objct.txtExpInc.SetFormat("#,##0.00")
                             If Flag.spo._status = 9 Then
                                 Objct.txtExpInc.Enabled = True
-                                AddHandler Objct.txtExpInc.Leave, AddressOf IncExpInsuranceSpo
+                                AddHandler Objct.txtExpInc.Leave, AddressOf ChkInsSpo
                             End If
 
                         End If
@@ -232,8 +232,8 @@ Partial Public Class FrmExten
 
                         If Objct.txtExpInc.TextLength > 0 Then Objct.txtExpInc.SetFormat("#,##0.00")
                         If Objct.txtExpSpo.TextLength > 0 Then Objct.txtExpSpo.SetFormat("#,##0.00")
-                        AddHandler Objct.txtExpInc.Leave, AddressOf BuyHealthInc
-                        AddHandler Objct.txtExpSpo.Leave, AddressOf BuyHealthExpSpo
+                        AddHandler Objct.txtExpInc.Leave, AddressOf ChkBuyHealth
+                        AddHandler Objct.txtExpSpo.Leave, AddressOf ChkBuyHealthSpo
                         If Flag.spo._incomeType = 7 Then '*** 3เลตา
                             Objct.VisibleAllTxtF2 = False
                         End If
@@ -243,29 +243,28 @@ Partial Public Class FrmExten
                         Objct.txtExpSpo.Text = TaxD_BuyCCTVSpo
                         If Objct.txtExpInc.TextLength > 0 Then Objct.txtExpInc.SetFormat("#,##0.00")
                         If Objct.txtExpSpo.TextLength > 0 Then Objct.txtExpSpo.SetFormat("#,##0.00")
-                        AddHandler Objct.txtExpInc.Leave, AddressOf BuyCCTVInc
-                        AddHandler Objct.txtExpSpo.Leave, AddressOf BuyCCTVExpSpo
+                        AddHandler Objct.txtExpInc.Leave, AddressOf ChkCCTV
+                        AddHandler Objct.txtExpSpo.Leave, AddressOf ChkCCTVSpo
                     End If
                     If Objct.ES.CodeID = "DebitCard" Then
                         Objct.txtExpInc.Text = TaxD_DebitCard
                         Objct.txtExpSpo.Text = TaxD_DebitCardSpo
                         If Objct.txtExpInc.TextLength > 0 Then Objct.txtExpInc.SetFormat("#,##0.00")
                         If Objct.txtExpSpo.TextLength > 0 Then Objct.txtExpSpo.SetFormat("#,##0.00")
-                        AddHandler Objct.txtExpInc.Leave, AddressOf DebitCardInc
-                        AddHandler Objct.txtExpSpo.Leave, AddressOf DebitCardExpSpo
+                        AddHandler Objct.txtExpInc.Leave, AddressOf ChkDebitCard
+                        AddHandler Objct.txtExpSpo.Leave, AddressOf ChkDebitCardSpo
                     End If
 
                     ' This entry uses only the first field, and the spouse field is hidden. Its
-                    ' Leave event runs the same IncExpSsfAmt handler as the taxpayer field of
-                    ' SocialInsurance.
+                    ' Leave event runs ChkSelfSpoSocialInsurance.
                     If Objct.ES.CodeID = "SelfSpoSocialInsurance" Then
                         Objct.txtExpInc.Text = TaxD_SsfAmtSpoSelf
                         Objct.txtExpSpo.Visible = False
                         If Objct.txtExpInc.TextLength > 0 Then Objct.txtExpInc.SetFormat("#,##0.00")
-                        AddHandler Objct.txtExpInc.Leave, AddressOf IncExpSsfAmt
+                        AddHandler Objct.txtExpInc.Leave, AddressOf ChkSelfSpoSocialInsurance
                     End If
 
-                    ' The row joins the list before the panel. New rows appear in ScreenSort order
+                    ' The row joins the list before the panel. New rows appear in Index order
                     ' because the loop runs in that order.
                     xList.Add(Objct)
                     FlowSet.Controls.Add(Objct)
@@ -293,7 +292,7 @@ Partial Public Class FrmExten
 
         Dim FlowSet = MainLayoutPanel
 
-        For Each item In Flag.ExList.Where(Function(p) p.TypeCode = TypeCode).OrderBy(Function(p) p.ScreenSort)
+        For Each item In Flag.ExList.Where(Function(p) p.Type = TypeCode).OrderBy(Function(p) p.Index)
             Dim GetObjList = xList.Where(Function(p) p.ES.CodeID = item.CodeID)
             If item.EFlag = True Then '*** Add Object
                 If GetObjList.Count = 0 Then

@@ -3,8 +3,8 @@ Partial Public Class FrmExten
 
     Private Sub CreateObjExtenParent(ByRef xList As List(Of iControlExtenParent), TypeCode As String, Visable As Boolean, DblExp As Decimal)
         With MainLayoutPanel
-            ' Boxes are added in SortField order.
-            For Each cd In Flag.ExList.Where(Function(te As ExtenClass) te.TypeID = TypeCode).OrderBy(Function(x) x.SortField)
+            ' Boxes are added in Index order.
+            For Each cd In Flag.ExList.Where(Function(te As ExtenClass) te.Type = TypeCode).OrderBy(Function(x) x.Index)
                 Dim Tmp = xList.Where(Function(i) i.ES.CodeID = cd.CodeID)
 
                 If cd.EFlag Then
@@ -14,7 +14,7 @@ Partial Public Class FrmExten
                         With ii
                             .VisibleAllTxtF2 = Visable
                             .ES.DblExp = DblExp
-                            AddHandler .PinChange, AddressOf ii_PinChange
+                            AddHandler .PinChange, AddressOf ChkPinDup
                             If .ES.CodeID = "65y" Then
                                 ' Spouse income types 1, 3 and 6 also show the spouse's parent ID
                                 ' boxes. In that case the taxpayer's IDs come from the H fields

@@ -158,7 +158,7 @@ Partial Public Class FrmExten
         '-	กรณีมีค่าเบี้ยประกันแบบสะสมทรัพย์,เบี้ยประกันคุ้มครองสุขภาพ รวมกันแล้วไม่ถึง 100,000 บาท สามารถซื้อแบบบำนาญเพิ่มได้อีกไม่เกิน 25%
 
         '=== เรียกหน้าจอ
-        Dim temps = From recs In T3L Where Me.iy(recs)
+        Dim temps = From recs In T3L Where Me.iw(recs)
 
         Dim DblMaxMonWife As Decimal '|ค่าบำบัดพิเศษไม่เกิน 15 % ของเงินได้ ทั้งนี้ไม่เกิน 200,000 บาท( แบบบำนาญ)
 
@@ -221,7 +221,7 @@ Partial Public Class FrmExten
         Dim Spo As Decimal = 0
         Dim DblMaxSpo As Decimal = 0
 
-        Dim temps = From recs In T3L Where Me.iz(recs)
+        Dim temps = From recs In T3L Where Me.ix(recs)
         If temps.Count > 0 And Util.ChkNull(temps(0).txtExpSpo.Text) <> "" Then
             Spo = temps(0).txtExpSpo.ValueDbl
 
@@ -261,4 +261,15 @@ Partial Public Class FrmExten
         BLeMoneyInsuranceWife = True
     End Sub
 
+    ' The pension-insurance row (both sides).
+    Private Function iw(r As iControlExtenSimple) As Boolean
+        Return r.ES.CodeID = "Bamnan"
+    End Function
+
+    ' The life-insurance row (both sides).
+    Private Function ix(r As iControlExtenSimple) As Boolean
+        Return r.ES.CodeID = "Insurance"
+    End Function
+
 End Class
+

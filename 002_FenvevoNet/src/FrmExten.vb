@@ -205,7 +205,7 @@ Partial Public Class FrmExten
     End Function
 
     ''' <summary>
-    ''' Builds one control per ExList item of TypeCode, in Seq order. Controls already in xList are
+    ''' Builds one control per ExList item of TypeCode, in Index order. Controls already in xList are
     ''' reused, so their handlers and loaded data are not repeated. Items whose EFlag is off are
     ''' cleared and dropped from both the list and the panel.
     ''' </summary>
@@ -214,11 +214,11 @@ Partial Public Class FrmExten
         With MainLayoutPanel
 
             Dim Efilter = From E In Flag.ExList _
-                         Where E.FType = TypeCode _
-                         Order By E.Seq
+                         Where E.Type = TypeCode _
+                         Order By E.Index
 
             For Each iEx In Efilter
-                Dim filterX = From F In xList Where F.FType = TypeCode And F.FCode = iEx.FCode
+                Dim filterX = From F In xList Where F.ES.Type = TypeCode And F.ES.CodeID = iEx.CodeID
 
                 If iEx.EFlag = True Then
                     If filterX.Count = 0 Then
@@ -232,10 +232,10 @@ Partial Public Class FrmExten
 
                         ' ValueChange is wired before loading and PinChange after. Any ValueChange
                         ' raised by LoadDataFromDB therefore reaches SumExp, while a PinChange
-                        ' raised then does not reach PinChangeExten.
+                        ' raised then does not reach ChkPinDup.
                         AddHandler iControlX.ValueChange, AddressOf Me.SumExp
                         iControlX.LoadDataFromDB()
-                        AddHandler iControlX.PinChange, AddressOf Me.PinChangeExten
+                        AddHandler iControlX.PinChange, AddressOf Me.ChkPinDup
                         xList.Add(iControlX)
                         .Controls.Add(iControlX)
                     Else
@@ -262,11 +262,11 @@ Partial Public Class FrmExten
         With MainLayoutPanel
 
             Dim Efilter = From E In Flag.ExList _
-                         Where E.FType = TypeCode _
-                         Order By E.Seq
+                         Where E.Type = TypeCode _
+                         Order By E.Index
 
             For Each iEx In Efilter
-                Dim filterX = From F In xList Where F.FType = TypeCode And F.FCode = iEx.FCode
+                Dim filterX = From F In xList Where F.ES.Type = TypeCode And F.ES.CodeID = iEx.CodeID
 
                 If iEx.EFlag = True Then
                     If filterX.Count = 0 Then
@@ -289,7 +289,7 @@ Partial Public Class FrmExten
                         ' zero, and this happens before LoadDataFromDB runs.
                         CType(iControlX.txtSonNum(), TextBox).Text = TaxD_ChdNum
                         iControlX.LoadDataFromDB()
-                        AddHandler iControlX.PinChange, AddressOf Me.PinChangeExten
+                        AddHandler iControlX.PinChange, AddressOf Me.ChkPinDup
                         xList.Add(iControlX)
                         .Controls.Add(iControlX)
                     Else
