@@ -72,7 +72,10 @@ Module C7Z
                     End If
                     IO.File.Move(WorkingDir & "\" & CompreesionFileName, CompreesionFilePath & "\" & CompreesionFileName)
                 End If
+            Else
+                bl = False
             End If
+
         End If
         Return bl
     End Function

@@ -460,10 +460,9 @@ Partial Public Class FrmSave
                 IO.File.Delete(TargetFolder & "\" & removeFile)
             Loop While IO.File.Exists(TargetFolder & "\" & removeFile)
 
-            JSonSerialize.SerializeDS(Newfilename, txtDirPath.Text, txtFileName.Text)
+            ' Set only when the file was written and packed.
+            If JSonSerialize.SerializeDS(Newfilename, txtDirPath.Text, txtFileName.Text) Then Flag.Saved = True
 
-            ' Set only when both the delete and the serialize finish without an exception.
-            Flag.Saved = True
 
         Catch ex As Exception
             MsgBox("ไม่สามารถจัดเก็บข้อมูลได้" & Chr(13) & ex.Message, MsgBoxStyle.Critical, "ข้อความปฏิเสธ")

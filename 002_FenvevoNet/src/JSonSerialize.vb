@@ -227,7 +227,8 @@ Module JSonSerialize
             C7Z.CompreesionFilePath = DirPath
             C7Z.SetFileTarget(New String() {DirPath + "\" + fileName})
             C7Z.LoadExec()
-            C7Z.CompressionFile()
+            If Not C7Z.CompressionFile() Then Throw New Exception("7-Zip")
+
 
             Msg.Show("I0001", "ของผู้มีเงินได้", "ข้อความแจ้งเตือน")
             Return True
@@ -294,7 +295,8 @@ Module JSonSerialize
                 End If
             End If
             DT1.Columns.Add("f424_NidSpo", GetType(String))
-            DT1.Rows(tb.Rows.Count - 1).Item("f424_NidSpo") = CodeNid
+            If tb.Rows.Count > 0 Then DT1.Rows(tb.Rows.Count - 1).Item("f424_NidSpo") = CodeNid
+
 
         End If
 
