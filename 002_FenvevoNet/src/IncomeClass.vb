@@ -5,7 +5,6 @@ Public Class IncomeClass
     Public _objID As String
     Public _objID2 As String
     Public _code As String
-    Public s_incCode As String
     Public f_Charges As Boolean
     Public f_CgPer As Boolean
     Public f_CgTru As Boolean

@@ -6,7 +6,8 @@ Partial Public Class iControl1
 	Private Sub ComboIncomeWhenUsrSelect(sender As Object, e As EventArgs)
 		If sender.SelectedIndex >= 0 Then
 			Dim Lists = From p In iTemsList
-						Where p.incCode = Strings.Right(sender.tag, 3)
+						Where p.incText = sender.SelectedItem
+
 
 			If Lists.Count > 0 Then
 				Console.WriteLine("select income code= " & Lists(0).incCode)
@@ -162,8 +163,9 @@ Partial Public Class iControl1
 						End If
 					End With
 
-					' Index-change handling is wired only for list-style rate boxes.
-					If .incInputRate = False Then
+					' Typed rates are handled as they change; list-style rate boxes use ComboRateInc/Spo handlers.
+					If .incInputRate Then
+
 						AddHandler ComboRateInc.SelectedIndexChanged, AddressOf ComboRate_Changed
 						AddHandler ComboRateSpo.SelectedIndexChanged, AddressOf ComboRate_Changed
 					Else

@@ -150,8 +150,9 @@ Partial Public Class iControl1
                 ComboRateInc.SelectedIndex = 2
                 ComboHide(0)
                 SpoHide(False)
-            Case 1, 3
+            Case 1, 3, 7
                 ComboHide(1)
+
                 SpoHide()
             Case 2, 4
                 SpoHide(False)

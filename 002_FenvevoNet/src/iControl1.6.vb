@@ -88,7 +88,13 @@ Partial Public Class iControl1
         End If
     End Sub
 
+    ''' <summary>An over-65 exemption above 190,000 is refused as it is typed.</summary>
+    Private Sub Txt65_KeyUp(sender As Object, e As KeyEventArgs)
+        If sender.ValueDbl > 190000 Then ChkOver190K(sender, e)
+    End Sub
+
     Private Sub Txt_KeyUp(sender As Object, e As KeyEventArgs)
+
         If e.KeyCode >= 48 Or e.KeyCode = Keys.Back Then
             If sender Is txtIncome Then TimerIncome.Start()
             If sender Is txtWth Then TimerWth.Start()

@@ -83,7 +83,17 @@ Partial Public Class iControl1
         AddHandler TimerWth.Tick, AddressOf ThinkAveragWth
         AddHandler ComboIncom.SelectedIndexChanged, AddressOf ComboIncomeWhenUsrSelect
 
+        AddHandler txt65Inc.KeyUp, AddressOf Txt65_KeyUp
+        AddHandler txt65Spo.KeyUp, AddressOf Txt65_KeyUp
+        AddHandler txt65Inc.Leave, AddressOf ChkOver190K
+        AddHandler txt65Spo.Leave, AddressOf ChkOver190K
+        AddHandler txt65Inc.TextChanged, AddressOf Wth65TextChange
+        AddHandler txt65Spo.TextChanged, AddressOf Wth65TextChange
+        AddHandler txtIncomeInc.TextChanged, AddressOf ThinkTolalOne
+        AddHandler txtIncomeSpo.TextChanged, AddressOf ThinkTolalOne
+        AddHandler txtWth.Leave, AddressOf ThinkAveragWth
     End Sub
+
 
     ''' <summary>
     ''' Detaches the selection, text, key and timer handlers attached in New.
@@ -254,7 +264,7 @@ Partial Public Class iControl1
         If dt.Rows.Count > 0 Then
 
             ' Matches the saved item by income code, not by combo index.
-            SelItem = iTemsList.Where(Function(x) x.incCode = IncCs.s_incCode)
+            SelItem = iTemsList.Where(Function(x) x.incCode = IncCs._code)
             ComboIncom.SelectedItem = SelItem.ElementAtOrDefault(0).incText
             txtIncome.Text = IncCs.s_income
 
