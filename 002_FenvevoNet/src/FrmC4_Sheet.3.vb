@@ -95,6 +95,65 @@ Partial Public Class FrmC4_Sheet
 
     End Sub
 
+    Private Sub drawDT()
+        ' ตารางว่าง: 18 คอลัมน์ตามลำดับของ query ใน dbToGrid, แถวข้อมูลว่าง 1 แถว และแถวรวม
+        dT = New DataTable
+        For Each colName As String In {"ลำดับ", "เลขประจำตัวผู้เสียภาษีอากรของผู้จ่ายเงินปันผล", "ร้อยละ 50", "ร้อยละ 30",
+                                       "ร้อยละ 25", "ร้อยละ 23", "ร้อยละ 20", "ร้อยละ 15", "ร้อยละ 12.5", "ร้อยละ 11.5",
+                                       "ร้อยละ 10", "ร้อยละ 3", "ร้อยละ 1.5", "ยกเว้นภาษี", "ไม่ได้รับเครดิตภาษี", "รวม",
+                                       "ภาษีหัก ณ ที่จ่าย", "หมายเหตุ"}
+            dT.Columns.Add(colName)
+        Next
+        dT.Rows.Add("", "")
+        dT.Rows.Add("", "รวมเงินปันผล")
+        dGv1.DataSource = dT
+    End Sub
+
+    Private Sub sumUpdate()
+        ' แถว Count - 2 = รวมเงินปันผล, แถว Count - 1 = เครดิตภาษี (ร้อยละ 50 ไม่ได้รับเครดิตภาษี)
+        Dim rate() As Decimal = {50, 30, 25, 23, 20, 15, 12.5, 11.5, 10, 3, 1.5}
+        Dim sumCl, crd, sumCrd, sumTot, sumWth As Decimal
+        Dim lastRow As Integer = dT.Rows.Count - 3
+        For cl As Integer = 2 To 16
+            sumCl = 0
+            For rw As Integer = 0 To lastRow
+                sumCl = sumCl + strTDcm(dT.Rows(rw).Item(cl))
+            Next
+            crd = 0
+            If cl >= 3 And cl <= 12 Then crd = Math.Round(sumCl * rate(cl - 2) / (100 - rate(cl - 2)), 2)
+            sumCrd = sumCrd + crd
+            If cl = 15 Then sumTot = sumCl
+            If cl = 16 Then sumWth = sumCl
+            If lastRow >= 0 Then
+                dT.Rows(lastRow + 1).Item(cl) = IIf(sumCl <> 0, Format(sumCl, "##,##0.00"), "")
+                dT.Rows(lastRow + 2).Item(cl) = IIf(crd <> 0, Format(crd, "##,##0.00"), "")
+            End If
+        Next
+        If lastRow >= 0 Then dT.Rows(lastRow + 2).Item(15) = IIf(sumCrd <> 0, Format(sumCrd, "##,##0.00"), "")
+        txtSumDivd.Text = Format(sumTot, "##,##0.00")
+        txtTaxPay.Text = Format(sumWth, "##,##0.00")
+        txtSumTaxCrd.Text = Format(sumCrd, "##,##0.00")
+        txtNet.Text = Format(sumWth + sumCrd, "##,##0.00")
+    End Sub
+
+    Private Function strTDcm(ByVal obj As Object) As Decimal
+        Try
+            Return CDec(obj)
+        Catch ex As Exception
+            Return 0
+        End Try
+    End Function
+
+    Private Sub AutosetLocation()
+        Dim CIL As New Material.InterfaceControl With {.frmSize = Me.Size, .ObjSize = Me.FlowLayoutPanel3.Size}
+        FlowLayoutPanel3.Location = CIL.CalculateLayoutX
+        With FrmMain
+            If .Submenu_Outside.Visible Then
+                .Submenu_Outside.Left = FlowLayoutPanel3.Left - .Submenu_Outside.Width + 1
+            End If
+        End With
+    End Sub
+
     Private Sub txtPin_Leave(sender As Object, e As EventArgs) Handles txtPin.Leave
         '------------------------------------------------------------------------------ check  same txtNID Human ID 
         If txtPin.Text <> "" Then

@@ -89,4 +89,25 @@ Partial Public Class FrmC4_Sheet
         End Try
     End Sub
 
+    Private Sub chkPageInput()
+        Dim nText = 0
+        For i = 0 To 33
+            If taxPayerInc(i).Text <> "" Then nText += 1
+            If Flag.SpoHave AndAlso taxPayerSpo(i).Text <> "" Then nText += 1
+        Next
+        pageInput = nText > 0
+    End Sub
+
+    Private Sub chkIncSpo()
+        getSpoIncomeType = Flag.SpoIncomeType
+        getIncAgeOver = Flag.IncAgeOver
+        getSpoAgeOver = Flag.SpoAgeOver
+        ' ฝั่งคู่สมรสกรอกได้เมื่อรวมคำนวณภาษี (1, 3, 7); ช่องยกเว้น 65 ปีตามอายุ และเมื่อมีเงินปันผล
+        btAddEditSpo.Enabled = getSpoIncomeType = 1 Or getSpoIncomeType = 3 Or getSpoIncomeType = 7
+        taxPayerInc(13).Enabled = getIncAgeOver And taxPayerInc(12).Text <> ""
+        taxPayerInc(16).Enabled = taxPayerInc(13).Enabled
+        taxPayerSpo(13).Enabled = btAddEditSpo.Enabled And getSpoAgeOver And taxPayerSpo(12).Text <> ""
+        taxPayerSpo(16).Enabled = taxPayerSpo(13).Enabled
+    End Sub
+
 End Class

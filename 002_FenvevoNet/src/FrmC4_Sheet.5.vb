@@ -287,7 +287,7 @@ Partial Public Class FrmC4_Sheet
         ' This query runs lazily, so each Count and each _Step(0) reads Flag.NaviMenu again. Only
         ' the first matching entry is ever changed.
         Dim _Step = From p In Flag.NaviMenu
-                    Where p.StepName = "FrmC4_Sheet"
+                    Where p.FormName = "FrmC4_Sheet"
 
         Dim chk As Boolean = True
         If _Step.Count > 0 Then

@@ -341,7 +341,7 @@ Partial Public Class FrmC8LTFRMF
     End Sub
 
     Private Sub FrmDisC_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim head As New iControl.iHeadControl(Nothing, False) With {.HeadText = "เงินค่าขายหน่วยลงทุนรวมเพื่อการเลี้ยงชีพ RMF/LTF"}
+        Dim head As New iHeadControl(Nothing, False) With {.HeadText = "เงินค่าขายหน่วยลงทุนรวมเพื่อการเลี้ยงชีพ RMF/LTF"}
         With head
 
             With .lbIncTitle

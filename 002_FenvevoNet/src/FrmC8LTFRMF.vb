@@ -50,11 +50,11 @@ Partial Public Class FrmC8LTFRMF
         sqldelete.SQLiteDatabase(Flag.DBPath)
 
         If Flag.RMF = True Then
-            ' With both RMF amounts empty in this mode, navigation step "2" is marked incomplete
+            ' With both RMF amounts empty in this mode, the RMF menu entry (index 11) is marked incomplete
             ' and the method returns True at once. Nothing below it runs, so SaveData is not
             ' called.
             If ITextCurrency1.Text = "" And ITextCurrency2.Text = "" And Flag.InDisc = 1 Then
-                Dim ibtt = (From goi As iControlNavi.Navi In Flag.NaviMenu Where goi.No = "2")
+                Dim ibtt = (From goi As iControlNavi.Navi In Flag.NaviMenu Where goi.FormName = FormName And goi.index = 11)
                 If ibtt.Count > 0 Then ibtt(0).Complete = False
                 ErrPage = True
                 Return True
@@ -94,9 +94,9 @@ Partial Public Class FrmC8LTFRMF
             Next
             If textspo.Length > 0 Then
                 TextChg = True
-                ' Step "3" is marked incomplete before any check. It is set complete again only at
+                ' The RMF menu entry is marked incomplete before any check. It is set complete again only at
                 ' the end of this block, so any early return leaves it incomplete.
-                Dim ibtt = (From goi As iControlNavi.Navi In Flag.NaviMenu Where goi.No = "3")
+                Dim ibtt = (From goi As iControlNavi.Navi In Flag.NaviMenu Where goi.FormName = FormName And goi.index = 11)
                 If ibtt.Count > 0 Then ibtt(0).Complete = False
 
                 ' The Leave handlers called with True report through ErrPage, inverted: True
@@ -370,8 +370,8 @@ Partial Public Class FrmC8LTFRMF
             If textreinv.Length > 0 Then
                 TextChg = True
 
-                ' Step "4" stays incomplete unless every LTF check below passes.
-                Dim ibtt = (From goi As iControlNavi.Navi In Flag.NaviMenu Where goi.No = "4")
+                ' The LTF menu entry (index 12) stays incomplete unless every LTF check below passes.
+                Dim ibtt = (From goi As iControlNavi.Navi In Flag.NaviMenu Where goi.FormName = FormName And goi.index = 12)
                 If ibtt.Count > 0 Then ibtt(0).Complete = False
                 Call ITextTax2_Leave(True)
                 If ErrPage = False Then
