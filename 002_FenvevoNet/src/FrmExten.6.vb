@@ -140,7 +140,7 @@ Partial Public Class FrmExten
     ''' The spouse insurance amount is limited to 10,000.
     ''' </summary>
     Private Sub ChkInsSpo()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "InsuranceS"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "InsSpo"
         If RowT.Count > 0 And RowT(0).txtExpInc.Text <> "" Then
             ' A rejection here only clears the field. No stored amount is zeroed, and an empty
             ' field leaves BLeInsSpo unchanged.
@@ -156,7 +156,7 @@ Partial Public Class FrmExten
     End Sub
 
     Private Sub ChkSocialPerson()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "Social"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "SocialInsurance"
         Dim DblSocial As Decimal = 0D
         If RowT.Count > 0 And RowT(0).txtExpInc.Text <> "" Then
             ' The section 401 income rule takes precedence. The 432 to 5,184 range is used only
@@ -210,7 +210,7 @@ Partial Public Class FrmExten
     End Sub
 
     Private Sub ChkSocialWife()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "Social"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "SocialInsurance"
         Dim DblSocial As Decimal = 0D
         If RowT.Count > 0 And RowT(0).txtExpSpo.Text <> "" Then
             ' Same rule as the taxpayer: 5% of Dbl401Wife up to 9,000, otherwise the 432 to 5,184
@@ -255,7 +255,7 @@ Partial Public Class FrmExten
     End Sub
 
     Private Sub ChkLoanPerson()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "Loan"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "HomeLoan"
         If RowT.Count > 0 And RowT(0).txtExpInc.Text <> "" Then
             ' The loan interest cap is 100,000 per person. Amounts equal to the cap are accepted.
             If RowT(0).txtExpInc.ValueDbl > 100000 Then
@@ -275,7 +275,7 @@ Partial Public Class FrmExten
     End Sub
 
     Private Sub ChkLoanWife()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "Loan"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "HomeLoan"
         If RowT.Count > 0 And RowT(0).txtExpSpo.Text <> "" Then
             If RowT(0).txtExpSpo.ValueDbl > 100000 Then
                 Msg.Show("E0106", "คู่สมรส", "ข้อความปฏิเสธ")
@@ -294,7 +294,7 @@ Partial Public Class FrmExten
     End Sub
 
     Private Sub ChkLTFPerson()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "Fund6m"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "LTF"
         ' The cap is 15% of DblPayPerson, rounded to 2 places, and never more than 500,000. Pay of
         ' 1,000,000 gives 150,000.
         Dim DblFund As Decimal = Math.Round(DblPayPerson * 0.15, 2)
@@ -316,7 +316,7 @@ Partial Public Class FrmExten
     End Sub
 
     Private Sub ChkRMFPerson()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "Fund7m"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "RMF"
         Dim DblRMF As Decimal = Math.Round(DblPayPerson * 0.15, 2)
         Dim DblLTF As Decimal = Math.Round(DblPayPerson * 0.03, 2)
         If RowT.Count > 0 And Util.ChkNull(RowT(0).txtExpInc.Text) <> "" Then
@@ -359,7 +359,7 @@ Partial Public Class FrmExten
     End Sub
 
     Private Sub ChkLTFWife()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "Fund6m"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "LTF"
         Dim DblFund As Decimal = Math.Round(DblPayWife * 0.15, 2)
         ' An empty field leaves DblLTFWife and BLeLTFWife unchanged.
         If RowT.Count > 0 And Util.ChkNull(RowT(0).txtExpSpo.Text) <> "" Then
@@ -378,7 +378,7 @@ Partial Public Class FrmExten
     End Sub
 
     Private Sub ChkRMFWife()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "Fund7m"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "RMF"
         ' The spouse RMF uses the same 15%, 3% and 5,000 limits, based on DblPayWife.
         Dim DblRMF As Decimal = Math.Round(DblPayWife * 0.15, 2)
         Dim DblLTF As Decimal = Math.Round(DblPayWife * 0.03, 2)

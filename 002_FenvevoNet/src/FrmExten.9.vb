@@ -19,7 +19,7 @@ Partial Public Class FrmExten
     ''' the range is cleared and refocused.
     ''' </summary>
     Private Sub ChkSelfSpoSocialInsurance()
-        Dim TL = From x In T3L Where x.ES.CodeID = "SocialInsuranceSpo"
+        Dim TL = From x In T3L Where x.ES.CodeID = "SelfSpoSocialInsurance"
         If TL.Count > 0 And Util.ChkNull(TL(0).txtExpInc.Text) <> "" Then
             ' A zero entry returns before the range checks, so it is never rejected as below 432.
             If TL(0).txtExpInc.Text = "0.00" Or TL(0).txtExpInc.Text = "0" Then
@@ -73,7 +73,7 @@ Partial Public Class FrmExten
 
         BLeDebitCardSpo = False
         DblDebitCardSpo = 0
-        Dim TL = From x In T3L Where x.ES.CodeID = "DebitCardSpo"
+        Dim TL = From x In T3L Where x.ES.CodeID = "DebitCard"
         If TL.Count > 0 And Util.ChkNull(TL(0).txtExpSpo.Text) <> "" Then
             ' Same order as ChkDebitCard, but it reads the spouse column and uses
             ' DblLimitDebitCardSpo.
@@ -98,7 +98,7 @@ Partial Public Class FrmExten
         Dim StrSql = "select * from taxdeduction "
         BLeBuyHealth = False
         DblBuyHealth = 0
-        Dim TL = From x In T3L Where x.ES.CodeID = "BuyHealth"
+        Dim TL = From x In T3L Where x.ES.CodeID = "BuyHealthInsurance"
         If TL.Count > 0 And Util.ChkNull(TL(0).txtExpInc.Text) <> "" Then
 
             ' The item's own LimitMax is checked before the combined cap.
@@ -124,7 +124,7 @@ Partial Public Class FrmExten
         Dim StrSql = "select * from taxdeduction "
         BLeBuyHealthSpo = False
         DblBuyHealthSpo = 0
-        Dim TL = From x In T3L Where x.ES.CodeID = "BuyHealthSpo"
+        Dim TL = From x In T3L Where x.ES.CodeID = "BuyHealthInsurance"
         If TL.Count > 0 And Util.ChkNull(TL(0).txtExpSpo.Text) <> "" Then
             If TL(0).txtExpSpo.ValueDbl > TL(0).ES.LimitMax Then
                 Msg.Show("E1114", "คู่สมรส", "ข้อความปฏิเสธ")
@@ -143,7 +143,7 @@ Partial Public Class FrmExten
 
     End Sub
     Private Sub ChkSaving()
-        Dim TL = From x In T3L Where x.ES.CodeID = "Saving"
+        Dim TL = From x In T3L Where x.ES.CodeID = "saving"
         If TL.Count > 0 And Util.ChkNull(TL(0).txtExpInc.Text) <> "" Then
 
             ' The four amounts together are capped at 500,000. For example, RMF 300,000 plus
@@ -168,7 +168,7 @@ Partial Public Class FrmExten
     End Sub
 
     Private Sub ChkSavingSpo()
-        Dim TL = From x In T3L Where x.ES.CodeID = "SavingSpo"
+        Dim TL = From x In T3L Where x.ES.CodeID = "saving"
         If TL.Count > 0 And Util.ChkNull(TL(0).txtExpSpo.Text) <> "" Then
 
             ' The same 500,000 cap, using the spouse totals.
