@@ -13,12 +13,12 @@ Partial Public Class FrmSelect_Income
         InitializeComponent()
         Flag.NaviMenu = New List(Of iControlNavi.Navi)
 
-        For Each iCheckBox In (From iChk In PanelExp.Controls.OfType(Of iChkBox)() Where iChk.Name Like "ChkF*")
+        For Each iCheckBox In (From iChk In PanelIncome.Controls.OfType(Of iChkBox)() Where iChk.Name Like "ChkF*")
             AddHandler iCheckBox.MouseClick, AddressOf ReCheckClick
         Next
 
         '// Set Event Chk changed
-        listOfChkBoxIncome = (From iChk In PanelIncome.Controls.OfType(Of iChkBox)() Where iChk.Name Like "Chk[C]*").ToList()
+        listOfChkBoxIncome = (From iChk In PanelExp.Controls.OfType(Of iChkBox)() Where iChk.Name Like "Chk[C]*").ToList()
         For Each iCheckBox In listOfChkBoxIncome
             AddHandler iCheckBox.CheckStateChanged, AddressOf EnOrDisNewIncome
         Next
@@ -133,7 +133,7 @@ Partial Public Class FrmSelect_Income
 
 
             If Flag.spo._incomeType = 3 Then
-                Dim qInc = From ii In Flag.NaviMenu Where ii.CodeInc.Length > 0
+                Dim qInc = From ii In Flag.NaviMenu Where ii.Status And ii.index <> 1
                 If qInc.Count = 0 Then
                     Msg.Show("E0539", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                     Return False
@@ -166,15 +166,16 @@ Partial Public Class FrmSelect_Income
 
 
             'Need Special Handle Case
-            Dim fPanel = From iPanel In MainPanel.Controls.OfType(Of Panel)() Where iPanel.Name Like "pnl*"
+            Dim fPanel = From iPanel In MainPanel.Controls.OfType(Of Panel)() Where iPanel Is PanelIncome
             If fPanel.Count > 0 Then
 
                 Dim c1c2 As Integer = 0
                 Dim FL As Integer = 0
                 Dim c42 As Integer = 0
 
-                ' Only the first panel named "pnl*" is inspected; unticked boxes in any other pnl
-                ' panel are not cleared here.
+                ' The unticked boxes of the income panel have their pages closed and their data
+                ' removed.
+
                 Dim iHack = From iCheck In fPanel.ElementAtOrDefault(0).Controls.OfType(Of iChkBox)() Where iCheck.CheckState = CheckState.Unchecked
 
                 ' Tags FrmC1C2, FrmC8LTFRMF and FrmC42 are each shared by two checkboxes, so their
@@ -237,7 +238,7 @@ Partial Public Class FrmSelect_Income
 
                 For Each iCheck In (From iChk In PanelIncome.Controls.OfType(Of iChkBox)() Where iChk.CheckState = CheckState.Unchecked)
 
-                    Dim KeyRemoved = From inc In Flag.IncList Where inc.Value.Code.StartsWith(iCheck.CodeID)
+                    Dim KeyRemoved = From inc In Flag.IncList Where inc.Value.IncCode.StartsWith(iCheck.CodeID)
 
                     ' Keys are copied out before removing because the query is lazy over
                     ' Flag.IncList, and removing entries while it is being enumerated would throw.
@@ -289,7 +290,7 @@ Partial Public Class FrmSelect_Income
 
                 ' Entries are matched by menu text and updated in place, so a Complete value set
                 ' earlier survives unless the rule below resets it.
-                Dim q = From i In Flag.NaviMenu Where i.Text = ch.TagStr
+                Dim q = From i In Flag.NaviMenu Where i.MenuText = ch.TagStr
 
                 If q.Count = 0 Then
                     listNavi = New iControlNavi.Navi
