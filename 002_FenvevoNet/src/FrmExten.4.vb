@@ -15,6 +15,11 @@ Partial Public Class FrmExten
                             .VisibleAllTxtF2 = Visable
                             .ES.DblExp = DblExp
                             AddHandler .PinChange, AddressOf ChkPinDup
+                            AddHandler .LeavePinDInc, AddressOf ChkPinFatherPerson
+                            AddHandler .LeavePinMInc, AddressOf ChkPinMotherPerson
+                            AddHandler .LeavePinDSpo, AddressOf ChkPinFatherSpo
+                            AddHandler .LeavePinMSpo, AddressOf ChkPinMotherSpo
+
                             If .ES.CodeID = "65y" Then
                                 ' Spouse income types 1, 3 and 6 also show the spouse's parent ID
                                 ' boxes. In that case the taxpayer's IDs come from the H fields

@@ -54,7 +54,49 @@ Partial Public Class FrmExten
     End Sub
 
     ''' <summary>
+    ''' The page is built here on every arrival: the amounts the rules compare against, one row per
+    ''' ticked deduction (rows built before are put back in the same order), the account report
+    ''' for "0992" filers, and the total row tSum last.
+    ''' </summary>
+    Private Sub FrmExten_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        SelectData()
+        SelectDataAttach()
+        Dim SpoVisible As Boolean = Flag.SpoIncomeType = "1" Or Flag.SpoIncomeType = "3"
+        CreateObjExtenSimple(T0L, "T0", False)
+        CreateObjExtenChild7(T1L, "T1", False)
+        CreateObjExtenParent(T2L, "T2.1", SpoVisible, 30000)
+        CreateObjExtenParent(T2L, "T2.2", SpoVisible, 0)
+        CreateObjExtenSimple(T3L, "T3", False)
+        CreateObjExtenSimple(TAL, "TA", False)
+        CreateObjRealEsate(TBL, "T5", False)
+
+        Dim Acc As iControlAccReport = MainLayoutPanel.Controls.OfType(Of iControlAccReport).FirstOrDefault
+        If Flag.Nid.StartsWith("0992") Then
+            If Acc Is Nothing Then
+                Acc = New iControlAccReport
+                If Flag.Edit Then Acc.LoadData()
+            End If
+            MainLayoutPanel.Controls.Add(Acc)
+        ElseIf Acc IsNot Nothing Then
+            MainLayoutPanel.Controls.Remove(Acc)
+            Acc = Nothing
+        End If
+
+        If tSum Is Nothing Then
+            tSum = New iControlExtenSimple(New ExtenClass With {.Text = "รวมรายการลดหย่อน"})
+            tSum.fixValue = True
+            tSum.TextReadOnly = True
+            tSum.VisibleMenu = True
+        End If
+        tSum.VisibleAllTxtF2 = SpoVisible Or Flag.SpoIncomeType = "7"
+        MainLayoutPanel.Controls.Add(tSum)
+        inx_ictrl_acc = If(Acc Is Nothing, -1, MainLayoutPanel.Controls.IndexOf(Acc))
+        SumExp()
+    End Sub
+
+    ''' <summary>
     ''' Any resize forces the window back to maximized. The panel is kept at the top and centered
+
     ''' horizontally.
     ''' </summary>
     Private Sub FrmExten_Resize(sender As Object, e As EventArgs) Handles Me.Resize

@@ -117,7 +117,7 @@ Partial Public Class FrmExten : Inherits Form
     Private TaxD_BuyCCTVSpo As String = ""
     Private TaxD_DebitCardSpo As String = ""
 
-    Private inx_ictrl_acc As Integer
+    Private inx_ictrl_acc As Integer = -1
 
 #End Region
 

@@ -453,7 +453,7 @@ Partial Public Class FrmCalTax91
         CalNo14()
         CalNo16()
     End Sub
-    Private Sub ITextDonate_Leave()
+    Private Sub ITextDonate_Leave() Handles ITextDonate.Leave
         Dim decDon As Decimal = 0
         Dim decTot As Decimal = 0
 
