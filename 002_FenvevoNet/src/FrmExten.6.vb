@@ -54,7 +54,49 @@ Partial Public Class FrmExten
     End Sub
 
     ''' <summary>
+    ''' The page is built here on every arrival: the amounts the rules compare against, one row per
+    ''' ticked deduction (rows built before are put back in the same order), the account report
+    ''' for "0992" filers, and the total row tSum last.
+    ''' </summary>
+    Private Sub FrmExten_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        SelectData()
+        SelectDataAttach()
+        Dim SpoVisible As Boolean = Flag.SpoIncomeType = "1" Or Flag.SpoIncomeType = "3"
+        CreateObjExtenSimple(T0L, "T0", False)
+        CreateObjExtenChild7(T1L, "T1", False)
+        CreateObjExtenParent(T2L, "T2.1", SpoVisible, 30000)
+        CreateObjExtenParent(T2L, "T2.2", SpoVisible, 0)
+        CreateObjExtenSimple(T3L, "T3", False)
+        CreateObjExtenSimple(TAL, "TA", False)
+        CreateObjRealEsate(TBL, "T5", False)
+
+        Dim Acc As iControlAccReport = MainLayoutPanel.Controls.OfType(Of iControlAccReport).FirstOrDefault
+        If Flag.Nid.StartsWith("0992") Then
+            If Acc Is Nothing Then
+                Acc = New iControlAccReport
+                If Flag.Edit Then Acc.LoadData()
+            End If
+            MainLayoutPanel.Controls.Add(Acc)
+        ElseIf Acc IsNot Nothing Then
+            MainLayoutPanel.Controls.Remove(Acc)
+            Acc = Nothing
+        End If
+
+        If tSum Is Nothing Then
+            tSum = New iControlExtenSimple(New ExtenClass With {.Text = "รวมรายการลดหย่อน"})
+            tSum.fixValue = True
+            tSum.TextReadOnly = True
+            tSum.VisibleMenu = True
+        End If
+        tSum.VisibleAllTxtF2 = SpoVisible Or Flag.SpoIncomeType = "7"
+        MainLayoutPanel.Controls.Add(tSum)
+        inx_ictrl_acc = If(Acc Is Nothing, -1, MainLayoutPanel.Controls.IndexOf(Acc))
+        SumExp()
+    End Sub
+
+    ''' <summary>
     ''' Any resize forces the window back to maximized. The panel is kept at the top and centered
+
     ''' horizontally.
     ''' </summary>
     Private Sub FrmExten_Resize(sender As Object, e As EventArgs) Handles Me.Resize
@@ -140,7 +182,7 @@ Partial Public Class FrmExten
     ''' The spouse insurance amount is limited to 10,000.
     ''' </summary>
     Private Sub ChkInsSpo()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "InsuranceS"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "InsSpo"
         If RowT.Count > 0 And RowT(0).txtExpInc.Text <> "" Then
             ' A rejection here only clears the field. No stored amount is zeroed, and an empty
             ' field leaves BLeInsSpo unchanged.
@@ -156,7 +198,7 @@ Partial Public Class FrmExten
     End Sub
 
     Private Sub ChkSocialPerson()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "Social"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "SocialInsurance"
         Dim DblSocial As Decimal = 0D
         If RowT.Count > 0 And RowT(0).txtExpInc.Text <> "" Then
             ' The section 401 income rule takes precedence. The 432 to 5,184 range is used only
@@ -210,7 +252,7 @@ Partial Public Class FrmExten
     End Sub
 
     Private Sub ChkSocialWife()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "Social"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "SocialInsurance"
         Dim DblSocial As Decimal = 0D
         If RowT.Count > 0 And RowT(0).txtExpSpo.Text <> "" Then
             ' Same rule as the taxpayer: 5% of Dbl401Wife up to 9,000, otherwise the 432 to 5,184
@@ -255,7 +297,7 @@ Partial Public Class FrmExten
     End Sub
 
     Private Sub ChkLoanPerson()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "Loan"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "HomeLoan"
         If RowT.Count > 0 And RowT(0).txtExpInc.Text <> "" Then
             ' The loan interest cap is 100,000 per person. Amounts equal to the cap are accepted.
             If RowT(0).txtExpInc.ValueDbl > 100000 Then
@@ -275,7 +317,7 @@ Partial Public Class FrmExten
     End Sub
 
     Private Sub ChkLoanWife()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "Loan"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "HomeLoan"
         If RowT.Count > 0 And RowT(0).txtExpSpo.Text <> "" Then
             If RowT(0).txtExpSpo.ValueDbl > 100000 Then
                 Msg.Show("E0106", "คู่สมรส", "ข้อความปฏิเสธ")
@@ -294,7 +336,7 @@ Partial Public Class FrmExten
     End Sub
 
     Private Sub ChkLTFPerson()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "Fund6m"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "LTF"
         ' The cap is 15% of DblPayPerson, rounded to 2 places, and never more than 500,000. Pay of
         ' 1,000,000 gives 150,000.
         Dim DblFund As Decimal = Math.Round(DblPayPerson * 0.15, 2)
@@ -316,7 +358,7 @@ Partial Public Class FrmExten
     End Sub
 
     Private Sub ChkRMFPerson()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "Fund7m"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "RMF"
         Dim DblRMF As Decimal = Math.Round(DblPayPerson * 0.15, 2)
         Dim DblLTF As Decimal = Math.Round(DblPayPerson * 0.03, 2)
         If RowT.Count > 0 And Util.ChkNull(RowT(0).txtExpInc.Text) <> "" Then
@@ -359,7 +401,7 @@ Partial Public Class FrmExten
     End Sub
 
     Private Sub ChkLTFWife()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "Fund6m"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "LTF"
         Dim DblFund As Decimal = Math.Round(DblPayWife * 0.15, 2)
         ' An empty field leaves DblLTFWife and BLeLTFWife unchanged.
         If RowT.Count > 0 And Util.ChkNull(RowT(0).txtExpSpo.Text) <> "" Then
@@ -378,7 +420,7 @@ Partial Public Class FrmExten
     End Sub
 
     Private Sub ChkRMFWife()
-        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "Fund7m"
+        Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "RMF"
         ' The spouse RMF uses the same 15%, 3% and 5,000 limits, based on DblPayWife.
         Dim DblRMF As Decimal = Math.Round(DblPayWife * 0.15, 2)
         Dim DblLTF As Decimal = Math.Round(DblPayWife * 0.03, 2)
