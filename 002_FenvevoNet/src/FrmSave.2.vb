@@ -40,7 +40,9 @@ Partial Public Class FrmSave
             Frm407()
             Frm408()
             No8()
+            No9()
             Other42()
+
             No10()
             AxCryRep2.ReportFileName = strpath + "\PND90_61.rpt"
             AxCryRep2.WindowTitle = " "
