@@ -1,5 +1,17 @@
 Public Class Design
     ''' <summary>
+    ''' True while Form.ShowDialog itself turns the other open forms off or on again, as Mono does
+    ''' around every message box. Controls and pages then keep what they hold.
+    ''' </summary>
+    Public Shared Function ToggledByDialog() As Boolean
+        Dim frames As StackFrame() = New StackTrace().GetFrames()
+        For i As Integer = frames.Length - 2 To 0 Step -1
+            If frames(i).GetMethod().Name = "set_Enabled" Then Return frames(i + 1).GetMethod().Name = "ShowDialog"
+        Next
+        Return False
+    End Function
+
+    ''' <summary>
     ''' Base text box for the typed inputs below. It carries the database field name, the info text,
     ''' the notify and error codes and the min/max limits. Here it only blocks characters, strips
     ''' carriage returns, clears when disabled and can pass focus on. The limit values are stored
@@ -167,7 +179,8 @@ Public Class Design
             ' The base call runs first, so EnabledChanged handlers still see the old text before
             ' it is cleared.
             MyBase.OnEnabledChanged(e)
-            If DisableClear And Not Me.Enabled Then
+            If DisableClear And Not Me.Enabled And Not ToggledByDialog() Then
+
                 Me.Clear()
             End If
 
@@ -916,7 +929,8 @@ Public Class Design
         Protected Overrides Sub OnEnabledChanged(ByVal e As System.EventArgs)
             ' The base call runs first, so EnabledChanged handlers see the control still checked.
             MyBase.OnEnabledChanged(e)
-            If Not Me.Enabled And autoUnchk Then CheckState = CheckState.Unchecked
+            If Not Me.Enabled And autoUnchk And Not ToggledByDialog() Then CheckState = CheckState.Unchecked
+
         End Sub
 #Region "Property section"
         Public Property CodeID() As String

@@ -118,7 +118,7 @@ Public MustInherit Class FrmAbstract : Inherits Form
     ''' </summary>
     Protected Overrides Sub OnEnabledChanged(e As EventArgs)
         MyBase.OnEnabledChanged(e)
-        If Me.Enabled Then
+        If Me.Enabled And Not Material.Design.ToggledByDialog() Then
             RemoveObj()
             AddButton_Click()
         End If

@@ -364,7 +364,7 @@ Partial Public Class FrmC42
     ''' </summary>
     Protected Overrides Sub OnEnabledChanged(e As EventArgs)
         MyBase.OnEnabledChanged(e)
-        If Me.Enabled = False Then
+        If Me.Enabled = False And Not Material.Design.ToggledByDialog() Then
             If UCF1 IsNot Nothing Then
                 For Each obj In UCF1 : obj.Clear() : Next
                 SumF1.Clear()

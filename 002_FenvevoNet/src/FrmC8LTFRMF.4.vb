@@ -330,7 +330,7 @@ Partial Public Class FrmC8LTFRMF
         ' The base call comes first so EnabledChanged subscribers still run. Fields are cleared
         ' only on disable and are not restored when the form is enabled again.
         MyBase.OnEnabledChanged(e)
-        If Not Me.Enabled Then
+        If Not Me.Enabled And Not Material.Design.ToggledByDialog() Then
             ClearData()
         End If
     End Sub

@@ -34,6 +34,7 @@ Partial Public Class FrmC9
         MyBase.OnEnabledChanged(e)
         ' Disabling the form drops every entry. Re-enabling starts over with one blank entry,
         ' since iUI is empty after RemoveObj.
+        If Material.Design.ToggledByDialog() Then Exit Sub
         If Not Me.Enabled Then
             RemoveObj()
         Else

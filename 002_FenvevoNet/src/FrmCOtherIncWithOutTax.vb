@@ -60,7 +60,7 @@ Partial Public Class FrmCOtherIncWithOutTax
         MyBase.OnEnabledChanged(e)
         ' Disabling the form wipes the entered totals; the check covers the time before LoadUCF1
         ' has built SumF1.
-        If Not Me.Enabled AndAlso SumF1 IsNot Nothing Then
+        If Not Me.Enabled AndAlso SumF1 IsNot Nothing AndAlso Not Material.Design.ToggledByDialog() Then
             SumF1.Clear()
         End If
     End Sub

@@ -91,7 +91,7 @@ Partial Public Class FrmCalTax90
         MyBase.OnEnabledChanged(e)
         ' Disabling the form clears only the entry fields. The derived totals stay until the next
         ' recalculation.
-        If Not Enabled Then
+        If Not Enabled And Not Material.Design.ToggledByDialog() Then
             ClearData()
         End If
     End Sub

@@ -179,7 +179,7 @@ Partial Public Class FrmUsrDetail
         End If
     End Sub
     Private Sub BoxAlienEnable(sender As Object, e As EventArgs)
-        If sender.Enabled = False Then
+        If sender.Enabled = False And Not Material.Design.ToggledByDialog() Then
             Dim tmpstr As String = ""
             ' A PIN is kept only if it has all 13 digits; anything shorter is cleared.
             If txtPinSpo.TextLength = 13 Then tmpstr = txtPinSpo.Text
@@ -232,7 +232,7 @@ Partial Public Class FrmUsrDetail
 
     Sub ClearAll() Handles Me.EnabledChanged
         ' This also fires when the form is disabled, so the reset runs only on becoming enabled.
-        If Me.Enabled Then
+        If Me.Enabled And Not Material.Design.ToggledByDialog() Then
             Flag.inc.reset()
             Flag.spo.reset()
             SendFlag()

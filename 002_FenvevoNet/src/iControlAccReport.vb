@@ -235,7 +235,7 @@ Public Class iControlAccReport
     ''' Re-enabling the control wipes every field, so LoadData must run after enabling, not before.
     ''' </summary>
     Private Sub iControlAccReport_EnabledChanged(sender As System.Object, e As System.EventArgs) Handles Me.EnabledChanged
-        If Me.Enabled Then
+        If Me.Enabled And Not Material.Design.ToggledByDialog() Then
             Clear()
         End If
     End Sub

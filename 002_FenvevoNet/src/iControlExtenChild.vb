@@ -118,7 +118,7 @@ Public Class iControlExtenChild
     ''' Enabling the panel resets the counts and the checkboxes.
     ''' </summary>
     Private Sub iControlExtenChild_EnabledChanged(sender As Object, e As EventArgs) Handles Me.EnabledChanged
-        If Me.Enabled Then Me.Clear()
+        If Me.Enabled And Not Material.Design.ToggledByDialog() Then Me.Clear()
     End Sub
 
     ''' <summary>

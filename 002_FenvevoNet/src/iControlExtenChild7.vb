@@ -79,7 +79,7 @@ Public Class iControlExtenChild7
     ''' Re-enabling the panel resets the count and unchecks the box.
     ''' </summary>
     Private Sub iControlExtenChild_EnabledChanged(sender As Object, e As EventArgs) Handles MyBase.EnabledChanged
-        If Me.Enabled = True Then
+        If Me.Enabled = True And Not Material.Design.ToggledByDialog() Then
             Clear()
         End If
     End Sub

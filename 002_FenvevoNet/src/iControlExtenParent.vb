@@ -606,7 +606,7 @@ ExitFunction:
     ''' raises TextChanged, so ObjSet resets the ES amounts and raises ValueChange.
     ''' </summary>
     Private Sub iControlExtenParent_EnabledChanged(sender As Object, e As EventArgs) Handles Me.EnabledChanged
-        If Me.Enabled = True Then
+        If Me.Enabled = True And Not Material.Design.ToggledByDialog() Then
             Me.Clear()
         End If
     End Sub

@@ -235,7 +235,7 @@ exit1:
     Private Sub iControlExtenRealEstate_EnabledChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
 
         ' Enabling the panel again wipes every entry.
-        If Me.Enabled Then Me.Clear()
+        If Me.Enabled And Not Material.Design.ToggledByDialog() Then Me.Clear()
 
     End Sub
 End Class

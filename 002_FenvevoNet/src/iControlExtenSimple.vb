@@ -77,7 +77,7 @@ Public Class iControlExtenSimple
     End Sub
     Private Sub iControlExtenSimple_EnabledChanged(sender As Object, e As EventArgs) Handles Me.EnabledChanged
         ' Re-enabling the control wipes both amounts unless fixValue is set.
-        If Me.Enabled And Not fixValue Then Clear()
+        If Me.Enabled And Not fixValue And Not Material.Design.ToggledByDialog() Then Clear()
     End Sub
     Public Property VisibleAllTxtF3() As Boolean
         Get
