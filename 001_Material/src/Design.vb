@@ -1,12 +1,13 @@
 Public Class Design
     ''' <summary>
-    ''' True while Form.ShowDialog itself turns the other open forms off or on again, as Mono does
-    ''' around every message box. Controls and pages then keep what they hold.
+    ''' True while Form.ShowDialog itself turns the other open forms off, or the closing dialog turns
+    ''' them on again (Form.OnFormClosed), as Mono does around every message box. Controls and pages
+    ''' then keep what they hold.
     ''' </summary>
     Public Shared Function ToggledByDialog() As Boolean
         Dim frames As StackFrame() = New StackTrace().GetFrames()
         For i As Integer = frames.Length - 2 To 0 Step -1
-            If frames(i).GetMethod().Name = "set_Enabled" Then Return frames(i + 1).GetMethod().Name = "ShowDialog"
+            If frames(i).GetMethod().Name = "set_Enabled" Then Return frames(i + 1).GetMethod().Name = "ShowDialog" OrElse frames(i + 1).GetMethod().Name = "OnFormClosed"
         Next
         Return False
     End Function

@@ -124,7 +124,7 @@ Partial Public Class iControl1
 						' If another iControl1 is registered in Flag.xtest under _objID2, its
 						' certificate check states are copied instead of applying the defaults.
 						Dim list = From p In Flag.xtest
-								   Where p.Value IsNot Nothing AndAlso p.Value.GetType.Name = GetType(iControl1).Name AndAlso p.Key = Data._objID2.ToString
+								   Where p.Value IsNot Nothing AndAlso p.Value.GetType.Name = GetType(iControl1).Name AndAlso p.Key = Data._objID2
 								   Select p.Value
 
 						If list.Count > 0 Then

@@ -324,10 +324,11 @@ Partial Public Class iControl1
                 sender.Clear() : sender.Focus()
                 Msg.Show("E0053", IIf(sender.name = "txt65Inc", "ผู้มีเงินได้", "คู่สมรส"), "ข้อความปฏิเสธ")
             Else
-                ' IncList is every other item, so this item's earlier amount is left out of the
-                ' sums; SpoList(0) is this item's own entry and must exist.
+                ' IncList is every other item of this page (the rows of other pages are in the stored
+                ' totals), so this item's earlier amount is left out of the sums; SpoList(0) is this
+                ' item's own entry and must exist.
                 Dim IncList = From xs In Flag.I65Dic
-                              Where xs.Value._objID <> Data._objID
+                              Where xs.Value._objID <> Data._objID And xs.Value._SFC = SFCode
                               Select xs.Value
                 Dim SpoList = From xs In Flag.I65Dic
                               Where xs.Value._objID = Data._objID

@@ -275,8 +275,9 @@ Partial Public Class iControl1
     End Sub
 
 
-    Private Sub ChkBoxCheckStateChanged(sender As Object, e As EventArgs) Handles ChkBoxIndc1.CheckStateChanged, ChkBoxIndc2.CheckStateChanged
-        ' Data mirrors both mode checkboxes on every state change.
+    Private Sub ChkBoxCheckStateChanged(sender As Object, e As EventArgs) Handles ChkBoxIndc1.CheckStateChanged, ChkBoxIndc2.CheckStateChanged, ChkBoxIndc1.CheckedChanged, ChkBoxIndc2.CheckedChanged
+        ' Data mirrors both mode checkboxes on every state change (setting Checked raises only
+        ' CheckedChanged under Mono).
         Data.f_CgPer = ChkBoxIndc1.Checked : Data.f_CgTru = ChkBoxIndc2.Checked
     End Sub
     ''' <summary>
