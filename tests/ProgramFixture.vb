@@ -1,6 +1,9 @@
 Imports System.Reflection
 Imports Fenvevo.Net
 
+' The program keeps its state in modules (Flag, Msg): tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>Starts the program's own state on a fresh copy of the shipped database, and answers its message boxes.</summary>
 Module ProgramFixture
     Public ReadOnly Messages As New List(Of String)

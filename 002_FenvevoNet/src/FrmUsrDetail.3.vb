@@ -47,17 +47,19 @@ Partial Public Class FrmUsrDetail
     End Sub
 
     ''' <summary>
-    ''' Keeps the choices in iChkBox mutually exclusive. Checking one box unchecks every other
-    ''' checked box and any linked boxes in rChkBox. If the sender is itself a key in rChkBox, every
-    ''' other box is unchecked and its paired box is checked. Unchecking unchecks all checked
-    ''' rChkBox keys.
+    ''' Keeps the choices in iChkBox mutually exclusive within their group (TagStr, a "Sub" group
+    ''' going with its main one). Checking one box unchecks every other checked box of the group
+    ''' and any linked boxes in rChkBox. If the sender is itself a key in rChkBox, every other box
+    ''' of the group is unchecked and its paired box is checked. Unchecking unchecks the group's
+    ''' checked rChkBox keys.
+
     ''' </summary>
     Private Sub ChkboxSelectX(ByVal sender As Object)
         If sender.CheckState = CheckState.Checked Then
             If sender Is ChkBoxInSubSpo5 Then
                 Msg.Show("W1146", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
             End If
-            Dim iiChkBox = From c In Me.iChkBox Where CType(c.Key, System.Windows.Forms.CheckBox).Name <> sender.Name
+            Dim iiChkBox = From c In Me.iChkBox Where CType(c.Key, System.Windows.Forms.CheckBox).Name <> sender.Name And c.Value.Replace("Sub", "") = sender.TagStr.Replace("Sub", "")
             For Each ChkBox As KeyValuePair(Of Material.Design.iChkBox, String) In iiChkBox
                 If ChkBox.Key IsNot sender And CType(ChkBox.Key, System.Windows.Forms.CheckBox).CheckState = CheckState.Checked Then
                     CType(ChkBox.Key, System.Windows.Forms.CheckBox).CheckState = CheckState.Unchecked
@@ -73,7 +75,7 @@ Partial Public Class FrmUsrDetail
             Dim SubChkBox = From c In rChkBox Where c.Key.name = sender.Name
 
             If SubChkBox.Count > 0 Then
-                Dim SubChkBoxRemove = From c In Me.iChkBox Where CType(c.Key, System.Windows.Forms.CheckBox).Name <> sender.Name
+                Dim SubChkBoxRemove = From c In Me.iChkBox Where CType(c.Key, System.Windows.Forms.CheckBox).Name <> sender.Name And c.Value.Replace("Sub", "") = sender.TagStr.Replace("Sub", "")
                 For Each scb As KeyValuePair(Of Material.Design.iChkBox, String) In SubChkBoxRemove
                     CType(scb.Key, System.Windows.Forms.CheckBox).CheckState = CheckState.Unchecked
                 Next
@@ -85,7 +87,7 @@ Partial Public Class FrmUsrDetail
                 End If
             Next
         Else
-            Dim rChkBoxList = From c In Me.rChkBox Where CType(c.Key, System.Windows.Forms.CheckBox).Name <> sender.Name
+            Dim rChkBoxList = From c In Me.rChkBox Where CType(c.Key, System.Windows.Forms.CheckBox).Name <> sender.Name And c.Key.TagStr.Replace("Sub", "") = sender.TagStr.Replace("Sub", "")
             For Each rChk As KeyValuePair(Of Material.Design.iChkBox, Material.Design.iChkBox) In rChkBoxList
                 If CType(rChk.Key, System.Windows.Forms.CheckBox).CheckState = CheckState.Checked Then
                     CType(rChk.Key, System.Windows.Forms.CheckBox).CheckState = CheckState.Unchecked

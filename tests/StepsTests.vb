@@ -1,0 +1,75 @@
+Imports Fenvevo.Net
+Imports Material.DB
+
+''' <summary>Steps 1 and 2: taxpayer details (FrmUsrDetail) and the choice of incomes and deductions (FrmSelect_Income).</summary>
+Public Class StepsTests
+    Private Shared Function Rows(ByVal sql As String) As DataTable
+        Return New SQLiteDatabase(Flag.DBPath).GetDataTable(sql)
+    End Function
+
+    Private Shared Sub Fill(ByVal box As Control, ByVal text As String)
+        Enter(box)
+        TypeText(box, text)
+        Leave(box)
+    End Sub
+
+    Private Shared Sub FillMarriedTaxpayer(ByVal frm As FrmUsrDetail)
+        Fill(frm.txtPinInc, "1101700203450")
+        Fill(frm.txtNameInc, "สมชาย")
+        Fill(frm.txtSNameInc, "ใจดี")
+        Fill(frm.txtDateInc, "01012490")
+        Click(frm.ChkBoxStatInc1)
+        Click(frm.ChkBoxSubStatInc2)
+        Click(frm.ChkBoxSend1)
+        Fill(frm.txtTitleSpo, "นาง")
+        Fill(frm.txtPinSpo, "3101700203456")
+        Fill(frm.txtNameSpo, "สมหญิง")
+        Fill(frm.txtSNameSpo, "ใจดี")
+        Fill(frm.txtDateSpo, "02022510")
+        Click(frm.ChkBoxIncmSpo4)
+        Click(frm.ChkBoxStatSpo1)
+    End Sub
+
+    <Fact>
+    Public Sub Step1SavesTaxpayerAndSpouseToFirstPage()
+        UseFreshDatabase()
+        Dim passed As Boolean
+        Using frm As New FrmUsrDetail()
+            frm.Show()
+            Answering(DialogResult.OK, Sub()
+                                           FillMarriedTaxpayer(frm)
+                                           passed = frm.ValueValidating()
+                                       End Sub)
+        End Using
+        Assert.True(passed, String.Join(" | ", Messages))
+        Assert.Contains(Messages, Function(m) m.StartsWith("W0022"))
+        Dim page = Rows("select * from FirstPage")
+        Assert.Equal(1, page.Rows.Count)
+        Assert.Equal("1101700203450", page.Rows(0)("fp1_Pin"))
+        Assert.Equal("3101700203456", page.Rows(0)("fp1_SpoPin"))
+        Assert.Equal("สมหญิง", page.Rows(0)("fp1_SpoName"))
+        Assert.True(Flag.IncAgeOver)
+        Assert.False(Flag.SpoAgeOver)
+    End Sub
+
+    <Fact>
+    Public Sub Step1RefusesABadPinAndAnEmptyName()
+        UseFreshDatabase()
+        Using frm As New FrmUsrDetail()
+            frm.Show()
+            Answering(DialogResult.OK, Sub()
+                                           Fill(frm.txtPinInc, "1101700203451")
+                                           Assert.False(frm.ValueValidating())
+                                       End Sub)
+            Assert.NotEmpty(Messages)
+            Messages.Clear()
+            Answering(DialogResult.OK, Sub()
+                                           frm.txtPinInc.Clear()
+                                           Fill(frm.txtPinInc, "1101700203450")
+                                           Assert.False(frm.ValueValidating())
+                                       End Sub)
+            Assert.Contains(Messages, Function(m) m.StartsWith("E0034"))
+        End Using
+        Assert.Equal(0, Rows("select * from FirstPage").Rows.Count)
+    End Sub
+End Class
