@@ -72,4 +72,35 @@ Public Class StepsTests
         End Using
         Assert.Equal(0, Rows("select * from FirstPage").Rows.Count)
     End Sub
+    <Fact>
+    Public Sub Step2SavesIncomeSelectAndBuildsTheSubMenu()
+        UseFreshDatabase()
+        Flag.spo._incomeType = 6
+        Dim passed As Boolean
+        Using frm As New FrmSelect_Income()
+            frm.Show()
+            Answering(DialogResult.OK, Sub()
+                                           Click(frm.ChkF1)
+                                           Click(frm.ChkF2)
+                                           Click(frm.ChkF8A)
+                                           Click(frm.ChkE25)
+                                           passed = frm.ValueValidating()
+                                       End Sub)
+            Assert.True(passed, String.Join(" | ", Messages))
+            Dim chosen = Rows("select fp2_Inc1, fp2_Inc2, fp2_Inc3, fp2_Inc8 from IncomeSelect")
+            Assert.Equal(1, chosen.Rows.Count)
+            Assert.Equal({"1", "1", "0", "1"}, chosen.Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray())
+            Assert.Equal({"FrmC1C2", "FrmC1C2", "FrmC8"}, Flag.NaviMenu.Where(Function(n) n.Status).OrderBy(Function(n) n.index).Select(Function(n) n.FormName).ToArray())
+            Assert.Contains(Flag.ExList, Function(x) x.EFlag AndAlso x.CodeID = frm.ChkE25.CodeID)
+
+            ' Unticking 40(8) later removes its rows.
+            Call New SQLiteDatabase(Flag.DBPath).ExecuteNonQuery("insert into IncomeObj(ObjID, CodeInc) values('1', '801')")
+            Answering(DialogResult.OK, Sub()
+                                           Click(frm.ChkF8A)
+                                           passed = frm.ValueValidating()
+                                       End Sub)
+        End Using
+        Assert.True(passed)
+        Assert.Equal(0, Rows("select * from IncomeObj").Rows.Count)
+    End Sub
 End Class
