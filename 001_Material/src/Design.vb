@@ -1,15 +1,20 @@
 Public Class Design
     ''' <summary>
-    ''' True while Form.ShowDialog itself turns the other open forms off or on again, as Mono does
-    ''' around every message box. Controls and pages then keep what they hold.
+    ''' True while a dialog turns the other open forms off (Form.ShowDialog) or on again when it
+    ''' closes (Form.OnFormClosed), as Mono does around every message box. Controls and pages then
+    ''' keep what they hold.
     ''' </summary>
     Public Shared Function ToggledByDialog() As Boolean
         Dim frames As StackFrame() = New StackTrace().GetFrames()
         For i As Integer = frames.Length - 2 To 0 Step -1
-            If frames(i).GetMethod().Name = "set_Enabled" Then Return frames(i + 1).GetMethod().Name = "ShowDialog"
+            If frames(i).GetMethod().Name = "set_Enabled" Then
+                Dim caller As Reflection.MethodBase = frames(i + 1).GetMethod()
+                Return caller.DeclaringType Is GetType(Form) AndAlso (caller.Name = "ShowDialog" OrElse caller.Name = "OnFormClosed")
+            End If
         Next
         Return False
     End Function
+
 
     ''' <summary>
     ''' Base text box for the typed inputs below. It carries the database field name, the info text,
