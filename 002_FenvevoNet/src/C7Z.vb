@@ -22,12 +22,12 @@ Module C7Z
 
     ''' <summary>
     ''' Extracts the archive named FileName plus ".txt" into CompreesionFilePath, and returns True
-    ''' only if FileName plus ".json" exists there afterwards. ExtractedFilePath is set only in that
+    ''' only if FileName plus ".Json" exists there afterwards. ExtractedFilePath is set only in that
     ''' case.
     ''' </summary>
     Public Function DecompressionFile(ByVal FileName As String) As Boolean
         Dim FilePath As String = CompreesionFilePath & "\" & FileName & ".txt"
-        Dim FilePathJson As String = CompreesionFilePath & "\" & FileName & ".json"
+        Dim FilePathJson As String = CompreesionFilePath & "\" & FileName & ".Json"
         x = New i7z(SevenZipExecPath)
         x.CompressType = "Zip"
         x.extractByPass(FilePath, CompreesionFilePath)
@@ -65,8 +65,8 @@ Module C7Z
                 Next
 
                 ' The archive is moved from WorkingDir into CompreesionFilePath and replaces any
-                ' file of the same name already there.
-                If IO.File.Exists(WorkingDir & "\" & CompreesionFileName) Then
+                ' file of the same name already there, unless the two folders are one.
+                If IO.File.Exists(WorkingDir & "\" & CompreesionFileName) AndAlso WorkingDir <> CompreesionFilePath Then
                     If IO.File.Exists(CompreesionFilePath & "\" & CompreesionFileName) Then
                         IO.File.Delete(CompreesionFilePath & "\" & CompreesionFileName)
                     End If
