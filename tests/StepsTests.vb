@@ -103,4 +103,35 @@ Public Class StepsTests
         Assert.True(passed)
         Assert.Equal(0, Rows("select * from IncomeObj").Rows.Count)
     End Sub
+    <Fact>
+    Public Sub PinCheckDigitAndBirthdayAge()
+        Assert.True(Human.ChkNID("1101700203450"))
+        Assert.False(Human.ChkNID("1101700203451"))
+        Assert.False(Human.ChkNID("110170020345"))
+        Assert.Equal(70, Human.BirthdayThinkYear("01/01/2490"))
+        Assert.Equal("EO", Assert.ThrowsAny(Of Exception)(Function() Human.BirthdayThinkYear("01012562")).Message)
+        Assert.Equal("EL!8", Assert.ThrowsAny(Of Exception)(Function() Human.BirthdayThinkYear("0101256")).Message)
+    End Sub
+
+    <Fact>
+    Public Sub StatusTicksAreExclusiveWithinTheirGroup()
+        UseFreshDatabase()
+        Using frm As New FrmUsrDetail()
+            frm.Show()
+            Answering(DialogResult.OK, Sub()
+                                           Click(frm.ChkBoxSend1)
+                                           Click(frm.ChkBoxSubStatInc1)
+                                           Click(frm.ChkBoxSubStatInc3)
+                                       End Sub)
+            Assert.True(frm.ChkBoxStatInc1.Checked)
+            Assert.False(frm.ChkBoxSubStatInc1.Checked)
+            Assert.True(frm.ChkBoxSubStatInc3.Checked)
+            Assert.True(frm.ChkBoxSend1.Checked)
+            Assert.Equal(1.3, Flag.inc._status)
+            Answering(DialogResult.OK, Sub() Click(frm.ChkBoxStatInc2))
+            Assert.False(frm.ChkBoxStatInc1.Checked)
+            Assert.False(frm.ChkBoxSubStatInc3.Checked)
+            Assert.Equal(2.0, Flag.inc._status)
+        End Using
+    End Sub
 End Class
