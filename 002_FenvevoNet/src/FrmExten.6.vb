@@ -55,7 +55,7 @@ Partial Public Class FrmExten
 
     ''' <summary>
     ''' The page is built here on every arrival: the amounts the rules compare against, one row per
-    ''' ticked deduction (rows built before are put back in the same order), the account report
+    ''' ticked deduction (rows built before are kept with what was typed), the account report
     ''' for "0992" filers, and the total row tSum last.
     ''' </summary>
     Private Sub FrmExten_Activated(sender As Object, e As EventArgs) Handles Me.Activated
@@ -90,6 +90,7 @@ Partial Public Class FrmExten
         End If
         tSum.VisibleAllTxtF2 = SpoVisible Or Flag.SpoIncomeType = "7"
         MainLayoutPanel.Controls.Add(tSum)
+        MainLayoutPanel.Controls.SetChildIndex(tSum, MainLayoutPanel.Controls.Count - 1)
         inx_ictrl_acc = If(Acc Is Nothing, -1, MainLayoutPanel.Controls.IndexOf(Acc))
         SumExp()
     End Sub
