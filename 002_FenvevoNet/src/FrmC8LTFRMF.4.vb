@@ -330,7 +330,7 @@ Partial Public Class FrmC8LTFRMF
         ' The base call comes first so EnabledChanged subscribers still run. Fields are cleared
         ' only on disable and are not restored when the form is enabled again.
         MyBase.OnEnabledChanged(e)
-        If Not Me.Enabled Then
+        If Not Me.Enabled And Not Material.Design.ToggledByDialog() Then
             ClearData()
         End If
     End Sub
@@ -341,7 +341,7 @@ Partial Public Class FrmC8LTFRMF
     End Sub
 
     Private Sub FrmDisC_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim head As New iControl.iHeadControl(Nothing, False) With {.HeadText = "เงินค่าขายหน่วยลงทุนรวมเพื่อการเลี้ยงชีพ RMF/LTF"}
+        Dim head As New iHeadControl(Nothing, False) With {.HeadText = "เงินค่าขายหน่วยลงทุนรวมเพื่อการเลี้ยงชีพ RMF/LTF"}
         With head
 
             With .lbIncTitle
