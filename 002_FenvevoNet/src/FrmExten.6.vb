@@ -61,6 +61,14 @@ Partial Public Class FrmExten
     Private Sub FrmExten_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         SelectData()
         SelectDataAttach()
+        ' The rows raise ValueChange (SumExp) while their saved amounts are filled in, so the
+        ' total row has to exist before them.
+        If tSum Is Nothing Then
+            tSum = New iControlExtenSimple(New ExtenClass With {.Text = "รวมรายการลดหย่อน"})
+            tSum.fixValue = True
+            tSum.TextReadOnly = True
+            tSum.VisibleMenu = True
+        End If
         Dim SpoVisible As Boolean = Flag.SpoIncomeType = "1" Or Flag.SpoIncomeType = "3"
         CreateObjExtenSimple(T0L, "T0", False)
         CreateObjExtenChild7(T1L, "T1", False)
@@ -82,12 +90,6 @@ Partial Public Class FrmExten
             Acc = Nothing
         End If
 
-        If tSum Is Nothing Then
-            tSum = New iControlExtenSimple(New ExtenClass With {.Text = "รวมรายการลดหย่อน"})
-            tSum.fixValue = True
-            tSum.TextReadOnly = True
-            tSum.VisibleMenu = True
-        End If
         tSum.VisibleAllTxtF2 = SpoVisible Or Flag.SpoIncomeType = "7"
         MainLayoutPanel.Controls.Add(tSum)
         MainLayoutPanel.Controls.SetChildIndex(tSum, MainLayoutPanel.Controls.Count - 1)
