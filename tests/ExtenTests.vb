@@ -18,7 +18,7 @@ Public Class ExtenTests
     ''' salary of 600,000 (expense 100,000, withholding 30,000): Flag.inc/spo, the choices of step 2
     ''' made on FrmSelect_Income, and the 40(1) page's PND4012 row.
     ''' </summary>
-    Friend Shared Sub MarriedSalaryFiler(ByVal sel As Action(Of FrmSelect_Income))
+    Friend Shared Sub MarriedSalaryFiler(ByVal sel As Action(Of FrmSelect_Income), Optional ByVal withheld As String = "30000")
         UseFreshDatabase()
         Flag.inc = New Inc With {._id = "3100100123451", ._status = 1.2, ._married = True, ._sendType = 1}
         Flag.spo = New Spo With {._id = "3100100543212", ._incomeType = 6, ._status = 9}
@@ -29,8 +29,8 @@ Public Class ExtenTests
             Answering(DialogResult.OK, Sub() Assert.True(page.ValueValidating(), String.Join(" | ", Messages)))
         End Using
         Dim salary As New Dictionary(Of String, String) From {
-            {"NID", Flag.Nid}, {"f401_Inc", "600000"}, {"f401_Wth", "30000"}, {"f401_Total", "600000"},
-            {"f4012_BfExp", "600000"}, {"f4012_Exp", "100000"}, {"f4012_TotNet", "500000"}, {"f4012_TotWth", "30000"}}
+            {"NID", Flag.Nid}, {"f401_Inc", "600000"}, {"f401_Wth", withheld}, {"f401_Total", "600000"},
+            {"f4012_BfExp", "600000"}, {"f4012_Exp", "100000"}, {"f4012_TotNet", "500000"}, {"f4012_TotWth", withheld}}
         Assert.True(New SQLiteDatabase(Flag.DBPath).Insert("PND4012", salary))
     End Sub
 
