@@ -61,11 +61,14 @@ Public Class ExtenTests
             Assert.Same(total, frm.MainLayoutPanel.Controls(frm.MainLayoutPanel.Controls.Count - 1))
             Answering(DialogResult.OK, Sub()
                                            Fill(Row(frm, "PriVate").txtExpInc, "60000")
+                                           Fill(Row(frm, "Insurance").txtExpInc, "150000")
                                            Fill(Row(frm, "Insurance").txtExpInc, "30000")
                                            Fill(Row(frm, "Bamnan").txtExpInc, "0")
                                            Fill(Row(frm, "SocialInsurance").txtExpInc, "9000")
                                        End Sub)
-            Assert.Empty(Messages)
+            Assert.Equal(1, Messages.Count)
+            Assert.StartsWith("E0100", Messages(0))
+            Assert.Equal("60,000.00", Row(frm, "PriVate").txtExpInc.Text)
             Assert.Equal(159000.0, total.txtExpInc.ValueDbl)
             Flag.InCal = 0 : Flag.InSave = 1
             Dim passed As Boolean

@@ -6,7 +6,7 @@ Public Class Design
     Public Shared Function ToggledByDialog() As Boolean
         Dim frames As StackFrame() = New StackTrace().GetFrames()
         For i As Integer = frames.Length - 2 To 0 Step -1
-            If frames(i).GetMethod().Name = "set_Enabled" Then Return frames(i + 1).GetMethod().Name = "ShowDialog"
+            If frames(i).GetMethod().Name = "set_Enabled" Then Return frames(i + 1).GetMethod().Name = "ShowDialog" OrElse frames(i + 1).GetMethod().Name = "OnFormClosed"
         Next
         Return False
     End Function

@@ -19,7 +19,6 @@ Partial Public Class FrmExten
                             AddHandler .LeavePinMInc, AddressOf ChkPinMotherPerson
                             AddHandler .LeavePinDSpo, AddressOf ChkPinFatherSpo
                             AddHandler .LeavePinMSpo, AddressOf ChkPinMotherSpo
-
                             If .ES.CodeID = "65y" Then
                                 ' Spouse income types 1, 3 and 6 also show the spouse's parent ID
                                 ' boxes. In that case the taxpayer's IDs come from the H fields

@@ -272,4 +272,3 @@ Partial Public Class FrmExten
     End Function
 
 End Class
-
