@@ -68,7 +68,6 @@ Partial Public Class FrmC42
         MainLayoutPanel.Controls.Add(iHDControl(0))
         iCtrlNaviUnder = New iControlNaviUnder
         iCPropertyDetail = New iControlPropertyDetail
-        AddHandler iCPropertyDetail.txtWthTax.LostFocus, TaxOnLostFocus(iCPropertyDetail.txtWthTax)
 
 
         ' Column layout per row: taxpayer income, spouse income, taxpayer and spouse withholding,

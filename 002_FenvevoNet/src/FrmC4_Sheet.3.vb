@@ -144,7 +144,8 @@ Partial Public Class FrmC4_Sheet
         End Try
     End Function
 
-    Private Sub AutosetLocation()
+    Private Sub AutosetLocation() Handles Me.Resize
+        Me.WindowState = FormWindowState.Maximized
         Dim CIL As New Material.InterfaceControl With {.frmSize = Me.Size, .ObjSize = Me.FlowLayoutPanel3.Size}
         FlowLayoutPanel3.Location = CIL.CalculateLayoutX
         With FrmMain
@@ -441,6 +442,149 @@ Partial Public Class FrmC4_Sheet
         'ใส่ข้อมูล
         dbToGrid()
         Row100()
+    End Sub
+
+    Private Sub btAdd_Click(sender As Object, e As EventArgs) Handles btAdd.Click
+        CurSelctRowIndex = -1
+        btCancle_Click(sender, e)
+        RadioButton1.Checked = True
+        FlowLayoutPanel2.Visible = True
+    End Sub
+
+    Private Sub btEdit_Click(sender As Object, e As EventArgs) Handles btEdit.Click
+        ' เฉพาะแถวข้อมูล (ไม่ใช่แถวรวมเงินปันผล / เครดิตภาษี)
+        If dGv1.CurrentRow Is Nothing OrElse dGv1.CurrentRow.Index >= dT.Rows.Count - 2 Then Exit Sub
+        CurSelctRowIndex = dGv1.CurrentRow.Index
+        Dim pin As String = Util.ChkNull(dT.Rows(CurSelctRowIndex).Item(1))
+        Dim stock = From r As DataRow In tbStock.Rows Where r("STOCK_NID").ToString = pin
+        If stock.Count > 0 Then
+            RadioButton1.Checked = True
+            cbDivStock.SelectedIndex = tbStock.Rows.IndexOf(stock(0)) + 1
+        Else
+            RadioButton2.Checked = True
+        End If
+        For i As Integer = 0 To 13
+            Fld(i).Text = Util.ChkNull(dT.Rows(CurSelctRowIndex).Item(i + 1))
+        Next
+        txtRemark.Text = Util.ChkNull(dT.Rows(CurSelctRowIndex).Item(17))
+        FlowLayoutPanel2.Visible = True
+    End Sub
+
+    Private Sub btDelete_Click(sender As Object, e As EventArgs) Handles btDelete.Click
+        If dGv1.CurrentRow Is Nothing OrElse dGv1.CurrentRow.Index >= dT.Rows.Count - 2 Then Exit Sub
+        If MsgBox("W0028: " & Msg.MsgCode("W0028"), MsgBoxStyle.YesNo, "ข้อความแจ้งเตือน") <> MsgBoxResult.Yes Then Exit Sub
+        Dim db As New SQLiteDatabase(Flag.DBPath)
+        db.ExecuteNonQuery("delete from PND434_DET where f434_No = @p0 and PAY_TYPE = @p1 and Nid = @p2",
+                           CInt(strTDcm(dT.Rows(dGv1.CurrentRow.Index).Item(0))), PAY_TYPE, tmpNIDTIN)
+        dbToGrid()
+        Row100()
+    End Sub
+
+    Private Sub btSave_Click(sender As Object, e As EventArgs) Handles btSave.Click
+        Dim db As New SQLiteDatabase(Flag.DBPath)
+        Dim rec As New Generic.Dictionary(Of String, String)
+        Dim col() As String = {"f434_Nid", "f434_Rate50", "f434_Rate30", "f434_Rate25", "f434_Rate23", "f434_Rate20", "f434_Rate15",
+                               "f434_Rate125", "f434_Rate115", "f434_Rate10", "f434_Rate3", "f434_Rate1_5", "f434_RateExc", "f434_NonCr"}
+        Dim tot As Decimal = 0
+        If txtPin.Text = Flag.Nid Then
+            Msg.Show("E0299", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
+            Exit Sub
+        End If
+        If Not Human.ChkHumanID_Income_Alert(txtPin.Text, "ผู้มีเงินได้", True, "", fb) Then Exit Sub
+        ' รวม = เงินปันผลทุกอัตรา + ไม่ได้รับเครดิตภาษี (ไม่รวมยกเว้นภาษี); ภาษีหัก ณ ที่จ่ายร้อยละ 10 ของรวม
+        For i As Integer = 1 To 13
+            If i <> 12 Then tot = tot + Fld(i).ValueDec
+        Next
+        If tot + Fld(12).ValueDec = 0 Then
+            Msg.Show("E0337", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
+            Exit Sub
+        End If
+        If CurSelctRowIndex >= 0 Then
+            rec.Add("f434_No", strTDcm(dT.Rows(CurSelctRowIndex).Item(0)))
+            db.ExecuteNonQuery("delete from PND434_DET where f434_No = @p0 and PAY_TYPE = @p1 and Nid = @p2", CInt(rec("f434_No")), PAY_TYPE, tmpNIDTIN)
+        Else
+            rec.Add("f434_No", strTDcm(db.GetDataTable("select max(f434_No) from PND434_DET").Rows(0)(0)) + 1)
+        End If
+        rec.Add(col(0), txtPin.Text)
+        For i As Integer = 1 To 13
+            If Fld(i).Text <> "" Then rec.Add(col(i), Fld(i).ValueDbl)
+        Next
+        rec.Add("f434_Tot", tot)
+        rec.Add("f434_Wth", Math.Round(tot * 0.1D, 2))
+        rec.Add("f434_Remark", txtRemark.Text)
+        rec.Add("PAY_TYPE", PAY_TYPE)
+        rec.Add("Nid", tmpNIDTIN)
+        rec.Add("f434_StockType", f434_StockType)
+        rec.Add("f434_StockList", IIf(f434_StockType = "1", f434_StockList, ""))
+        db.Insert("PND434_DET", rec)
+        btCancle_Click(sender, e)
+        dbToGrid()
+        Row100()
+    End Sub
+
+    Private Sub btCancle_Click(sender As Object, e As EventArgs) Handles btCancle.Click
+        FlowLayoutPanel2.Visible = False
+        For Each fldControl In Fld
+            fldControl.Text = ""
+        Next
+        txtRemark.Text = ""
+    End Sub
+
+    Private Sub btClear_Click(sender As Object, e As EventArgs) Handles btClear.Click
+        FrmMain.NaviRemoveCur_MenuClick(sender, "")
+    End Sub
+
+    Protected Overrides Sub OnEnabledChanged(ByVal e As System.EventArgs)
+        MyBase.OnEnabledChanged(e)
+        ' ปิดฟอร์ม = ล้างข้อมูลทั้งหน้า (กระดาษทำการและสรุปของทั้งสองฝ่าย)
+        If Not Me.Enabled Then
+            Dim db As New SQLiteDatabase(Flag.DBPath)
+            db.ExecuteNonQuery("delete from PND434_DET")
+            db.ExecuteNonQuery("delete from PND424")
+            For i As Integer = 0 To 35
+                taxPayerInc(i).Text = ""
+                taxPayerSpo(i).Text = ""
+            Next
+            pageInput = False
+        End If
+    End Sub
+
+    Private Sub txtSub65_Leave(sender As Object, e As EventArgs) Handles txtSub65Inc.Leave, txtSub65Spo.Leave
+        ' ยกเว้น 65 ปี (ช่อง 13) ไม่เกินรวมเงินปันผล (12) และรวมทุกเงินได้ไม่เกิน 190,000
+        Dim db As New SQLiteDatabase(Flag.DBPath)
+        Dim spo As Boolean = sender Is txtSub65Spo
+        iFld = IIf(spo, taxPayerSpo, taxPayerInc)
+        If sender.Text <> "" Then
+            db.ExecuteNonQuery(IIf(spo, "update PND424 set f424_65AmtSpo = null", "update PND424 set f424_65Amt = null"))
+            If sender.ValueDbl > iFld(12).ValueDbl Then
+                Msg.Show("E0053", IIf(spo, "คู่สมรส", "ของผู้มีเงินได้"), "ข้อความปฏิเสธ")
+                sender.Text = ""
+            ElseIf Not If(spo, Util.ChkWife65Amt(sender.ValueDbl), Util.ChkPerson65Amt(sender.ValueDbl)) Then
+                sender.Text = ""
+            End If
+        End If
+        iFld(14).Text = iFld(12).ValueDbl - iFld(13).ValueDbl
+        iFld(18).Text = iFld(14).ValueDbl + iFld(17).ValueDbl
+        iFld(14).SetFormat()
+        iFld(18).SetFormat()
+        chkPageInput()
+        If pageInput Then saveDB424()
+    End Sub
+
+    Private Sub txtWthExc65_Leave(sender As Object, e As EventArgs) Handles txtWthExc65Inc.Leave, txtWthExc65Spo.Leave
+        ' ส่วนของเครดิตภาษีที่ได้รับยกเว้น (ช่อง 16) ไม่เกินเครดิตภาษี (15)
+        Dim spo As Boolean = sender Is txtWthExc65Spo
+        iFld = IIf(spo, taxPayerSpo, taxPayerInc)
+        If sender.Text <> "" AndAlso sender.ValueDbl > iFld(15).ValueDbl Then
+            Msg.Show("E0053", IIf(spo, "คู่สมรส", "ของผู้มีเงินได้"), "ข้อความปฏิเสธ")
+            sender.Text = ""
+        End If
+        iFld(17).Text = iFld(15).ValueDbl - iFld(16).ValueDbl
+        iFld(18).Text = iFld(14).ValueDbl + iFld(17).ValueDbl
+        iFld(17).SetFormat()
+        iFld(18).SetFormat()
+        chkPageInput()
+        If pageInput Then saveDB424()
     End Sub
 
 End Class

@@ -3,6 +3,68 @@ Imports Material.DB
 Partial Public Class FrmC4_Sheet
     Inherits System.Windows.Forms.Form
 
+    Public ReadOnly Property FormName As String
+        Get
+            Return Me.Name
+        End Get
+    End Property
+
+    Public Overrides Function ToString() As String
+        If ValueValidating() Then Return "OK"
+        Return ""
+    End Function
+
+    Public Sub New()
+        ' This call is required by the designer.
+        InitializeComponent()
+        fldToArr()
+        Tb424 = New Generic.Dictionary(Of String, String)
+        toolTipMain = New ToolTip
+    End Sub
+
+    Private Sub FrmC4_Sheet_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        getDivStock()
+        If Flag.Edit Then LoadData()
+        chkIncSpo()
+    End Sub
+
+    Private Sub fldToArr()
+        ' Fld = ช่องกรอกหนึ่งแถวของกระดาษทำการ ตามลำดับคอลัมน์ 1..14 ของตาราง
+        Fld = {txtPin, txt50, txt30, txt25, txt23, txt20, txt15, txt125, txt115, txt10, txt3, txt1_5, txtExc, txtNoCredit}
+        ' สรุป fld0..fld35: 0-11 เงินปันผลตามอัตรา, 12-18 รวม/ยกเว้น 65 ปี/เครดิต, 19-30 ภาษีหัก ณ ที่จ่าย, 31-33, 34-35 เลขผู้จ่าย
+        taxPayerInc = {txtDvd50Inc, txtDvd30Inc, txtDvd25Inc, txtDvd23Inc, txtDvd20Inc, txtDvd15Inc, txtDvd125Inc, txtDvd115Inc,
+                       txtDvd10Inc, txtDvd3Inc, txtDvd1_5Inc, txtDvdNoCrdInc, txtDvdTotalInc, txtSub65Inc, txtBLDvdInc, txtCrdDvdInc,
+                       txtWthExc65Inc, txtBLCrdInc, txtNetInc, txtTaxDvd50Inc, txtTaxDvd30Inc, txtTaxDvd25Inc, txtTaxDvd23Inc,
+                       txtTaxDvd20Inc, txtTaxDvd15Inc, txtTaxDvd125Inc, txtTaxDvd115Inc, txtTaxDvd10Inc, txtTaxDvd3Inc, txtTaxDvd1_5Inc,
+                       txtTaxDvdNoCrdInc, txtTaxTotalDvdInc, txtTaxCrdDvdInc, txtNetTaxInc, txtFirstPinInc, txtSecPinInc}
+        taxPayerSpo = {txtDvd50Spo, txtDvd30Spo, txtDvd25Spo, txtDvd23Spo, txtDvd20Spo, txtDvd15Spo, txtDvd125Spo, txtDvd115Spo,
+                       txtDvd10Spo, txtDvd3Spo, txtDvd1_5Spo, txtDvdNoCrdSpo, txtDvdTotalSpo, txtSub65Spo, txtBLDvdSpo, txtCrdDvdSpo,
+                       txtWthExc65Spo, txtBLCrdSpo, txtNetSpo, txtTaxDvd50Spo, txtTaxDvd30Spo, txtTaxDvd25Spo, txtTaxDvd23Spo,
+                       txtTaxDvd20Spo, txtTaxDvd15Spo, txtTaxDvd125Spo, txtTaxDvd115Spo, txtTaxDvd10Spo, txtTaxDvd3Spo, txtTaxDvd1_5Spo,
+                       txtTaxDvdNoCrdSpo, txtTaxTotalDvdSpo, txtTaxCrdDvdSpo, txtNetTaxSpo, txtFirstPinSpo, txtSecPinSpo}
+        iFld = taxPayerInc
+    End Sub
+
+    Private Sub LoadData()
+        ' PND424 -> สรุป (คอลัมน์ตามลำดับช่อง 0..33 ของ AddcolTB424; ฝั่งคู่สมรสต่อท้าย Spo)
+        Dim db As New SQLiteDatabase(Flag.DBPath)
+        Dim dt As DataTable = db.GetDataTable("select * from PND424")
+        Dim col() As String = {"Inc50", "Inc30", "Inc25", "Inc23", "Inc20", "Inc15", "Inc125", "Inc115", "Inc10", "Inc3", "Inc1_5",
+                               "IncNCr", "TotInc", "65Amt", "Tot", "IncCr", "65AmtCr", "TotCr", "TotNet", "Wth50", "Wth30", "Wth25",
+                               "Wth23", "Wth20", "Wth15", "Wth125", "Wth115", "Wth10", "Wth3", "Wth1_5", "WthNCr", "TotWth", "WthCr", "WthNet"}
+        If dt.Rows.Count = 0 Then Exit Sub
+        For i As Integer = 0 To 33
+            taxPayerInc(i).Text = Util.ChkNull(dt.Rows(0)("f424_" & col(i)))
+            taxPayerSpo(i).Text = Util.ChkNull(dt.Rows(0)("f424_" & col(i) & "Spo"))
+            If taxPayerInc(i).Text <> "" Then taxPayerInc(i).SetFormat()
+            If taxPayerSpo(i).Text <> "" Then taxPayerSpo(i).SetFormat()
+        Next
+        For Each side As Object() In {taxPayerInc, taxPayerSpo}
+            dt = db.GetDataTable("select f434_Nid from PND434_DET where PAY_TYPE = '" & IIf(side Is taxPayerInc, "0", "1") & "'")
+            If dt.Rows.Count > 0 Then side(34).Text = Util.ChkNull(dt.Rows(0)(0)) : side(35).Text = side(34).Text
+        Next
+    End Sub
+
     Private Sub setValue()
         ' The second-to-last row holds the sheet data; exactly two rows clears the sheet instead.
         Dim Row As Integer = dT.Rows.Count - 2

@@ -50,6 +50,21 @@ Partial Public Class FrmC8LTFRMF
         Me.ITextSumTaxSpo.Visible = False
 
     End Sub
+
+    Private Sub FrmC8LTFRMF_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        ' ฝั่งคู่สมรสเฉพาะเมื่อรวมคำนวณภาษี (1, 3, 7); RMF/LTF ตามที่เลือกในขั้นที่ 2; ช่อง 65 ปีตามอายุ
+        If Flag.SpoIncomeType = 1 Or Flag.SpoIncomeType = 3 Or Flag.SpoIncomeType = 7 Then
+            EnableWife()
+        Else
+            DisableWife()
+        End If
+        PanelRMF.Visible = Flag.RMF
+        PanelLTF.Visible = Flag.LTF
+        iText65.Enabled = Flag.IncAgeOver
+        iText65L.Enabled = Flag.IncAgeOver
+        iText65Spo.Enabled = Flag.SpoAgeOver
+        iText65SpoL.Enabled = Flag.SpoAgeOver
+    End Sub
     ''' <summary>
     ''' Fills the form from table LTFRMF. Afterwards it sets the four over-65 amount columns to null
     ''' in every row of that table.

@@ -423,7 +423,7 @@ Partial Public Class FrmC8LTFRMF
     Private Sub ITextCurrency3_KeyUp(sender As Object, e As KeyEventArgs) Handles ITextCurrency3.KeyUp
     End Sub
 
-    Private Sub ITextCurrency3_handle()
+    Private Sub ITextCurrency3_handle() Handles ITextCurrency3.Leave
         ' Passing False skips the required-field check and always takes the recalculation path.
         ITextCurrency3_Leave(False)
     End Sub
@@ -477,7 +477,7 @@ Partial Public Class FrmC8LTFRMF
 
     End Sub
 
-    Private Sub iText65_Leave()
+    Private Sub iText65_Leave() Handles iText65.Leave
         Dim _Db As New SQLiteDatabase("Config.ini")
         _Db.SQLiteDatabase(DBPath)
         ' Stored over-65 amounts are cleared for every row before ChkOver65 and DiffAf65 run.
@@ -524,7 +524,7 @@ Partial Public Class FrmC8LTFRMF
 
     End Sub
 
-    Private Sub ITextCurrency4_handle()
+    Private Sub ITextCurrency4_handle() Handles ITextCurrency4.Leave
         ITextCurrency4_Leave(False)
     End Sub
     Private Sub ITextCurrency4_Leave(Optional check As Boolean = False)
@@ -568,17 +568,15 @@ Partial Public Class FrmC8LTFRMF
                 Exit Sub
             End If
             Call SumTaxSpo()
-            ' For the spouse, ErrPage is set to True only when an amount is present and both
-            ' checks pass.
-            ErrPage = True
         End If
+        ErrPage = True
 
     End Sub
     Private Sub iText65Spo_GotFocus(sender As Object, e As EventArgs) Handles iText65Spo.GotFocus
 
     End Sub
 
-    Private Sub iText65Spo_Leave()
+    Private Sub iText65Spo_Leave() Handles iText65Spo.Leave
         Dim _Db As New SQLiteDatabase("Config.ini")
         _Db.SQLiteDatabase(DBPath)
         ' Only the spouse's over-65 columns are cleared here, again for every row.

@@ -148,7 +148,7 @@ Partial Public Class FrmC8LTFRMF
         ITextTax2Spo_Leave(False)
     End Sub
     Private Sub ITextTax2Spo_Leave(Optional ByVal check As Boolean = False)
-        ' Trim means a whitespace-only amount skips all checks and leaves ErrPage unchanged.
+        ' Trim means a whitespace-only amount skips all checks.
         If Trim(ITextCurrency27.Text) <> "" Then
             ' The tax field is required only when check is True. It may never exceed the fund
             ' amount, and an amount larger than the fund is cleared.
@@ -164,8 +164,8 @@ Partial Public Class FrmC8LTFRMF
                 Exit Sub
             End If
             SumTaxSpo()
-            ErrPage = True
         End If
+        ErrPage = True
     End Sub
     Private Sub ITextCurrency25_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles ITextCurrency25.KeyPress
         ITextCurrency21.Text = ""
@@ -227,8 +227,8 @@ Partial Public Class FrmC8LTFRMF
                 Exit Sub
             End If
             SumTax()
-            ErrPage = True
         End If
+        ErrPage = True
     End Sub
     Private Sub ITextCurrency2_TextChanged(sender As Object, e As EventArgs) Handles ITextCurrency2.TextChanged
         ' TextChanged fires on each keystroke, so the moment the amount becomes zero or empty, the
@@ -346,6 +346,7 @@ Partial Public Class FrmC8LTFRMF
     Private Sub ChkOver65(ByVal sender As String)
         Dim amt65L As Double
         Dim amt65 As Double = 0
+        ErrPage = True
         If iText65.Text <> "" And iText65.ValueDbl > 0 Then
             amt65 = iText65.ValueDbl
             If amt65 > ITextCurrency9.ValueDbl Then
@@ -383,6 +384,7 @@ Partial Public Class FrmC8LTFRMF
     Private Sub ChkOver65Spo(ByVal sender As String)
         Dim amt65L As Double
         Dim amt65 As Double = 0
+        ErrPage = True
         If iText65Spo.Text <> "" And iText65Spo.ValueDbl > 0 Then
             amt65 = iText65Spo.ValueDbl
             If amt65 > ITextCurrency10.ValueDbl Then

@@ -37,8 +37,9 @@ Namespace DB
             Return dt
         End Function
 
-        Public Function ExecuteNonQuery(ByVal sql As String) As Integer
+        Public Function ExecuteNonQuery(ByVal sql As String, ByVal ParamArray args() As Object) As Integer
             Using cnn As SqliteConnection = Open(), cmd As New SqliteCommand(sql, cnn)
+                For i As Integer = 0 To args.Length - 1 : cmd.Parameters.AddWithValue("@p" & i, args(i)) : Next
                 Return cmd.ExecuteNonQuery()
             End Using
         End Function
