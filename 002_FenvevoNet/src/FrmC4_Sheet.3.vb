@@ -528,6 +528,7 @@ Partial Public Class FrmC4_Sheet
             fldControl.Text = ""
         Next
         txtRemark.Text = ""
+        cbDivStock.SelectedIndex = 0
     End Sub
 
     Private Sub btClear_Click(sender As Object, e As EventArgs) Handles btClear.Click
