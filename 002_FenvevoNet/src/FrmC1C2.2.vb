@@ -82,10 +82,27 @@ Partial Public Class FrmC1C2
 
     Private Sub Frm_40C1C2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         InitializeComponent()
+        fldToArr()
 
         ' Saved values are loaded only in edit mode. Otherwise the form opens with the designer's
         ' empty fields.
         If Flag.Edit Then SetValueFld()
+    End Sub
+
+    ''' <summary>
+    ''' Each time the page comes to the front it takes the step 1 and 2 choices again: which of
+    ''' 40(1)/40(2) is ticked, the spouse's income type, the exemptions, and the attachment's total.
+    ''' </summary>
+    Private Sub FrmC1C2_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        uC1 = Flag.Income_1
+        uC2 = Flag.Income_2
+        getSpoIncomeType = Flag.SpoIncomeType
+        getUserDetail()
+        chkBasicInc()
+        SettingExpSaving()
+        SelectDataAttach()
+        GoAttach(txtSaIncomeInc.Name)
+        TimerAct.Enabled = True
     End Sub
 
     Private Sub FrmC1C2_Resize(sender As Object, e As EventArgs) Handles Me.Resize
@@ -220,19 +237,19 @@ Partial Public Class FrmC1C2
 
         ' The extension switches are applied after loading. This blanks the stored amounts for
         ' extensions that are turned off, whatever the database holds.
-        _Find = (From Ext In Flag.ExListAll Where Ext.Exten = "ExC1").FirstOrDefault
+        _Find = (From Ext In Flag.ExListAll Where Ext.ChkBoxNM = "ChkC2").FirstOrDefault
         If Not _Find.Status Then
             txtGBKInc.Text = ""
             txtGBKSpo.Text = ""
         End If
 
-        _Find = (From Ext In Flag.ExListAll Where Ext.Exten = "ExC2").FirstOrDefault
+        _Find = (From Ext In Flag.ExListAll Where Ext.ChkBoxNM = "ChkC3").FirstOrDefault
         If Not _Find.Status Then
             txtTeachInc.Text = ""
             txtTeachSpo.Text = ""
         End If
 
-        _Find = (From Ext In Flag.ExListAll Where Ext.Exten = "ExC3").FirstOrDefault
+        _Find = (From Ext In Flag.ExListAll Where Ext.ChkBoxNM = "ChkC4").FirstOrDefault
         If Not _Find.Status Then
             txtLaborLawInc.Text = ""
             txtLaborLawSpo.Text = ""
