@@ -482,9 +482,10 @@ Partial Public Class FrmC4_Sheet
 
     Private Sub btSave_Click(sender As Object, e As EventArgs) Handles btSave.Click
         Dim db As New SQLiteDatabase(Flag.DBPath)
-        Dim rec As New Generic.Dictionary(Of String, String)
         Dim col() As String = {"f434_Nid", "f434_Rate50", "f434_Rate30", "f434_Rate25", "f434_Rate23", "f434_Rate20", "f434_Rate15",
-                               "f434_Rate125", "f434_Rate115", "f434_Rate10", "f434_Rate3", "f434_Rate1_5", "f434_RateExc", "f434_NonCr"}
+                               "f434_Rate125", "f434_Rate115", "f434_Rate10", "f434_Rate3", "f434_Rate1_5", "f434_RateExc", "f434_NonCr",
+                               "f434_Tot", "f434_Wth", "f434_Remark", "f434_StockType", "f434_StockList", "PAY_TYPE", "Nid", "f434_No"}
+        Dim val As New List(Of Object) From {txtPin.Text}
         Dim tot As Decimal = 0
         If txtPin.Text = Flag.Nid Then
             Msg.Show("E0299", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
@@ -494,29 +495,23 @@ Partial Public Class FrmC4_Sheet
         ' รวม = เงินปันผลทุกอัตรา + ไม่ได้รับเครดิตภาษี (ไม่รวมยกเว้นภาษี); ภาษีหัก ณ ที่จ่ายร้อยละ 10 ของรวม
         For i As Integer = 1 To 13
             If i <> 12 Then tot = tot + Fld(i).ValueDec
+            val.Add(If(Fld(i).Text <> "", CObj(Fld(i).ValueDbl), DBNull.Value))
         Next
         If tot + Fld(12).ValueDec = 0 Then
             Msg.Show("E0337", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
             Exit Sub
         End If
+        val.AddRange({tot, Math.Round(tot * 0.1D, 2), txtRemark.Text, f434_StockType, IIf(f434_StockType = "1", f434_StockList, ""), PAY_TYPE, tmpNIDTIN})
         If CurSelctRowIndex >= 0 Then
-            rec.Add("f434_No", strTDcm(dT.Rows(CurSelctRowIndex).Item(0)))
-            db.ExecuteNonQuery("delete from PND434_DET where f434_No = @p0 and PAY_TYPE = @p1 and Nid = @p2", CInt(rec("f434_No")), PAY_TYPE, tmpNIDTIN)
+            ' แก้ไขแถวเดิม (ตำแหน่งในตารางคงเดิม)
+            val.Add(CInt(strTDcm(dT.Rows(CurSelctRowIndex).Item(0))))
+            db.ExecuteNonQuery("update PND434_DET set " & String.Join(", ", col.Take(19).Select(Function(c, i) c & " = @p" & i)) &
+                               " where PAY_TYPE = @p19 and Nid = @p20 and f434_No = @p21", val.ToArray())
         Else
-            rec.Add("f434_No", strTDcm(db.GetDataTable("select max(f434_No) from PND434_DET").Rows(0)(0)) + 1)
+            val.Add(CInt(strTDcm(db.GetDataTable("select max(f434_No) from PND434_DET").Rows(0)(0))) + 1)
+            db.ExecuteNonQuery("insert into PND434_DET (" & String.Join(", ", col) & ") values (" &
+                               String.Join(", ", col.Select(Function(c, i) "@p" & i)) & ")", val.ToArray())
         End If
-        rec.Add(col(0), txtPin.Text)
-        For i As Integer = 1 To 13
-            If Fld(i).Text <> "" Then rec.Add(col(i), Fld(i).ValueDbl)
-        Next
-        rec.Add("f434_Tot", tot)
-        rec.Add("f434_Wth", Math.Round(tot * 0.1D, 2))
-        rec.Add("f434_Remark", txtRemark.Text)
-        rec.Add("PAY_TYPE", PAY_TYPE)
-        rec.Add("Nid", tmpNIDTIN)
-        rec.Add("f434_StockType", f434_StockType)
-        rec.Add("f434_StockList", IIf(f434_StockType = "1", f434_StockList, ""))
-        db.Insert("PND434_DET", rec)
         btCancle_Click(sender, e)
         dbToGrid()
         Row100()
@@ -538,7 +533,7 @@ Partial Public Class FrmC4_Sheet
     Protected Overrides Sub OnEnabledChanged(ByVal e As System.EventArgs)
         MyBase.OnEnabledChanged(e)
         ' ปิดฟอร์ม = ล้างข้อมูลทั้งหน้า (กระดาษทำการและสรุปของทั้งสองฝ่าย)
-        If Not Me.Enabled Then
+        If Not Me.Enabled And Not Material.Design.ToggledByDialog() Then
             Dim db As New SQLiteDatabase(Flag.DBPath)
             db.ExecuteNonQuery("delete from PND434_DET")
             db.ExecuteNonQuery("delete from PND424")
