@@ -136,9 +136,8 @@ Partial Public Class FrmC42
                 Else
                     SumF1.txtP2Total.Text = IIf(SumTextLength > 0, CurFormat(SumValueDec), "")
                 End If
-            ' Everything not matched above is handled as withholding. Its combined taxpayer and
-            ' spouse total is pushed to the property detail, overwriting whatever the other
-            ' section pushed last.
+            ' Everything not matched above is handled as withholding. The withholding of both
+            ' sections is pushed to the property detail.
             Case Else
                 If sender.Tag = "Inc" Then
                     SumF1.txtP1With.Text = IIf(SumTextLength > 0, CurFormat(SumValueDec), "")
@@ -146,7 +145,7 @@ Partial Public Class FrmC42
                     SumF1.txtP2With.Text = IIf(SumTextLength > 0, CurFormat(SumValueDec), "")
                 End If
 
-                Dim t2 As Decimal = SumF1.txtP1With.ValueDec + SumF1.txtP2With.ValueDec
+                Dim t2 As Decimal = WithSum()
                 iCPropertyDetail._SumTax = t2
 
         End Select
@@ -201,7 +200,7 @@ Partial Public Class FrmC42
                 Else
                     SumF2.txtP2With.Text = IIf(SumTextLength > 0, CurFormat(SumValueDec), "")
                 End If
-                Dim t2 As Decimal = SumF2.txtP1With.ValueDec + SumF2.txtP2With.ValueDec
+                Dim t2 As Decimal = WithSum()
                 iCPropertyDetail._SumTax = t2
 
         End Select
@@ -289,9 +288,9 @@ Partial Public Class FrmC42
             End If
             If F1_Text_Length > 0 Then
                 Spo_F1_With = False
-                ' E1135 is raised when the property detail's tax total is more than this section's
-                ' combined withholding, and only while its checkbox is ticked.
-                If iCPropertyDetail.SumTax > (SumF1.txtP1With.ValueDec + SumF1.txtP2With.ValueDec) And iCPropertyDetail.ChkBoxState.Checked = True Then
+                ' E1135 is raised when the property detail's tax total is more than the withholding
+                ' of both sections, and only while its checkbox is ticked.
+                If iCPropertyDetail.SumTax > WithSum() And iCPropertyDetail.ChkBoxState.Checked = True Then
                     Msg.Show("E1135", "ของผู้มีเงินได้", "ข้อความปฏิเสธ") : Return False
                 End If
             End If
@@ -319,7 +318,7 @@ Partial Public Class FrmC42
 
             If F2_Text_Length > 0 Then
                 Spo_F2_With = False
-                If iCPropertyDetail.SumTax > (SumF2.txtP1With.ValueDec + SumF2.txtP2With.ValueDec) And iCPropertyDetail.ChkBoxState.Checked = True Then
+                If iCPropertyDetail.SumTax > WithSum() And iCPropertyDetail.ChkBoxState.Checked = True Then
                     Msg.Show("E1135", "ของผู้มีเงินได้", "ข้อความปฏิเสธ") : Return False
                 End If
             End If
@@ -381,6 +380,16 @@ Partial Public Class FrmC42
 
     End Sub
 
+
+    ''' <summary>
+    ''' Withholding on the transfers of both sections (taxpayer and spouse); the listed properties'
+    ''' withholding may not exceed it.
+    ''' </summary>
+    Private Function WithSum() As Decimal
+        For Each s In {SumF1, SumF2}
+            If s IsNot Nothing Then WithSum += s.txtP1With.ValueDec + s.txtP2With.ValueDec
+        Next
+    End Function
 
     Public Function TaxOnLostFocus(t As iText) As Object
         Dim Sender As Object
@@ -605,7 +614,7 @@ Partial Public Class FrmC42
             LoadDataUCF2()
             ' Seeds the property detail's tax total from the saved F2 withholding, because no
             ' change event has fired yet to set it.
-            iCPropertyDetail._SumTax = SumF2.txtP1With.ValueDec + SumF2.txtP2With.ValueDec
+            iCPropertyDetail._SumTax = WithSum()
         End If
 
     End Function

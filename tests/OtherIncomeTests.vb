@@ -1,0 +1,214 @@
+Imports Fenvevo.Net
+Imports Material.DB
+
+''' <summary>Step 3, last pages: RMF/LTF sales (FrmC8LTFRMF), real-estate sales (FrmC9), gifts (FrmC42), income taxed separately (FrmCOtherIncWithOutTax).</summary>
+Public Class OtherIncomeTests
+    Private Shared Function Rows(ByVal sql As String) As DataTable
+        Return New SQLiteDatabase(Flag.DBPath).GetDataTable(sql)
+    End Function
+
+    Private Shared Sub Fill(ByVal box As Control, ByVal text As String)
+        Enter(box)
+        TypeText(box, text)
+        Leave(box)
+    End Sub
+
+    Private Shared Sub Start(ByVal spoIncomeType As Integer, ParamArray entries As String())
+        UseFreshDatabase()
+        Flag.inc._id = "1101700203450"
+        Flag.inc._ageOver = False
+        Flag.spo._id = If(spoIncomeType = 0, "", "3101700203456")
+        Flag.spo._incomeType = spoIncomeType
+        Flag.spo._ageOver = False
+        Flag.InDisc = 0
+        Flag.NaviMenu = New List(Of iControlNavi.Navi)
+        For Each entry In entries
+            Dim part = entry.Split(":"c)
+            Flag.NaviMenu.Add(New iControlNavi.Navi With {.FormName = part(0), .index = CInt(part(1)), .Status = True})
+        Next
+    End Sub
+
+    Private Shared Function Values(ByVal sql As String) As String()
+        Return Rows(sql).Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub RmfSaleSavesTheLtfRmfRow()
+        Start(0, "FrmC8LTFRMF:11")
+        Flag.RMF = True
+        Flag.LTF = False
+        Using frm As New FrmC8LTFRMF()
+            frm.Show()
+            CallPrivate(frm, "FrmC8LTFRMF_Activated", frm, EventArgs.Empty)
+            Assert.False(frm.ITextCurrency2.Visible)
+            Assert.False(frm.PanelLTF.Visible)
+            Answering(DialogResult.OK, Sub()
+                                           Fill(frm.ITextCurrency1, "200000")
+                                           Fill(frm.ITextCurrency3, "150000")
+                                           Assert.Equal("50,000.00", frm.ITextCurrency5.Text)
+                                           Fill(frm.ITextCurrency7, "30000")
+                                           Fill(frm.ITextCurrency9, "20000")
+                                           Fill(frm.ITextTax1, "1000")
+                                           Fill(frm.ITextPinRMF, "0105556000122")
+                                           Assert.True(frm.ValueValidating())
+                                       End Sub)
+            Assert.Empty(Messages)
+            Assert.Equal("20,000.00", frm.iTextAf65.Text)
+        End Using
+        Assert.Equal({"1101700203450", "200000", "1000", "150000", "50000", "30000", "20000", "0105556000122"},
+                     Values("select Nid, f408R_Inc, f408R_Wth, f408R_ExpWth, f408R_Diff, f408R_Exc, f408R_NoExc, f408R_Nid from LTFRMF"))
+        Assert.True(Flag.NaviMenu(0).Complete)
+    End Sub
+
+    <Fact>
+    Public Sub RmfSpouseSideOnlyWhenFiledJointlyAndSplitMustMatchTheGain()
+        Start(1, "FrmC8LTFRMF:11")
+        Flag.RMF = True
+        Flag.LTF = False
+        Using frm As New FrmC8LTFRMF()
+            frm.Show()
+            CallPrivate(frm, "FrmC8LTFRMF_Activated", frm, EventArgs.Empty)
+            Assert.True(frm.ITextCurrency2.Visible)
+            Answering(DialogResult.OK, Sub()
+                                           Fill(frm.ITextCurrency1, "200000")
+                                           Fill(frm.ITextCurrency3, "150000")
+                                           Fill(frm.ITextCurrency7, "30000")
+                                           Fill(frm.ITextCurrency9, "10000")
+                                       End Sub)
+            Assert.Contains(Messages, Function(m) m.StartsWith("E0074"))
+            Assert.Equal("", frm.ITextCurrency9.Text)
+            Messages.Clear()
+            ' the taxpayer's sale alone passes with the spouse side empty
+            Answering(DialogResult.OK, Sub()
+                                           Fill(frm.ITextCurrency9, "20000")
+                                           Fill(frm.ITextTax1, "1000")
+                                           Fill(frm.ITextPinRMF, "0105556000122")
+                                           Assert.True(frm.ValueValidating())
+                                       End Sub)
+            Assert.Empty(Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LandSaleSavesPND409()
+        Start(0, "FrmC9:10")
+        Using frm As New FrmC9()
+            frm.Show()
+            Dim sale = frm.MainLayoutPanel.Controls.OfType(Of iUC9x)().Single()
+            Answering(DialogResult.OK, Sub()
+                                           Fill(sale.txtIncome, "1000000")
+                                           Fill(sale.txtExp, "200000")
+                                           Fill(sale.txtYearInc, "4")
+                                           Fill(sale.txtWth, "10000")
+                                           Assert.True(frm.ValueValidating())
+                                       End Sub)
+            Assert.Empty(Messages)
+            ' 800,000 over 4 years: (200,000 - 150,000) x 5 % + 7,500 = 10,000 a year, 40,000 in all
+            Assert.Equal("40,000.00", sale.txtTaxInc.Text)
+            Assert.Equal("30,000.00", sale.txtNetInc.Text)
+        End Using
+        Assert.Equal({"1000000", "200000", "40000", "10000", "30000"},
+                     Values("select f409_BfInc, f409_Exp, f409_Tax, f409_Wth, f409_NetTax from PND409_DET"))
+        Assert.Equal({"T900", "30000", "0"}, Values("select f409_No, f409_TotNet, f409_StatusNet from PND409_MAS"))
+        Assert.True(Flag.NaviMenu(0).Complete)
+    End Sub
+
+    <Fact>
+    Public Sub LandSaleWithoutYearsIsRefused()
+        Start(0, "FrmC9:10")
+        Using frm As New FrmC9()
+            frm.Show()
+            Dim sale = frm.MainLayoutPanel.Controls.OfType(Of iUC9x)().Single()
+            Answering(DialogResult.OK, Sub()
+                                           Fill(sale.txtIncome, "1000000")
+                                           Fill(sale.txtExp, "200000")
+                                           Fill(sale.txtWth, "10000")
+                                           Assert.False(frm.ValueValidating())
+                                       End Sub)
+            Assert.Contains(Messages, Function(m) m.StartsWith("E0071"))
+        End Using
+        Assert.Equal(0, Rows("select * from PND409_DET").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub GiftsFromParentsSaveIncomeC42AndTheProperty()
+        Start(0, "FrmC42:14", "FrmC42:15")
+        Using frm As New FrmC42()
+            frm.Show()
+            CallPrivate(frm, "LoadData")
+            Dim f1 = frm.MainLayoutPanel.Controls.OfType(Of iControlOtherIncomeN1)().Where(Function(c) CStr(c.Tag) = "F1").ToList()
+            Dim f2 = frm.MainLayoutPanel.Controls.OfType(Of iControlOtherIncomeN1)().Where(Function(c) CStr(c.Tag) = "F2").ToList()
+            Dim prop = frm.MainLayoutPanel.Controls.OfType(Of iControlPropertyDetail)().Single()
+            Answering(DialogResult.OK, Sub()
+                                           ' land from a parent, the part above the exemption, added to other income
+                                           Fill(f1(0).txtP1, "25000000")
+                                           Fill(f1(0).txtP1With, "250000")
+                                           ' support from a parent, the part above the exemption, taxed at 5 %
+                                           Fill(f2(1).txtP1, "2000000")
+                                       End Sub)
+            Assert.Empty(Messages)
+            Assert.Equal("100,000.00", f2(1).txtP1Tax.Text)
+            Answering(DialogResult.OK, Sub()
+                                           ' ticking the property list (its handler runs on MouseDown, before the tick)
+                                           CallPrivate(prop, "ChkBX_CheckedChanged", prop.ChkBoxState, EventArgs.Empty)
+                                           prop.ChkBoxState.Checked = True
+                                           Fill(prop.txtTranDate, "01062560")
+                                           Fill(prop.txtRecNo, "123")
+                                           Fill(prop.txtRecDate, "01062560")
+                                           Fill(prop.txtDeedNo, "4567")
+                                           Fill(prop.txtDeedPos, "12")
+                                           Fill(prop.txtTranDetail, "ที่ดิน")
+                                           Fill(prop.txtESTCost, "25000000")
+                                           Fill(prop.txtWthTax, "250000")
+                                           prop.ChkBox2.Checked = True
+                                           Click(prop.btn_add)
+                                           Assert.Equal("OK", frm.ToString())
+                                       End Sub)
+            Assert.Empty(Messages)
+        End Using
+        Assert.Equal({"25000000", "250000", "25000000", "2000000", "100000"},
+                     Values("select InclIncomeInc26, InclWithInc26, InclIncomeIncSum, exclIncomeInc27, exclTaxIncSum from IncomeC42"))
+        Assert.Equal({"4567", "25000000", "250000"}, Values("select deed_no, est_cost, wth_tax from Property_Detail"))
+        Assert.True(Flag.NaviMenu.All(Function(n) n.Complete))
+    End Sub
+
+    <Fact>
+    Public Sub GiftWithoutWithholdingIsRefused()
+        Start(0, "FrmC42:14")
+        Using frm As New FrmC42()
+            frm.Show()
+            CallPrivate(frm, "LoadData")
+            Dim f1 = frm.MainLayoutPanel.Controls.OfType(Of iControlOtherIncomeN1)().Where(Function(c) CStr(c.Tag) = "F1").ToList()
+            Answering(DialogResult.OK, Sub()
+                                           Fill(f1(0).txtP1, "25000000")
+                                           Assert.Equal("", frm.ToString())
+                                       End Sub)
+            Assert.Contains(Messages, Function(m) m.StartsWith("E0054"))
+        End Using
+        Assert.Equal(0, Rows("select * from IncomeC42").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub IncomeTaxedSeparatelySavesIncomeC42Other()
+        Start(0, "FrmCOtherIncWithOutTax:16")
+        Call New SQLiteDatabase(Flag.DBPath).ExecuteNonQuery("insert into IncomeSelect(fp2_Inc16) values('1')")
+        Using frm As New FrmCOtherIncWithOutTax()
+            frm.Show()
+            CallPrivate(frm, "LoadData")
+            Dim sum = frm.MainLayoutPanel.Controls.OfType(Of iControlOtherIncomeN1)().Single()
+            Assert.False(sum.txtP2.Visible)
+            Answering(DialogResult.OK, Sub()
+                                           Fill(sum.txtP1, "0")
+                                       End Sub)
+            Assert.Contains(Messages, Function(m) m.StartsWith("E0172"))
+            Messages.Clear()
+            Answering(DialogResult.OK, Sub()
+                                           Fill(sum.txtP1, "300000")
+                                           Assert.Equal("OK", frm.ToString())
+                                       End Sub)
+            Assert.Empty(Messages)
+        End Using
+        Assert.Equal({"300000", ""}, Values("select IncomeInc26, IncomeSpo26 from IncomeC42Other"))
+        Assert.True(Flag.NaviMenu(0).Complete)
+    End Sub
+End Class
