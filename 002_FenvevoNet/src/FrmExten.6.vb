@@ -55,12 +55,20 @@ Partial Public Class FrmExten
 
     ''' <summary>
     ''' The page is built here on every arrival: the amounts the rules compare against, one row per
-    ''' ticked deduction (rows built before are put back in the same order), the account report
+    ''' ticked deduction (rows built before are kept with what was typed), the account report
     ''' for "0992" filers, and the total row tSum last.
     ''' </summary>
     Private Sub FrmExten_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         SelectData()
         SelectDataAttach()
+        ' The rows raise ValueChange (SumExp) while their saved amounts are filled in, so the
+        ' total row has to exist before them.
+        If tSum Is Nothing Then
+            tSum = New iControlExtenSimple(New ExtenClass With {.Text = "รวมรายการลดหย่อน"})
+            tSum.fixValue = True
+            tSum.TextReadOnly = True
+            tSum.VisibleMenu = True
+        End If
         Dim SpoVisible As Boolean = Flag.SpoIncomeType = "1" Or Flag.SpoIncomeType = "3"
         CreateObjExtenSimple(T0L, "T0", False)
         CreateObjExtenChild7(T1L, "T1", False)
@@ -82,14 +90,9 @@ Partial Public Class FrmExten
             Acc = Nothing
         End If
 
-        If tSum Is Nothing Then
-            tSum = New iControlExtenSimple(New ExtenClass With {.Text = "รวมรายการลดหย่อน"})
-            tSum.fixValue = True
-            tSum.TextReadOnly = True
-            tSum.VisibleMenu = True
-        End If
         tSum.VisibleAllTxtF2 = SpoVisible Or Flag.SpoIncomeType = "7"
         MainLayoutPanel.Controls.Add(tSum)
+        MainLayoutPanel.Controls.SetChildIndex(tSum, MainLayoutPanel.Controls.Count - 1)
         inx_ictrl_acc = If(Acc Is Nothing, -1, MainLayoutPanel.Controls.IndexOf(Acc))
         SumExp()
     End Sub
