@@ -48,13 +48,16 @@ Partial Public Class iControl1
 
         Transform()
 
-        ' Code "8" takes typed rates, so a key press stops the rate timers. "Non" wires no rate
-        ' handlers, and other codes react to list selection.
+        ' Code "8" takes typed rates, so a key press stops the rate timers and leaving a box
+        ' applies a rate not yet applied. "Non" wires no rate handlers, and other codes react to
+        ' list selection.
         If SFCode = "8" Then
             AddHandler ComboRateInc.KeyPress, AddressOf TimerRate1.Stop
             AddHandler ComboRateSpo.KeyPress, AddressOf TimerRate2.Stop
             AddHandler ComboRateInc.KeyUp, AddressOf Rate_KeyUp
             AddHandler ComboRateSpo.KeyUp, AddressOf Rate_KeyUp
+            AddHandler ComboRateInc.Leave, Sub() If ComboRateInc.ToDbl <> Data.Inc.d_percent Then TimerRate1_Tick(Nothing, Nothing)
+            AddHandler ComboRateSpo.Leave, Sub() If ComboRateSpo.ToDbl <> Data.Spo.d_percent Then TimerRate2_Tick(Nothing, Nothing)
         ElseIf SFCode = "Non" Then
             Console.WriteLine("SFCode Is Non")
         Else
@@ -92,6 +95,7 @@ Partial Public Class iControl1
         AddHandler txtIncomeInc.TextChanged, AddressOf ThinkTolalOne
         AddHandler txtIncomeSpo.TextChanged, AddressOf ThinkTolalOne
         AddHandler txtWth.Leave, AddressOf ThinkAveragWth
+        AddHandler txtIncome.Leave, AddressOf ThinkAverageIncome
     End Sub
 
 
