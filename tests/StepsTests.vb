@@ -92,6 +92,8 @@ Public Class StepsTests
             Assert.Equal({"1", "1", "0", "1"}, chosen.Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray())
             Assert.Equal({"FrmC1C2", "FrmC1C2", "FrmC8"}, Flag.NaviMenu.Where(Function(n) n.Status).OrderBy(Function(n) n.index).Select(Function(n) n.FormName).ToArray())
             Assert.Contains(Flag.ExList, Function(x) x.EFlag AndAlso x.CodeID = frm.ChkE25.CodeID)
+            Assert.Contains(Flag.ExList, Function(x) x.EFlag AndAlso x.CodeID = "EmtSpo")
+
 
             ' Unticking 40(8) later removes its rows.
             Call New SQLiteDatabase(Flag.DBPath).ExecuteNonQuery("insert into IncomeObj(ObjID, CodeInc) values('1', '801')")

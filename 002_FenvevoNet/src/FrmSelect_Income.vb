@@ -116,9 +116,12 @@ Partial Public Class FrmSelect_Income
 
         End If
 
+        ' The hidden spouse-allowance box goes with a spouse without income.
+        ChkE15.Checked = (Flag.SpoIncomeType = 6)
         ' This rebuilds Flag.NaviMenu and Flag.ExList from the current ticks. The checks below
         ' read NaviMenu, so it must run first.
         SettingObject()
+
 
         Dim qry = From ii In Flag.NaviMenu Where ii.Status
 
