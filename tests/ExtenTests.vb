@@ -113,8 +113,9 @@ Public Class ExtenTests
 
     <Fact>
     Public Sub Step4AddsTheAccountReportForA0992FilerAndSavesIt()
-        MarriedSalaryFiler(Sub(p) Exit Sub)
+        MarriedSalaryFiler(Sub(p) Flag.spo = New Spo())
         Flag.inc = New Inc With {._id = "0992000012345", ._status = 4, ._sendType = 1}
+
         Flag.spo = New Spo()
         Using frm = OpenExten()
             Dim panel = frm.MainLayoutPanel.Controls
