@@ -8,7 +8,6 @@ Partial Public Class FrmCalTax91
     Private Sub FrmCalTax91_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
         Panel1.Location = New Point(3, 3)
         FrmMain.IncomeMenuVisible(False, 0)
-        Me.Dock = System.Windows.Forms.DockStyle.Top
         MainLayoutPanel.Location = New Point(MainLayoutPanel.Location.X, Me.AutoScrollPosition.Y)
 
         ' When the spouse panel is hidden, its home fields are emptied so SaveData, which writes
