@@ -93,6 +93,7 @@ Partial Public Class FrmExten
         tSum.VisibleAllTxtF2 = SpoVisible Or Flag.SpoIncomeType = "7"
         MainLayoutPanel.Controls.Add(tSum)
         MainLayoutPanel.Controls.SetChildIndex(tSum, MainLayoutPanel.Controls.Count - 1)
+        MainLayoutPanel.Height = tSum.Bottom + tSum.Margin.Bottom
         inx_ictrl_acc = If(Acc Is Nothing, -1, MainLayoutPanel.Controls.IndexOf(Acc))
         SumExp()
     End Sub

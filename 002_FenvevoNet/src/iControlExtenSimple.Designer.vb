@@ -78,7 +78,7 @@ Partial Class iControlExtenSimple
         Me.LbText.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.LbText.Location = New System.Drawing.Point(22, 2)
         Me.LbText.Name = "LbText"
-        Me.LbText.Size = New System.Drawing.Size(435, 16)
+        Me.LbText.Size = New System.Drawing.Size(435, 22)
         Me.LbText.TabIndex = 4
         Me.LbText.Text = "เงินสะสมสำรองเลี้ยงชีพ ส่วนที่เกิน 10000"
         Me.LbText.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
