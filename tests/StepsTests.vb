@@ -72,4 +72,66 @@ Public Class StepsTests
         End Using
         Assert.Equal(0, Rows("select * from FirstPage").Rows.Count)
     End Sub
+    <Fact>
+    Public Sub Step2SavesIncomeSelectAndBuildsTheSubMenu()
+        UseFreshDatabase()
+        Flag.spo._incomeType = 6
+        Dim passed As Boolean
+        Using frm As New FrmSelect_Income()
+            frm.Show()
+            Answering(DialogResult.OK, Sub()
+                                           Click(frm.ChkF1)
+                                           Click(frm.ChkF2)
+                                           Click(frm.ChkF8A)
+                                           Click(frm.ChkE25)
+                                           passed = frm.ValueValidating()
+                                       End Sub)
+            Assert.True(passed, String.Join(" | ", Messages))
+            Dim chosen = Rows("select fp2_Inc1, fp2_Inc2, fp2_Inc3, fp2_Inc8 from IncomeSelect")
+            Assert.Equal(1, chosen.Rows.Count)
+            Assert.Equal({"1", "1", "0", "1"}, chosen.Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray())
+            Assert.Equal({"FrmC1C2", "FrmC1C2", "FrmC8"}, Flag.NaviMenu.Where(Function(n) n.Status).OrderBy(Function(n) n.index).Select(Function(n) n.FormName).ToArray())
+            Assert.Contains(Flag.ExList, Function(x) x.EFlag AndAlso x.CodeID = frm.ChkE25.CodeID)
+
+            ' Unticking 40(8) later removes its rows.
+            Call New SQLiteDatabase(Flag.DBPath).ExecuteNonQuery("insert into IncomeObj(ObjID, CodeInc) values('1', '801')")
+            Answering(DialogResult.OK, Sub()
+                                           Click(frm.ChkF8A)
+                                           passed = frm.ValueValidating()
+                                       End Sub)
+        End Using
+        Assert.True(passed)
+        Assert.Equal(0, Rows("select * from IncomeObj").Rows.Count)
+    End Sub
+    <Fact>
+    Public Sub PinCheckDigitAndBirthdayAge()
+        Assert.True(Human.ChkNID("1101700203450"))
+        Assert.False(Human.ChkNID("1101700203451"))
+        Assert.False(Human.ChkNID("110170020345"))
+        Assert.Equal(70, Human.BirthdayThinkYear("01/01/2490"))
+        Assert.Equal("EO", Assert.ThrowsAny(Of Exception)(Function() Human.BirthdayThinkYear("01012562")).Message)
+        Assert.Equal("EL!8", Assert.ThrowsAny(Of Exception)(Function() Human.BirthdayThinkYear("0101256")).Message)
+    End Sub
+
+    <Fact>
+    Public Sub StatusTicksAreExclusiveWithinTheirGroup()
+        UseFreshDatabase()
+        Using frm As New FrmUsrDetail()
+            frm.Show()
+            Answering(DialogResult.OK, Sub()
+                                           Click(frm.ChkBoxSend1)
+                                           Click(frm.ChkBoxSubStatInc1)
+                                           Click(frm.ChkBoxSubStatInc3)
+                                       End Sub)
+            Assert.True(frm.ChkBoxStatInc1.Checked)
+            Assert.False(frm.ChkBoxSubStatInc1.Checked)
+            Assert.True(frm.ChkBoxSubStatInc3.Checked)
+            Assert.True(frm.ChkBoxSend1.Checked)
+            Assert.Equal(1.3, Flag.inc._status)
+            Answering(DialogResult.OK, Sub() Click(frm.ChkBoxStatInc2))
+            Assert.False(frm.ChkBoxStatInc1.Checked)
+            Assert.False(frm.ChkBoxSubStatInc3.Checked)
+            Assert.Equal(2.0, Flag.inc._status)
+        End Using
+    End Sub
 End Class
