@@ -1,19 +1,8 @@
 Imports Fenvevo.Net
-Imports Material.DB
 
 ''' <summary>Step 3, 40(3)-40(8): the income pages of FrmAbstract (FrmC3, FrmC4A, FrmC5, FrmC6, FrmC7, FrmC8) and their rows (iControl1).</summary>
 Public Class AbstractPagesTests
     Private Const Payer As String = "0105550000015"
-
-    Private Shared Function Rows(ByVal sql As String) As DataRowCollection
-        Return New SQLiteDatabase(Flag.DBPath).GetDataTable(sql).Rows
-    End Function
-
-    Private Shared Sub Fill(ByVal box As Control, ByVal text As String)
-        Enter(box)
-        TypeText(box, text)
-        Leave(box)
-    End Sub
 
     ''' <summary>Lets the page's timers run, as they do while the user looks at the page.</summary>
     Private Shared Sub Wait(ByVal ms As Integer)
@@ -81,12 +70,12 @@ Public Class AbstractPagesTests
         End Using
         Assert.Empty(Messages)
         Assert.True(Complete("FrmC5"))
-        Dim det = Rows("select * from PND405_DET order by f405_IncCode")
+        Dim det = Rows("select * from PND405_DET order by f405_IncCode").Rows
         Assert.Equal({"511", "512"}, det.Cast(Of DataRow)().Select(Function(r) CStr(r("f405_IncCode"))))
         Assert.Equal({120000.0, 30, 36000, 84000}, {det(0)("f405_BfInc"), det(0)("f405_ExpRate"), det(0)("f405_Exp"), det(0)("f405_Net")}.Select(Function(x) CDbl(x)))
         Assert.Equal({60000.0, 30, 18000, 42000}, {det(1)("f405_BfInc"), det(1)("f405_ExpRate"), det(1)("f405_Exp"), det(1)("f405_Net")}.Select(Function(x) CDbl(x)))
         Assert.Equal(Payer, det(0)("f405_Nid"))
-        Dim mas = Rows("select * from PND405_MAS")
+        Dim mas = Rows("select * from PND405_MAS").Rows
         Assert.Equal({126000.0, 6000}, {CDbl(mas(0)("f405_TotNet")), CDbl(mas(0)("f405_TotWth"))})
     End Sub
 
@@ -112,10 +101,10 @@ Public Class AbstractPagesTests
                                        End Sub)
         End Using
         Assert.True(Complete("FrmC8"))
-        Dim det = Rows("select * from PND408_DET")
+        Dim det = Rows("select * from PND408_DET").Rows
         Assert.Equal("816", det(0)("f408_IncCode"))
         Assert.Equal({500000.0, 300000, 300000, 200000, 0, 1}, {det(0)("f408_BfInc"), det(0)("f408_BfExp"), det(0)("f408_Exp"), det(0)("f408_Net"), det(0)("f408_PayFlag"), det(0)("f408_PayRate")}.Select(Function(x) CDbl(x)))
-        Dim mas = Rows("select * from PND408_MAS")
+        Dim mas = Rows("select * from PND408_MAS").Rows
         Assert.Equal({200000.0, 5000, 200000, 100000, 300000}, {mas(0)("f408_TotNet"), mas(0)("f408_TotWth"), mas(0)("f408_FstYrProd"), mas(0)("f408_SalaryExp"), mas(0)("f408_NetSum")}.Select(Function(x) CDbl(x)))
     End Sub
 
@@ -136,10 +125,10 @@ Public Class AbstractPagesTests
                                            Assert.True(page.ValueValidating())
                                        End Sub)
         End Using
-        Dim det = Rows("select * from PND403_DET where f403_IncCode = '300'")
+        Dim det = Rows("select * from PND403_DET where f403_IncCode = '300'").Rows
         Assert.Equal({300000.0, 50, 100000, 200000}, {det(0)("f403_Tot"), det(0)("f403_ExpRate"), det(0)("f403_Exp"), det(0)("f403_Net")}.Select(Function(x) CDbl(x)))
-        Assert.Equal(1, Rows("select * from PND403_DET where f403_IncCode = '3001'").Count)
-        Dim mas = Rows("select * from PND403_MAS")
+        Assert.Equal(1, Rows("select * from PND403_DET where f403_IncCode = '3001'").Rows.Count)
+        Dim mas = Rows("select * from PND403_MAS").Rows
         Assert.Equal({200000.0, 9000}, {CDbl(mas(0)("f403_TotNet")), CDbl(mas(0)("f403_TotWth"))})
     End Sub
 
@@ -158,9 +147,9 @@ Public Class AbstractPagesTests
                                            Assert.True(page.ValueValidating())
                                        End Sub)
         End Using
-        Dim det = Rows("select * from PND404_DET")
+        Dim det = Rows("select * from PND404_DET").Rows
         Assert.Equal({10000.0, 1500, 10000}, {det(0)("f404_Inc"), det(0)("f404_Wth"), det(0)("f404_Tot")}.Select(Function(x) CDbl(x)))
-        Dim mas = Rows("select * from PND404_MAS")
+        Dim mas = Rows("select * from PND404_MAS").Rows
         Assert.Equal({10000.0, 1500}, {CDbl(mas(0)("f404_TotNet")), CDbl(mas(0)("f404_TotWth"))})
     End Sub
 
@@ -184,10 +173,10 @@ Public Class AbstractPagesTests
                                            Assert.True(page.ValueValidating())
                                        End Sub)
         End Using
-        Dim det = Rows("select * from PND407_DET")
+        Dim det = Rows("select * from PND407_DET").Rows
         Assert.Equal({100000.0, 40000, 60000, 100000, 40000, 60000}, {det(0)("f407_Inc"), det(0)("f407_Exp"), det(0)("f407_Net"), det(0)("f407_IncSpo"), det(0)("f407_ExpSpo"), det(0)("f407_NetSpo")}.Select(Function(x) CDbl(x)))
         Assert.Equal(Payer, det(0)("f407_NidSpo"))
-        Dim mas = Rows("select * from PND407_MAS")
+        Dim mas = Rows("select * from PND407_MAS").Rows
         Assert.Equal({60000.0, 1000, 60000, 1000, 40000, 40000}, {mas(0)("f407_TotNet"), mas(0)("f407_TotWth"), mas(0)("f407_TotNetSpo"), mas(0)("f407_TotWthSpo"), mas(0)("f407_TotExp"), mas(0)("f407_TotExpSpo")}.Select(Function(x) CDbl(x)))
     End Sub
 
@@ -257,9 +246,9 @@ Public Class AbstractPagesTests
                                            Assert.True(page.ValueValidating())
                                        End Sub)
         End Using
-        Dim det = Rows("select * from PND406_DET")
+        Dim det = Rows("select * from PND406_DET").Rows
         Assert.Equal({50000.0, 50000, 1}, {det(0)("f406_BfExp"), det(0)("f406_Exp"), det(0)("f406_PayRate")}.Select(Function(x) CDbl(x)))
-        Assert.Equal({40000.0, 10000, 50000}, {Rows("select * from PND406_MAS")(0)("f406_SalaryExp"), Rows("select * from PND406_MAS")(0)("f406_ExpOther"), Rows("select * from PND406_MAS")(0)("f406_TotExp")}.Select(Function(x) CDbl(x)))
+        Assert.Equal({40000.0, 10000, 50000}, {Rows("select * from PND406_MAS").Rows(0)("f406_SalaryExp"), Rows("select * from PND406_MAS").Rows(0)("f406_ExpOther"), Rows("select * from PND406_MAS").Rows(0)("f406_TotExp")}.Select(Function(x) CDbl(x)))
     End Sub
 
     <Fact>
@@ -276,7 +265,7 @@ Public Class AbstractPagesTests
                                            Assert.False(page.ValueValidating())
                                        End Sub)
         End Using
-        Assert.Equal(0, Rows("select * from IncomeObj").Count)
+        Assert.Equal(0, Rows("select * from IncomeObj").Rows.Count)
         Assert.False(Complete("FrmC5"))
     End Sub
 
@@ -305,6 +294,6 @@ Public Class AbstractPagesTests
                                            Assert.True(business.ValueValidating())
                                        End Sub)
         End Using
-        Assert.Equal(180000.0, CDbl(Rows("select total from sum_Person65")(0)("total")))
+        Assert.Equal(180000.0, CDbl(Rows("select total from sum_Person65").Rows(0)("total")))
     End Sub
 End Class

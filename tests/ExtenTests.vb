@@ -3,16 +3,6 @@ Imports Material.DB
 
 ''' <summary>Step 4: the deductions page (FrmExten) builds its rows, checks them and saves TaxDeduction.</summary>
 Public Class ExtenTests
-    Friend Shared Function Rows(ByVal sql As String) As DataTable
-        Return New SQLiteDatabase(Flag.DBPath).GetDataTable(sql)
-    End Function
-
-    Friend Shared Sub Fill(ByVal box As Control, ByVal text As String)
-        Enter(box)
-        TypeText(box, text)
-        Leave(box)
-    End Sub
-
     ''' <summary>
     ''' What steps 1-3 leave behind for a married filer whose spouse has no income, with one 40(1)
     ''' salary of 600,000 (expense 100,000, withholding 30,000): Flag.inc/spo, the choices of step 2

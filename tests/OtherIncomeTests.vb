@@ -3,16 +3,6 @@ Imports Material.DB
 
 ''' <summary>Step 3, last pages: RMF/LTF sales (FrmC8LTFRMF), real-estate sales (FrmC9), gifts (FrmC42), income taxed separately (FrmCOtherIncWithOutTax).</summary>
 Public Class OtherIncomeTests
-    Private Shared Function Rows(ByVal sql As String) As DataTable
-        Return New SQLiteDatabase(Flag.DBPath).GetDataTable(sql)
-    End Function
-
-    Private Shared Sub Fill(ByVal box As Control, ByVal text As String)
-        Enter(box)
-        TypeText(box, text)
-        Leave(box)
-    End Sub
-
     Private Shared Sub Start(ByVal spoIncomeType As Integer, ParamArray entries As String())
         UseFreshDatabase()
         Flag.inc._id = "1101700203450"

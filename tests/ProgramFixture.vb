@@ -24,6 +24,11 @@ Module ProgramFixture
         Return folder
     End Function
 
+    ''' <summary>The rows a query gives on the program's database.</summary>
+    Public Function Rows(ByVal sql As String) As DataTable
+        Return New Material.DB.SQLiteDatabase(Flag.DBPath).GetDataTable(sql)
+    End Function
+
     ''' <summary>Runs action; every message box it shows is recorded in Messages and closed with answer.</summary>
     Public Sub Answering(ByVal answer As DialogResult, ByVal action As Action)
         Dim timer As New Timer With {.Interval = 50}

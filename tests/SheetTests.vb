@@ -1,18 +1,7 @@
 Imports Fenvevo.Net
-Imports Material.DB
 
 ''' <summary>Step 3, 40(4)(b): the dividends worksheet (FrmC4_Sheet).</summary>
 Public Class SheetTests
-    Private Shared Function Rows(ByVal sql As String) As DataTable
-        Return New SQLiteDatabase(Flag.DBPath).GetDataTable(sql)
-    End Function
-
-    Private Shared Sub Fill(ByVal box As Control, ByVal text As String)
-        Enter(box)
-        TypeText(box, text)
-        Leave(box)
-    End Sub
-
     Private Shared Function NewSheet() As FrmC4_Sheet
         UseFreshDatabase()
         Flag.inc._id = "1101700203450"

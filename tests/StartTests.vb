@@ -1,6 +1,5 @@
 Imports System.Text.RegularExpressions
 Imports Fenvevo.Net
-Imports Material.DB
 
 ''' <summary>The start: FrmMain_Load reads the messages and the income codes of the built database.</summary>
 Public Class StartTests
@@ -19,7 +18,7 @@ Public Class StartTests
         Dim codes = IO.Directory.GetFiles(src, "*.vb").SelectMany(Function(f) uses.Matches(IO.File.ReadAllText(f)).Cast(Of Match)()).
             Select(Function(m) If(m.Groups(1).Success, m.Groups(1).Value, m.Groups(2).Value)).Distinct().ToList()
         Assert.True(codes.Count > 200)
-        Dim known = New SQLiteDatabase(Flag.DBPath).GetDataTable("select code from message").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToList()
+        Dim known = Rows("select code from message").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToList()
         Assert.Empty(codes.Except(known))
     End Sub
 End Class

@@ -3,16 +3,6 @@ Imports Material.DB
 
 ''' <summary>Steps 1 and 2: taxpayer details (FrmUsrDetail) and the choice of incomes and deductions (FrmSelect_Income).</summary>
 Public Class StepsTests
-    Private Shared Function Rows(ByVal sql As String) As DataTable
-        Return New SQLiteDatabase(Flag.DBPath).GetDataTable(sql)
-    End Function
-
-    Private Shared Sub Fill(ByVal box As Control, ByVal text As String)
-        Enter(box)
-        TypeText(box, text)
-        Leave(box)
-    End Sub
-
     Private Shared Sub FillMarriedTaxpayer(ByVal frm As FrmUsrDetail)
         Fill(frm.txtPinInc, "1101700203450")
         Fill(frm.txtNameInc, "สมชาย")

@@ -31,6 +31,13 @@ Module Typist
         Next
     End Sub
 
+    ''' <summary>Enters the box, types text and leaves it, as a user filling one field.</summary>
+    Public Sub Fill(ByVal box As Control, ByVal text As String)
+        Enter(box)
+        TypeText(box, text)
+        Leave(box)
+    End Sub
+
     Public Sub Enter(ByVal box As Control)
         Raise(box, "OnGotFocus", EventArgs.Empty)
     End Sub
