@@ -78,9 +78,8 @@ Partial Public Class FrmC1C2
     Protected Overrides Sub OnEnabledChanged(ByVal e As System.EventArgs)
         MyBase.OnEnabledChanged(e)
         ' Turning the form off clears every TextBox placed directly in a Panel of
-        ' FlowLayoutPanel1. Controls outside such panels keep their text. A message box disables
-        ' the MDI parent under Mono, which turns this page off too; that is no clearing.
-        If Not Me.Enabled AndAlso (MdiParent Is Nothing OrElse MdiParent.Enabled) Then
+        ' FlowLayoutPanel1. Controls outside such panels keep their text.
+        If Not Me.Enabled AndAlso Not Material.Design.ToggledByDialog() Then
             ClearAll()
         End If
     End Sub
