@@ -8,13 +8,26 @@ Imports Fenvevo.Net
 Module ProgramFixture
     Public ReadOnly Messages As New List(Of String)
 
-    ''' <summary>Points Flag at a fresh copy of Config/Setting.db and loads the messages and income codes, as FrmMain_Load does.</summary>
+    ''' <summary>The program's own pages, the default form instances its code reaches them by.</summary>
+    Public ReadOnly Property Pages As Fenvevo.Net.My.MyProject.MyForms
+        Get
+            Return Fenvevo.Net.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Puts a fresh copy of the built Config/Setting.db and the 7za.exe link in the program's folder,
+    ''' points Flag at them and loads the messages and income codes, as FrmMain_Load does.
+    ''' </summary>
     Public Function UseFreshDatabase() As String
         Dim built As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..",
-                                                                  "002_FenvevoNet", "src", "bin", "Debug", "net48", "Config", "Setting.db"))
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "fenvevo-" & Guid.NewGuid().ToString("N"))
+                                                                  "002_FenvevoNet", "src", "bin", "Debug", "net48"))
+        Dim folder As String = Fenvevo.Net.My.MyProject.Application.Info.DirectoryPath
         IO.Directory.CreateDirectory(IO.Path.Combine(folder, "Config"))
-        IO.File.Copy(built, IO.Path.Combine(folder, "Config", "Setting.db"))
+        IO.File.Copy(IO.Path.Combine(built, "Config", "Setting.db"), IO.Path.Combine(folder, "Config", "Setting.db"), True)
+        If Not IO.File.Exists(IO.Path.Combine(folder, "7za.exe")) Then
+            Process.Start("ln", "-sf """ & IO.Path.Combine(built, "7za.exe") & """ """ & IO.Path.Combine(folder, "7za.exe") & """").WaitForExit()
+        End If
         Flag.AppPath = folder
         Flag.DBPath = folder & "\Config\Setting.db"
         Assert.True(Msg.LoadMessage())
@@ -23,6 +36,32 @@ Module ProgramFixture
         Messages.Clear()
         Return folder
     End Function
+
+    ''' <summary>
+    ''' Starts the program as its users do, on a fresh database: every page of an earlier start is
+    ''' disposed, FrmMain is shown and opens the start page as its MDI child.
+    ''' </summary>
+    Public Function StartMain() As FrmMain
+        For Each field In GetType(Fenvevo.Net.My.MyProject.MyForms).GetFields()
+            Dim page = CType(field.GetValue(Pages), Form)
+            If page IsNot Nothing Then page.Dispose()
+            field.SetValue(Pages, Nothing)
+        Next
+        Flag.NaviMenu = Nothing
+        Flag.Edit = False
+        UseFreshDatabase()
+        Pages.FrmMain.Show()
+        Settle()
+        Return Pages.FrmMain
+    End Function
+
+    ''' <summary>Lets queued window messages (activation) and the pages' clearing threads run.</summary>
+    Public Sub Settle()
+        For i = 1 To 20
+            Application.DoEvents()
+            Threading.Thread.Sleep(25)
+        Next
+    End Sub
 
     ''' <summary>The rows a query gives on the program's database.</summary>
     Public Function Rows(ByVal sql As String) As DataTable

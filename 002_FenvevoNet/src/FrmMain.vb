@@ -127,6 +127,9 @@ Public Class FrmMain
 
         If Me.ActiveMdiChild IsNot Nothing Then
             LastActiveForm = Me.ActiveMdiChild
+            ' Mono deactivates the page it leaves only while that page holds the focus (a click on
+            ' the step bar takes it), and raises Activated again only for a deactivated page.
+            ActiveControl = LastActiveForm
             Try
                 If LastActiveForm.ValueValidating Then
                     LastActiveForm.Hide()
