@@ -32,7 +32,6 @@ Partial Class FrmAbstract
         'FrmAbstract
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
-        Me.AutoSize = True
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(220, Byte), Integer), CType(CType(249, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(959, 514)
         Me.Controls.Add(Me.MainLayoutPanel)

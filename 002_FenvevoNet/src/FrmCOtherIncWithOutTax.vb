@@ -51,7 +51,6 @@ Partial Public Class FrmCOtherIncWithOutTax
     End Sub
 
     Protected Overrides Sub OnActivated(e As EventArgs)
-        MyBase.Dock = DockStyle.Top
         WindowState = FormWindowState.Maximized
         MyBase.OnActivated(e)
     End Sub
