@@ -13,23 +13,6 @@ Public Class AbstractPagesTests
         End While
     End Sub
 
-    ''' <summary>A fresh filer (born before 2500, so the 65+ boxes open) with the given spouse income type and income pages ticked.</summary>
-    Private Shared Sub NewFiler(ByVal spouseIncomeType As Integer, ParamArray pages As String())
-        UseFreshDatabase()
-        Flag.inc = New Inc With {._id = "1101700203450", ._ageOver = True}
-        Flag.spo = New Spo With {._id = "3101700203456", ._incomeType = spouseIncomeType}
-        Flag.Edit = False
-        Flag.InDisc = 0
-        Flag.xtest = Nothing
-        Flag.NaviMenu = pages.Select(Function(p) New iControlNavi.Navi With {.FormName = p, .Status = True}).ToList()
-    End Sub
-
-    Private Shared Function Open(Of T As {FrmAbstract, New})() As T
-        Dim page As New T()
-        page.Show()
-        Return page
-    End Function
-
     Private Shared Function Lines(ByVal page As FrmAbstract) As List(Of iControl1)
         Return page.MainLayoutPanel.Controls.OfType(Of iControl1)().ToList()
     End Function
@@ -49,8 +32,8 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub Rent40_5_TwoRowsSavedAndReadBackThroughTheViews()
-        NewFiler(0, "FrmC5")
-        Using page = Open(Of FrmC5)()
+        NewReturnWithIncomes(False, "01012490", "ChkF5")
+        Using page = OpenIncome(Of FrmC5)()
             Answering(DialogResult.OK, Sub()
                                            Dim house = Lines(page)(0)
                                            Pick(house, "511")
@@ -81,8 +64,8 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub Business40_8_ActualExpenseSavedAndReadBackThroughTheViews()
-        NewFiler(0, "FrmC8")
-        Using page = Open(Of FrmC8)()
+        NewReturnWithIncomes(False, "01012490", "ChkF8A")
+        Using page = OpenIncome(Of FrmC8)()
             Answering(DialogResult.OK, Sub()
                                            Dim shop = Lines(page)(0)
                                            Pick(shop, "816")
@@ -110,8 +93,8 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub Royalties40_3_SumRowTakesHalfUpToItsMaximum()
-        NewFiler(0, "FrmC3")
-        Using page = Open(Of FrmC3)()
+        NewReturnWithIncomes(False, "01012490", "ChkF3")
+        Using page = OpenIncome(Of FrmC3)()
             Answering(DialogResult.OK, Sub()
                                            Dim copyright = Lines(page)(0)
                                            Pick(copyright, "3001")
@@ -134,8 +117,8 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub Interest40_4_SavedAndReadBackThroughTheViews()
-        NewFiler(0, "FrmC4A")
-        Using page = Open(Of FrmC4A)()
+        NewReturnWithIncomes(False, "01012490", "ChkF4A")
+        Using page = OpenIncome(Of FrmC4A)()
             Answering(DialogResult.OK, Sub()
                                            Dim deposit = Lines(page)(0)
                                            Pick(deposit, "401")
@@ -155,8 +138,8 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub Contracting40_7_SharedWithTheSpouseWithActualExpenses()
-        NewFiler(1, "FrmC7")
-        Using page = Open(Of FrmC7)()
+        NewReturnWithIncomes(True, "01012490", "ChkF7")
+        Using page = OpenIncome(Of FrmC7)()
             Answering(DialogResult.OK, Sub()
                                            Dim job = Lines(page)(0)
                                            Pick(job, "700")
@@ -183,8 +166,8 @@ Public Class AbstractPagesTests
     ''' <summary>Enter stops the box's timer (on key down or key press) and moves on: the row follows the box as it is left.</summary>
     <Fact>
     Public Sub TypedShareAndChangedIncomeApplyWhenLeftWithEnter()
-        NewFiler(1, "FrmC8")
-        Using page = Open(Of FrmC8)()
+        NewReturnWithIncomes(True, "01012490", "ChkF8A")
+        Using page = OpenIncome(Of FrmC8)()
             Answering(DialogResult.OK, Sub()
                                            Dim shop = Lines(page)(0)
                                            Pick(shop, "816")
@@ -208,8 +191,8 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub ExpenseAtARateStopsAtTheMaximumOfTheIncomeType()
-        NewFiler(0, "FrmC8")
-        Using page = Open(Of FrmC8)()
+        NewReturnWithIncomes(False, "01012490", "ChkF8A")
+        Using page = OpenIncome(Of FrmC8)()
             Answering(DialogResult.OK, Sub()
                                            Dim show = Lines(page)(0)
                                            Pick(show, "843")
@@ -224,8 +207,8 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub ActualExpensesNeedAnAmountThatMatchesTheirBreakdown()
-        NewFiler(0, "FrmC6")
-        Using page = Open(Of FrmC6)()
+        NewReturnWithIncomes(False, "01012490", "ChkF6")
+        Using page = OpenIncome(Of FrmC6)()
             Answering(DialogResult.OK, Sub()
                                            Dim lawyer = Lines(page)(0)
                                            Pick(lawyer, "611")
@@ -253,8 +236,8 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub WithholdingAboveTheIncomeIsRefused()
-        NewFiler(0, "FrmC5")
-        Using page = Open(Of FrmC5)()
+        NewReturnWithIncomes(False, "01012490", "ChkF5")
+        Using page = OpenIncome(Of FrmC5)()
             Answering(DialogResult.OK, Sub()
                                            Dim house = Lines(page)(0)
                                            Pick(house, "511")
@@ -271,16 +254,19 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub Over65ExemptionAbove190000OverAllPagesIsRefused()
-        NewFiler(0, "FrmC5", "FrmC8")
-        Using rent = Open(Of FrmC5)(), business = Open(Of FrmC8)()
+        NewReturnWithIncomes(False, "01012490", "ChkF5", "ChkF8A")
+        Using rent = OpenIncome(Of FrmC5)()
             Answering(DialogResult.OK, Sub()
                                            Dim house = Lines(rent)(0)
                                            Pick(house, "511")
                                            Fill(house.txtIncome, "200000")
                                            Fill(house.txtWth, "0")
                                            Fill(house.txt65Inc, "150000")
-                                           Assert.True(rent.ValueValidating())
-                                           Assert.Empty(Messages)
+                                       End Sub)
+            Dim business = OpenIncome(Of FrmC8)()
+            Assert.Same(business, Pages.FrmC8)
+            Assert.Empty(Messages)
+            Answering(DialogResult.OK, Sub()
                                            Dim shop = Lines(business)(0)
                                            Pick(shop, "816")
                                            Fill(shop.txtIncome, "100000")

@@ -1,22 +1,11 @@
 Imports Fenvevo.Net
-Imports Material.DB
 
 ''' <summary>Step 3, last pages: RMF/LTF sales (FrmC8LTFRMF), real-estate sales (FrmC9), gifts (FrmC42), income taxed separately (FrmCOtherIncWithOutTax).</summary>
 Public Class OtherIncomeTests
-    Private Shared Sub Start(ByVal spoIncomeType As Integer, ParamArray entries As String())
-        UseFreshDatabase()
-        Flag.inc._id = "1101700203450"
-        Flag.inc._ageOver = False
-        Flag.spo._id = If(spoIncomeType = 0, "", "3101700203456")
-        Flag.spo._incomeType = spoIncomeType
-        Flag.spo._ageOver = False
-        Flag.InDisc = 0
-        Flag.NaviMenu = New List(Of iControlNavi.Navi)
-        For Each entry In entries
-            Dim part = entry.Split(":"c)
-            Flag.NaviMenu.Add(New iControlNavi.Navi With {.FormName = part(0), .index = CInt(part(1)), .Status = True})
-        Next
-    End Sub
+    ''' <summary>Every ticked income of step 2 is complete.</summary>
+    Private Shared Function Complete() As Boolean
+        Return Flag.NaviMenu.Where(Function(n) n.Status).All(Function(n) n.Complete)
+    End Function
 
     Private Shared Function Values(ByVal sql As String) As String()
         Return Rows(sql).Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray()
@@ -24,12 +13,8 @@ Public Class OtherIncomeTests
 
     <Fact>
     Public Sub RmfSaleSavesTheLtfRmfRow()
-        Start(0, "FrmC8LTFRMF:11")
-        Flag.RMF = True
-        Flag.LTF = False
-        Using frm As New FrmC8LTFRMF()
-            frm.Show()
-            CallPrivate(frm, "FrmC8LTFRMF_Activated", frm, EventArgs.Empty)
+        NewReturnWithIncomes(False, "01012510", "ChkFR")
+        Using frm = OpenIncome(Of FrmC8LTFRMF)()
             Assert.False(frm.ITextCurrency2.Visible)
             Assert.False(frm.PanelLTF.Visible)
             Answering(DialogResult.OK, Sub()
@@ -47,17 +32,13 @@ Public Class OtherIncomeTests
         End Using
         Assert.Equal({"1101700203450", "200000", "1000", "150000", "50000", "30000", "20000", "0105556000122"},
                      Values("select Nid, f408R_Inc, f408R_Wth, f408R_ExpWth, f408R_Diff, f408R_Exc, f408R_NoExc, f408R_Nid from LTFRMF"))
-        Assert.True(Flag.NaviMenu(0).Complete)
+        Assert.True(Complete())
     End Sub
 
     <Fact>
     Public Sub RmfSpouseSideOnlyWhenFiledJointlyAndSplitMustMatchTheGain()
-        Start(1, "FrmC8LTFRMF:11")
-        Flag.RMF = True
-        Flag.LTF = False
-        Using frm As New FrmC8LTFRMF()
-            frm.Show()
-            CallPrivate(frm, "FrmC8LTFRMF_Activated", frm, EventArgs.Empty)
+        NewReturnWithIncomes(True, "01012510", "ChkFR")
+        Using frm = OpenIncome(Of FrmC8LTFRMF)()
             Assert.True(frm.ITextCurrency2.Visible)
             Answering(DialogResult.OK, Sub()
                                            Fill(frm.ITextCurrency1, "200000")
@@ -81,9 +62,8 @@ Public Class OtherIncomeTests
 
     <Fact>
     Public Sub LandSaleSavesPND409()
-        Start(0, "FrmC9:10")
-        Using frm As New FrmC9()
-            frm.Show()
+        NewReturnWithIncomes(False, "01012510", "ChkF8B")
+        Using frm = OpenIncome(Of FrmC9)()
             Dim sale = frm.MainLayoutPanel.Controls.OfType(Of iUC9x)().Single()
             Answering(DialogResult.OK, Sub()
                                            Fill(sale.txtIncome, "1000000")
@@ -100,14 +80,13 @@ Public Class OtherIncomeTests
         Assert.Equal({"1000000", "200000", "40000", "10000", "30000"},
                      Values("select f409_BfInc, f409_Exp, f409_Tax, f409_Wth, f409_NetTax from PND409_DET"))
         Assert.Equal({"T900", "30000", "0"}, Values("select f409_No, f409_TotNet, f409_StatusNet from PND409_MAS"))
-        Assert.True(Flag.NaviMenu(0).Complete)
+        Assert.True(Complete())
     End Sub
 
     <Fact>
     Public Sub LandSaleWithoutYearsIsRefused()
-        Start(0, "FrmC9:10")
-        Using frm As New FrmC9()
-            frm.Show()
+        NewReturnWithIncomes(False, "01012510", "ChkF8B")
+        Using frm = OpenIncome(Of FrmC9)()
             Dim sale = frm.MainLayoutPanel.Controls.OfType(Of iUC9x)().Single()
             Answering(DialogResult.OK, Sub()
                                            Fill(sale.txtIncome, "1000000")
@@ -122,10 +101,8 @@ Public Class OtherIncomeTests
 
     <Fact>
     Public Sub GiftsFromParentsSaveIncomeC42AndTheProperty()
-        Start(0, "FrmC42:14", "FrmC42:15")
-        Using frm As New FrmC42()
-            frm.Show()
-            CallPrivate(frm, "LoadData")
+        NewReturnWithIncomes(False, "01012510", "ChkFOther1", "ChkFOther2")
+        Using frm = OpenIncome(Of FrmC42)()
             Dim f1 = frm.MainLayoutPanel.Controls.OfType(Of iControlOtherIncomeN1)().Where(Function(c) CStr(c.Tag) = "F1").ToList()
             Dim f2 = frm.MainLayoutPanel.Controls.OfType(Of iControlOtherIncomeN1)().Where(Function(c) CStr(c.Tag) = "F2").ToList()
             Dim prop = frm.MainLayoutPanel.Controls.OfType(Of iControlPropertyDetail)().Single()
@@ -159,15 +136,13 @@ Public Class OtherIncomeTests
         Assert.Equal({"25000000", "250000", "25000000", "2000000", "100000"},
                      Values("select InclIncomeInc26, InclWithInc26, InclIncomeIncSum, exclIncomeInc27, exclTaxIncSum from IncomeC42"))
         Assert.Equal({"4567", "25000000", "250000"}, Values("select deed_no, est_cost, wth_tax from Property_Detail"))
-        Assert.True(Flag.NaviMenu.All(Function(n) n.Complete))
+        Assert.True(Complete())
     End Sub
 
     <Fact>
     Public Sub GiftWithoutWithholdingIsRefused()
-        Start(0, "FrmC42:14")
-        Using frm As New FrmC42()
-            frm.Show()
-            CallPrivate(frm, "LoadData")
+        NewReturnWithIncomes(False, "01012510", "ChkFOther1")
+        Using frm = OpenIncome(Of FrmC42)()
             Dim f1 = frm.MainLayoutPanel.Controls.OfType(Of iControlOtherIncomeN1)().Where(Function(c) CStr(c.Tag) = "F1").ToList()
             Answering(DialogResult.OK, Sub()
                                            Fill(f1(0).txtP1, "25000000")
@@ -180,11 +155,8 @@ Public Class OtherIncomeTests
 
     <Fact>
     Public Sub IncomeTaxedSeparatelySavesIncomeC42Other()
-        Start(0, "FrmCOtherIncWithOutTax:16")
-        Call New SQLiteDatabase(Flag.DBPath).ExecuteNonQuery("insert into IncomeSelect(fp2_Inc16) values('1')")
-        Using frm As New FrmCOtherIncWithOutTax()
-            frm.Show()
-            CallPrivate(frm, "LoadData")
+        NewReturnWithIncomes(False, "01012510", "ChkFOtherWithoutTax")
+        Using frm = OpenIncome(Of FrmCOtherIncWithOutTax)()
             Dim sum = frm.MainLayoutPanel.Controls.OfType(Of iControlOtherIncomeN1)().Single()
             Assert.False(sum.txtP2.Visible)
             Answering(DialogResult.OK, Sub()
@@ -199,6 +171,6 @@ Public Class OtherIncomeTests
             Assert.Empty(Messages)
         End Using
         Assert.Equal({"300000", ""}, Values("select IncomeInc26, IncomeSpo26 from IncomeC42Other"))
-        Assert.True(Flag.NaviMenu(0).Complete)
+        Assert.True(Complete())
     End Sub
 End Class

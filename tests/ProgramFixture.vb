@@ -37,11 +37,8 @@ Module ProgramFixture
         Return folder
     End Function
 
-    ''' <summary>
-    ''' Starts the program as its users do, on a fresh database: every page of an earlier start is
-    ''' disposed, FrmMain is shown and opens the start page as its MDI child.
-    ''' </summary>
-    Public Function StartMain() As FrmMain
+    ''' <summary>Disposes every page of an earlier start, so that none of them writes to the next test's database.</summary>
+    Private Sub CloseProgram()
         For Each field In GetType(Fenvevo.Net.My.MyProject.MyForms).GetFields()
             Dim page = CType(field.GetValue(Pages), Form)
             If page IsNot Nothing Then page.Dispose()
@@ -49,6 +46,10 @@ Module ProgramFixture
         Next
         Flag.NaviMenu = Nothing
         Flag.Edit = False
+    End Sub
+
+    ''' <summary>Starts the program as its users do, on a fresh database: FrmMain is shown and opens the start page as its MDI child.</summary>
+    Public Function StartMain() As FrmMain
         UseFreshDatabase()
         Pages.FrmMain.Show()
         Settle()

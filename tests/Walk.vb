@@ -20,13 +20,13 @@ Module Walk
         Return Pages.FrmUsrDetail
     End Function
 
-    ''' <summary>Step 1 for a married filer born 2510 whose spouse, born 2510, has no income.</summary>
-    Public Sub FillMarriedTaxpayer(ByVal frm As FrmUsrDetail)
+    ''' <summary>Step 1 for a married filer born on born (ddMMyyyy, B.E.) whose spouse, born 2510, has no income.</summary>
+    Public Sub FillMarriedTaxpayer(ByVal frm As FrmUsrDetail, Optional ByVal born As String = "01012510")
         Answering(DialogResult.OK, Sub()
                                        Fill(frm.txtPinInc, "1101700203450")
                                        Fill(frm.txtNameInc, "สมชาย")
                                        Fill(frm.txtSNameInc, "ใจดี")
-                                       Fill(frm.txtDateInc, "01012510")
+                                       Fill(frm.txtDateInc, born)
                                        Click(frm.ChkBoxStatInc1)
                                        Click(frm.ChkBoxSubStatInc2)
                                        Click(frm.ChkBoxSend1)
@@ -39,6 +39,30 @@ Module Walk
                                        Click(frm.ChkBoxStatSpo1)
                                    End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Steps 1-3: a married filer born on born, the spouse without income or, when joint, with
+    ''' 40(2)-40(8) income taxed jointly; the named boxes of step 2 ticked; step 3 shown.
+    ''' </summary>
+    Public Sub NewReturnWithIncomes(ByVal joint As Boolean, ByVal born As String, ParamArray boxes As String())
+        Dim detail = StartNewReturn()
+        FillMarriedTaxpayer(detail, born)
+        If joint Then Answering(DialogResult.OK, Sub() Click(detail.ChkBoxInSubSpo3))
+        Assert.True(ToStep(2), String.Join(" | ", Messages))
+        Answering(DialogResult.OK, Sub()
+                                       For Each box In boxes
+                                           Click(Pages.FrmSelect_Income.Controls.Find(box, True).Single())
+                                       Next
+                                   End Sub)
+        Assert.True(ToStep(3), String.Join(" | ", Messages))
+        Messages.Clear()
+    End Sub
+
+    ''' <summary>The income page of step 3, reached by its sub-menu entry.</summary>
+    Public Function OpenIncome(Of T As Form)() As T
+        ToIncome(SubMenu().First(Function(n) n.Nav.FormName = GetType(T).Name))
+        Return CType(Pages.FrmMain.ActiveMdiChild, T)
+    End Function
 
     ''' <summary>The sub-menu entries of step 3, in their order.</summary>
     Public Function SubMenu() As List(Of iNaviControl)
