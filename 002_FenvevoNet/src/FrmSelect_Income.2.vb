@@ -136,11 +136,22 @@ Partial Public Class FrmSelect_Income
 
     Private Sub ChkE5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChkE5.CheckedChanged
         ' E13 always copies E5's state. E14 copies it only when Flag.spo._status is 9 and
-        ' Flag.SpoIncomeType is 6.
+        ' Flag.SpoIncomeType is 6, and is off otherwise.
         ChkE13.CheckState = sender.CheckState
         If ((Flag.spo._status = 9) And (Flag.SpoIncomeType = 6)) Then
             ChkE14.CheckState = sender.CheckState
+        Else
+            ChkE14.CheckState = CheckState.Unchecked
         End If
+    End Sub
+
+    ''' <summary>
+    ''' When the page comes back, the hidden boxes that go with step 1 follow its current state.
+    ''' </summary>
+    Private Sub FrmSelect_Income_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        ChkE15.Checked = (Flag.SpoIncomeType = 6)
+        ChkE5_CheckedChanged(ChkE5, e)
+        ChkE6_CheckedChanged(ChkE6, e)
     End Sub
 
 

@@ -18,7 +18,8 @@ Partial Public Class FrmSelect_Income
         Next
 
         '// Set Event Chk changed
-        listOfChkBoxIncome = (From iChk In PanelExp.Controls.OfType(Of iChkBox)() Where iChk.Name Like "Chk[C]*").ToList()
+        ' The income boxes, without the gifts boxes (joined below) and the box the rule enables.
+        listOfChkBoxIncome = (From iChk In PanelIncome.Controls.OfType(Of iChkBox)() Where iChk.Name Like "ChkF[!O]*").ToList()
         For Each iCheckBox In listOfChkBoxIncome
             AddHandler iCheckBox.CheckStateChanged, AddressOf EnOrDisNewIncome
         Next
@@ -207,7 +208,7 @@ Partial Public Class FrmSelect_Income
                         End If
                     End If
 
-                    Dim mn = From formM In FrmMain.MdiChildren Where formM.Name = chk.Tag
+                    Dim mn = From formM In FrmMain.MdiChildren Where formM.GetType().Name = chk.Tag
 
                     ' The open child form runs its validation before it is closed, so it does not
                     ' stay open over data that is about to be deleted.
@@ -291,9 +292,9 @@ Partial Public Class FrmSelect_Income
 
                 Dim ch = iChk
 
-                ' Entries are matched by menu text and updated in place, so a Complete value set
-                ' earlier survives unless the rule below resets it.
-                Dim q = From i In Flag.NaviMenu Where i.MenuText = ch.TagStr
+                ' Entries are matched by their box (FrmMain relabels the menu text) and updated in
+                ' place, so a Complete value set earlier survives unless the rule below resets it.
+                Dim q = From i In Flag.NaviMenu Where i.index = ch.TabIndex
 
                 If q.Count = 0 Then
                     listNavi = New iControlNavi.Navi

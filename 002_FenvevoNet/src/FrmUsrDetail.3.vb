@@ -50,8 +50,8 @@ Partial Public Class FrmUsrDetail
     ''' Keeps the choices in iChkBox mutually exclusive within their group (TagStr, a "Sub" group
     ''' going with its main one). Checking one box unchecks every other checked box of the group
     ''' and any linked boxes in rChkBox. If the sender is itself a key in rChkBox, every other box
-    ''' of the group is unchecked and its paired box is checked. Unchecking unchecks the group's
-    ''' checked rChkBox keys.
+    ''' of the group is unchecked and its paired box is checked. Unchecking a box unchecks the
+    ''' rChkBox keys that hang on it.
 
     ''' </summary>
     Private Sub ChkboxSelectX(ByVal sender As Object)
@@ -87,7 +87,7 @@ Partial Public Class FrmUsrDetail
                 End If
             Next
         Else
-            Dim rChkBoxList = From c In Me.rChkBox Where CType(c.Key, System.Windows.Forms.CheckBox).Name <> sender.Name And c.Key.TagStr.Replace("Sub", "") = sender.TagStr.Replace("Sub", "")
+            Dim rChkBoxList = From c In Me.rChkBox Where c.Value Is sender
             For Each rChk As KeyValuePair(Of Material.Design.iChkBox, Material.Design.iChkBox) In rChkBoxList
                 If CType(rChk.Key, System.Windows.Forms.CheckBox).CheckState = CheckState.Checked Then
                     CType(rChk.Key, System.Windows.Forms.CheckBox).CheckState = CheckState.Unchecked
@@ -100,6 +100,8 @@ Partial Public Class FrmUsrDetail
 
 
     Private Sub ChkboxSelect(sender As Object, e As System.EventArgs)
+        ' Of the keys only the space bar changes a tick (Tab raises KeyUp on the box it moves to).
+        If TypeOf e Is KeyEventArgs AndAlso CType(e, KeyEventArgs).KeyCode <> Keys.Space Then Exit Sub
         ChkboxSelectX(sender)
     End Sub
 
@@ -127,9 +129,9 @@ Partial Public Class FrmUsrDetail
                     txtPinSpo.ReadOnly = False
                     PagePass = False
                     If Not sender Is ChkBoxStatInc1 Then
-                        ' Each "Panel…" panel ends enabled either way.
+                        ' Each "Panel…" panel ends enabled and keeps what it holds: only the
+                        ' incomes are cleared, as the message says.
                         For Each ctl As Panel In (From p In MainPanel.Controls.OfType(Of Panel)() Where Mid(p.Name, 1, 5) = "Panel")
-                            ctl.Enabled = False 'Panel Income 
                             ctl.Enabled = True 'Panel Income
                         Next
                     End If
