@@ -20,6 +20,7 @@ Module ProgramFixture
     ''' points Flag at them and loads the messages and income codes, as FrmMain_Load does.
     ''' </summary>
     Public Function UseFreshDatabase() As String
+        CloseProgram()
         Dim built As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..",
                                                                   "002_FenvevoNet", "src", "bin", "Debug", "net48"))
         Dim folder As String = Fenvevo.Net.My.MyProject.Application.Info.DirectoryPath
