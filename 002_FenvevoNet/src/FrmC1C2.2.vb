@@ -97,8 +97,14 @@ Partial Public Class FrmC1C2
         uC1 = Flag.Income_1
         uC2 = Flag.Income_2
         getSpoIncomeType = Flag.SpoIncomeType
-        getUserDetail()
         chkBasicInc()
+        getUserDetail()
+        ' A part no longer ticked on step 2 drops its figures, as emptying its income box does.
+        For Each side As Object() In {taxPayer, taxPayerSpo}
+            iFld = side
+            If Not uC1 Then iFld(0).Text = "" : Clear(0)
+            If Not uC2 Then iFld(10).Text = "" : Clear(10)
+        Next
         SettingExpSaving()
         SelectDataAttach()
         GoAttach(txtSaIncomeInc.Name)
