@@ -1,59 +1,41 @@
 Imports Fenvevo.Net
-Imports Material.DB
 
-''' <summary>Step 5: the tax of form 91 (FrmCalTax91) and of form 90 (FrmCalTax90) from what steps 1-4 saved.</summary>
+''' <summary>Step 5: the tax of form 91 (FrmCalTax91) and of form 90 (FrmCalTax90) from what steps 1-4 saved; step 6 saves and prints it.</summary>
 Public Class CalTaxTests
     ''' <summary>
-    ''' Steps 1-4 for the married salary earner of ExtenTests: allowance 60,000, spouse allowance
-    ''' 60,000, life insurance 30,000 and social security 9,000 (159,000 in all) saved by FrmExten.
+    ''' Steps 1-4 for the salary earner of ExtenTests: allowance 60,000, spouse allowance 60,000,
+    ''' life insurance 30,000 and social security 9,000 (159,000 in all) on FrmExten. Step 5 is shown.
     ''' </summary>
-    Private Shared Sub DeductionsSaved(ByVal sel As Action(Of FrmSelect_Income), Optional ByVal withheld As String = "30000")
-        ExtenTests.MarriedSalaryFiler(Sub(p)
-                                          p.ChkE15.Checked = True
-                                          p.ChkE5.Checked = True
-                                          p.ChkE6.Checked = True
-                                          p.ChkE6s.Checked = False
-                                          sel(p)
-                                      End Sub, withheld)
-        Using frm = ExtenTests.OpenExten()
-            Dim passed As Boolean
-            Answering(DialogResult.OK, Sub()
-                                           Fill(ExtenTests.Row(frm, "PriVate").txtExpInc, "60000")
-                                           Fill(ExtenTests.Row(frm, "Insurance").txtExpInc, "30000")
-                                           Fill(ExtenTests.Row(frm, "Bamnan").txtExpInc, "0")
-                                           Fill(ExtenTests.Row(frm, "SocialInsurance").txtExpInc, "9000")
-                                           Flag.InCal = 0 : Flag.InSave = 1
-                                           passed = frm.ValueValidating()
-                                       End Sub)
-            Assert.True(passed, String.Join(" | ", Messages))
-        End Using
-        Flag.InCal = 1 : Flag.InSave = 1
+    Private Shared Sub ToTax(ByVal sel As Action(Of FrmSelect_Income), Optional ByVal withheld As String = "30000", Optional ByVal incomes As Action = Nothing)
+        Dim frm = ExtenTests.ToDeductions(Sub(p)
+                                              Click(p.ChkE5)
+                                              Click(p.ChkE6)
+                                              Click(p.ChkE6s)
+                                              sel(p)
+                                          End Sub, withheld, incomes)
+        Answering(DialogResult.OK, Sub()
+                                       Fill(ExtenTests.Row(frm, "PriVate").txtExpInc, "60000")
+                                       Fill(ExtenTests.Row(frm, "Insurance").txtExpInc, "30000")
+                                       Fill(ExtenTests.Row(frm, "Bamnan").txtExpInc, "0")
+                                       Fill(ExtenTests.Row(frm, "SocialInsurance").txtExpInc, "9000")
+                                   End Sub)
+        Assert.True(ToStep(5), String.Join(" | ", Messages))
         Messages.Clear()
     End Sub
-
-    Private Shared Function Open(Of T As {Form, New})(ByVal activated As String) As T
-        Dim frm As New T()
-        frm.Show()
-        CallPrivate(frm, activated, frm, EventArgs.Empty)
-        Return frm
-    End Function
 
     <Theory>
     <InlineData("30000", "1", 18400.0)>
     <InlineData("5000", "0", 6600.0)>
     Public Sub Form91TaxesTheNetIncomeAndSavesTaxCal91(ByVal withheld As String, ByVal indicator As String, ByVal balance As Double)
-        DeductionsSaved(Sub(p) Exit Sub, withheld)
-        Using frm = Open(Of FrmCalTax91)("FrmCalTax91_Activated")
-            Assert.Equal(500000.0, frm.ITextTotal2.ValueDbl)
-            Assert.Equal(159000.0, frm.ITextDecAmt.ValueDbl)
-            Assert.Equal(341000.0, frm.ITextTotalNo11.ValueDbl)
-            Assert.Equal(11600.0, frm.ITextTotalNo12.ValueDbl)
-            Assert.Equal(balance, frm.ITextTax20.ValueDbl)
-            Assert.Equal(indicator = "1", frm.IChkBoxOver20.Checked)
-            Dim passed As Boolean
-            Answering(DialogResult.OK, Sub() passed = frm.ValueValidating())
-            Assert.True(passed, String.Join(" | ", Messages))
-        End Using
+        ToTax(Sub(p) Exit Sub, withheld)
+        Dim frm = Pages.FrmCalTax91
+        Assert.Equal(500000.0, frm.ITextTotal2.ValueDbl)
+        Assert.Equal(159000.0, frm.ITextDecAmt.ValueDbl)
+        Assert.Equal(341000.0, frm.ITextTotalNo11.ValueDbl)
+        Assert.Equal(11600.0, frm.ITextTotalNo12.ValueDbl)
+        Assert.Equal(balance, frm.ITextTax20.ValueDbl)
+        Assert.Equal(indicator = "1", frm.IChkBoxOver20.Checked)
+        Assert.True(ToStep(6), String.Join(" | ", Messages))
         Dim saved = Rows("select * from TaxCal91")
         Assert.Equal(1, saved.Rows.Count)
         Assert.Equal(341000.0, CDbl(saved.Rows(0)("TaxC_NetInc")))
@@ -64,43 +46,90 @@ Public Class CalTaxTests
     End Sub
 
     <Fact>
-    Public Sub Form91RefusesADonationAboveTenPercentOfTheNet()
-        DeductionsSaved(Sub(p) p.ChkE11.Checked = True)
-        Using frm = Open(Of FrmCalTax91)("FrmCalTax91_Activated")
-            Answering(DialogResult.OK, Sub() Fill(frm.ITextDonate, "34101"))
-            Assert.Contains(Messages, Function(m) m.StartsWith("E0126"))
-            Assert.Equal("", frm.ITextDonate.Text)
-            Messages.Clear()
-            Answering(DialogResult.OK, Sub() Fill(frm.ITextDonate, "34100"))
-            Assert.Empty(Messages)
-            Assert.Equal(306900.0, frm.ITextTotalNo11.ValueDbl)
-            Assert.Equal(8190.0, frm.ITextTotalNo12.ValueDbl)
-        End Using
+    Public Sub Form91FollowsADeductionChangedAfterStep5()
+        ToTax(Sub(p) Exit Sub)
+        Assert.Equal(341000.0, Pages.FrmCalTax91.ITextTotalNo11.ValueDbl)
+        Assert.True(ToStep(4))
+        Dim insurance = ExtenTests.Row(Pages.FrmExten, "Insurance").txtExpInc
+        insurance.Clear()
+        Answering(DialogResult.OK, Sub() Fill(insurance, "20000"))
+        Assert.True(ToStep(5), String.Join(" | ", Messages))
+        Dim frm = Pages.FrmCalTax91
+        Assert.Equal(149000.0, frm.ITextDecAmt.ValueDbl)
+        Assert.Equal(351000.0, frm.ITextTotalNo11.ValueDbl)
+        Assert.Equal(12600.0, frm.ITextTotalNo12.ValueDbl)
+        Assert.True(ToStep(6), String.Join(" | ", Messages))
+        Dim saved = Rows("select TaxC_TotPrnAllw, TaxC_NetInc, TaxC_NetIncTax from TaxCal91")
+        Assert.Equal(1, saved.Rows.Count)
+        Assert.Equal({149000.0, 351000.0, 12600.0}, saved.Rows(0).ItemArray.Select(Function(v) CDbl(v)))
     End Sub
 
     <Fact>
-    Public Sub Form90TaxesSalaryAndBusinessIncomeAndSavesTaxCal90()
-        DeductionsSaved(Sub(p) p.ChkF8A.Checked = True)
-        Dim db As New SQLiteDatabase(Flag.DBPath)
-        Assert.True(db.Insert("IncomeObj", New Dictionary(Of String, String) From {
-            {"CodeInc", "801"}, {"IncIncome", "200000"}, {"IncWth", "2000"}, {"IncTot", "200000"}, {"IncExp", "120000"}, {"IncNet", "80000"}}))
-        Assert.True(db.Insert("IncomeTotal", New Dictionary(Of String, String) From {{"CodeInc", "T800"}, {"IncNet", "80000"}, {"IncWth", "2000"}}))
-        Using frm = Open(Of FrmCalTax90)("FrmCalTax90_Activated")
-            Assert.Equal(580000.0, frm.ITextSalary.ValueDbl)
-            Assert.Equal(159000.0, frm.ITextExcept.ValueDbl)
-            Assert.Equal(421000.0, frm.ITextTotalNo7.ValueDbl)
-            Assert.Equal(19600.0, frm.ITextTotalNo8.ValueDbl)
-            Dim passed As Boolean
-            Answering(DialogResult.OK, Sub() passed = frm.ValueValidating())
-            Assert.True(passed, String.Join(" | ", Messages))
-        End Using
+    Public Sub Form91CountsTheDonationsAsTypedAndItsClearEmptiesThem()
+        ToTax(Sub(p)
+                  Click(p.ChkE10)
+                  Click(p.ChkE11)
+              End Sub)
+        Dim frm = Pages.FrmCalTax91
+        ' Item 8, the education/sport donation, counts twice.
+        Answering(DialogResult.OK, Sub() Fill(frm.ITextCurrency8, "10000"))
+        Assert.Equal(20000.0, frm.ITextEdu.ValueDbl)
+        Assert.Equal(321000.0, frm.ITextTotalNo9.ValueDbl)
+        ' Other donations: at most 10 % of item 9.
+        Answering(DialogResult.OK, Sub() Fill(frm.ITextDonate, "32101"))
+        Assert.Contains(Messages, Function(m) m.StartsWith("E0126"))
+        Assert.Equal("", frm.ITextDonate.Text)
+        Messages.Clear()
+        Answering(DialogResult.OK, Sub() Fill(frm.ITextDonate, "32100"))
+        Assert.Empty(Messages)
+        Assert.Equal(288900.0, frm.ITextTotalNo11.ValueDbl)
+        Assert.Equal(6945.0, frm.ITextTotalNo12.ValueDbl)
+        ' "ล้างข้อความ", answered OK: the entries are emptied and the tax worked out again.
+        Answering(DialogResult.OK, Sub() frm.MainLayoutPanel.Controls.OfType(Of iControlNaviUnder)().Single().btnClear.PerformClick())
+        Assert.Contains(Messages, Function(m) m.StartsWith("W0034"))
+        Assert.Equal({"", "", ""}, {frm.ITextCurrency8.Text, frm.ITextEdu.Text, frm.ITextDonate.Text})
+        Assert.Equal(341000.0, frm.ITextTotalNo11.ValueDbl)
+        Assert.Equal(11600.0, frm.ITextTotalNo12.ValueDbl)
+        Assert.Equal(18400.0, frm.ITextTax20.ValueDbl)
+    End Sub
+
+    <Fact>
+    Public Sub Form90TaxesSalaryAndBusinessIncomeAndPrintsIt()
+        ToTax(Sub(p) Click(p.ChkF8A), incomes:=Sub()
+                                                   ToIncome(SubMenu()(1))
+                                                   Dim line = Pages.FrmC8.MainLayoutPanel.Controls.OfType(Of iControl1)().First()
+                                                   Answering(DialogResult.OK, Sub()
+                                                                                  line.ComboIncom.SelectedItem = IncomeInfo.GetIncomeDate("801").First(Function(i) i.incCode = "801").incText
+                                                                                  Fill(line.txtIncome, "200000")
+                                                                                  Fill(line.txtWth, "2000")
+                                                                                  Fill(line.txtNidInc, "0105550000015")
+                                                                              End Sub)
+                                               End Sub)
+        Dim frm = Pages.FrmCalTax90
+        ' 500,000 salary after expenses and 30,000 of the 200,000 business income (85 % expense).
+        Assert.Equal(530000.0, frm.ITextSalary.ValueDbl)
+        Assert.Equal(159000.0, frm.ITextExcept.ValueDbl)
+        Assert.Equal(371000.0, frm.ITextTotalNo7.ValueDbl)
+        Assert.Equal(14600.0, frm.ITextTotalNo8.ValueDbl)
+        Assert.True(ToStep(6), String.Join(" | ", Messages))
         Dim saved = Rows("select * from TaxCal90")
         Assert.Equal(1, saved.Rows.Count)
-        Assert.Equal(421000.0, CDbl(saved.Rows(0)("TaxC_NetInc")))
-        Assert.Equal(19600.0, CDbl(saved.Rows(0)("TaxC_TaxAmt")))
+        Assert.Equal(371000.0, CDbl(saved.Rows(0)("TaxC_NetInc")))
+        Assert.Equal(14600.0, CDbl(saved.Rows(0)("TaxC_TaxAmt")))
         Assert.Equal(32000.0, CDbl(saved.Rows(0)("TaxC_WthTax")))
         Assert.Equal("1", CStr(saved.Rows(0)("TaxC_IndcAssTax")))
-        Assert.Equal(12400.0, CDbl(saved.Rows(0)("TaxC_IndcAssAmt")))
+        Assert.Equal(17400.0, CDbl(saved.Rows(0)("TaxC_IndcAssAmt")))
+
+        Dim output = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PND90_61.txt")
+        If IO.File.Exists(output) Then IO.File.Delete(output)
+        Dim before = Application.OpenForms.Cast(Of Form)().ToList()
+        Answering(DialogResult.OK, Sub() Pages.FrmSave.btPrint.PerformClick())
+        Application.OpenForms.Cast(Of Form)().Except(before).ToList().ForEach(Sub(f) f.Close())
+        Dim text = IO.File.ReadAllText(output)
+        ' The share of the business income is a number on the form, as every other figure.
+        Assert.Contains("fR408_101 = '100.00'", text)
+        Assert.Contains("fNo10_107 = '371,000.00'", text)
+        Assert.DoesNotContain("#", text)
     End Sub
 
     <Theory>
@@ -112,9 +141,7 @@ Public Class CalTaxTests
     <InlineData(2000000, 365000)>
     <InlineData(6000000, 1615000)>
     Public Sub BothFormsUseTheProgressiveRates(ByVal net As Integer, ByVal tax As Integer)
-        Using f91 As New FrmCalTax91(), f90 As New FrmCalTax90()
-            Assert.Equal(CDec(tax), CDec(CallPrivate(f91, "CalNetNo13", CDec(net))))
-            Assert.Equal(CDec(tax), CDec(CallPrivate(f90, "CalNetNo8", CDec(net))))
-        End Using
+        Assert.Equal(CDec(tax), CDec(CallPrivate(Pages.FrmCalTax91, "CalNetNo13", CDec(net))))
+        Assert.Equal(CDec(tax), CDec(CallPrivate(Pages.FrmCalTax90, "CalNetNo8", CDec(net))))
     End Sub
 End Class

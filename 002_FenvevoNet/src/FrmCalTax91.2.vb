@@ -245,6 +245,27 @@ Partial Public Class FrmCalTax91
     Private Sub FrmCalTax91_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Leave
     End Sub
 
+    Protected Overrides Sub OnEnabledChanged(e As EventArgs)
+        MyBase.OnEnabledChanged(e)
+        ' Disabling the form ("ล้างข้อความ") clears the entry fields and works the totals out again.
+        If Not Enabled And Not Material.Design.ToggledByDialog() Then
+            ClearData()
+        End If
+    End Sub
+
+    Private Sub ClearData()
+        ITextCurrency8.Text = ""
+        ITextDonate.Text = ""
+        ITextBuildAmt.Text = ""
+        ITextBuildAmtSpo.Text = ""
+        ITextCalBld.Text = ""
+        ITextCalBldSpo.Text = ""
+        txtInputFloodDonate.Text = ""
+        ITextAdd.Text = ""
+        ITextCurrency8_Leave()
+        CalNet()
+    End Sub
+
     Private Sub FrmCalTax91_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         InitializeComponent()
         ' Saved values are restored only when editing an existing return.

@@ -428,7 +428,7 @@ Partial Public Class FrmCalTax91
         MainLayoutPanel.Top = 0
         MainLayoutPanel.Left = Me.Width / 2 - MainLayoutPanel.Width / 2 - 5
     End Sub
-    Private Sub ITextCurrency8_Leave()
+    Private Sub ITextCurrency8_Leave() Handles ITextCurrency8.TextChanged, ITextCurrency8.Leave
         If ITextCurrency8.Text <> "" Then
             Dim ThinkOfTax As Decimal
             Dim LimitOfTax As Decimal
