@@ -2,13 +2,6 @@ Imports Fenvevo.Net
 
 ''' <summary>Step 3, 40(1)/40(2): the salary page (FrmC1C2) and the severance attachment (FrmC1C2_Attach).</summary>
 Public Class C1C2Tests
-    Implements IDisposable
-
-    ''' <summary>Closes the program after each test: its open pages would otherwise save into the tables of later tests.</summary>
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Answering(DialogResult.OK, Sub() Pages.FrmMain = Nothing)
-    End Sub
-
     ''' <summary>Step 1 as FillMarriedTaxpayer but the spouse has income and files jointly; step 2 ticks; step 3 shown.</summary>
     Private Shared Sub JointFiler(ByVal ticks As Func(Of FrmSelect_Income, Control()))
         Dim frm = StartNewReturn()

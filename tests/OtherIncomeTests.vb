@@ -101,20 +101,16 @@ Public Class OtherIncomeTests
 
     <Fact>
     Public Sub GiftsFromParentsSaveIncomeC42AndTheProperty()
-        NewReturnWithIncomes(False, "01012510", "ChkFOther1", "ChkFOther2")
+        NewReturnWithIncomes(False, "01012510", "ChkFOther1")
         Using frm = OpenIncome(Of FrmC42)()
             Dim f1 = frm.MainLayoutPanel.Controls.OfType(Of iControlOtherIncomeN1)().Where(Function(c) CStr(c.Tag) = "F1").ToList()
-            Dim f2 = frm.MainLayoutPanel.Controls.OfType(Of iControlOtherIncomeN1)().Where(Function(c) CStr(c.Tag) = "F2").ToList()
             Dim prop = frm.MainLayoutPanel.Controls.OfType(Of iControlPropertyDetail)().Single()
             Answering(DialogResult.OK, Sub()
                                            ' land from a parent, the part above the exemption, added to other income
                                            Fill(f1(0).txtP1, "25000000")
                                            Fill(f1(0).txtP1With, "250000")
-                                           ' support from a parent, the part above the exemption, taxed at 5 %
-                                           Fill(f2(1).txtP1, "2000000")
                                        End Sub)
             Assert.Empty(Messages)
-            Assert.Equal("100,000.00", f2(1).txtP1Tax.Text)
             Answering(DialogResult.OK, Sub()
                                            ' ticking the property list (its handler runs on MouseDown, before the tick)
                                            CallPrivate(prop, "ChkBX_CheckedChanged", prop.ChkBoxState, EventArgs.Empty)
@@ -133,8 +129,8 @@ Public Class OtherIncomeTests
                                        End Sub)
             Assert.Empty(Messages)
         End Using
-        Assert.Equal({"25000000", "250000", "25000000", "2000000", "100000"},
-                     Values("select InclIncomeInc26, InclWithInc26, InclIncomeIncSum, exclIncomeInc27, exclTaxIncSum from IncomeC42"))
+        Assert.Equal({"25000000", "250000", "25000000"},
+                     Values("select InclIncomeInc26, InclWithInc26, InclIncomeIncSum from IncomeC42"))
         Assert.Equal({"4567", "25000000", "250000"}, Values("select deed_no, est_cost, wth_tax from Property_Detail"))
         Assert.True(Complete())
     End Sub

@@ -3,17 +3,8 @@ Imports Fenvevo.Net
 ''' <summary>Step 3, 40(4)(b): the dividends worksheet (FrmC4_Sheet).</summary>
 Public Class SheetTests
     Private Shared Function NewSheet() As FrmC4_Sheet
-        UseFreshDatabase()
-        Flag.inc._id = "1101700203450"
-        Flag.inc._ageOver = True
-        Flag.spo._id = ""
-        Flag.spo._incomeType = 0
-        Flag.InDisc = 0
-        Flag.NaviMenu = New List(Of iControlNavi.Navi) From {
-            New iControlNavi.Navi With {.index = 5, .FormName = "FrmC4_Sheet", .CodeID = "E0532", .Status = True}}
-        Dim frm As New FrmC4_Sheet()
-        frm.Show()
-        Return frm
+        NewReturnWithIncomes(False, "01012490", "ChkF4B")
+        Return OpenIncome(Of FrmC4_Sheet)()
     End Function
 
     ''' <summary>Cell of the worksheet grid by row and column (columns as in PND434_DET: 2 = 50 %, 3 = 30 %, 6 = 20 %).</summary>
@@ -84,7 +75,7 @@ Public Class SheetTests
         Dim sum = Rows("select f424_Nid, f424_Inc20, f424_TotInc, f424_IncCr, f424_Tot, f424_TotNet, f424_WthNet from PND424")
         Assert.Equal(1, sum.Rows.Count)
         Assert.Equal({"0107544000108", "12000", "12000", "3000", "12000", "15000", "4200"}, sum.Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray())
-        Assert.True(Flag.NaviMenu(0).Complete)
+        Assert.True(Flag.NaviMenu.Single(Function(n) n.Status).Complete)
     End Sub
 
     <Fact>

@@ -1,11 +1,11 @@
 Imports System.Text.RegularExpressions
 Imports Fenvevo.Net
 
-''' <summary>The start: FrmMain_Load reads the messages and the income codes of the built database.</summary>
+''' <summary>The start: FrmMain_Load reads the messages and the income codes of the built database and shows the start page.</summary>
 Public Class StartTests
     <Fact>
     Public Sub StartLoadsMessagesAndIncomeCodes()
-        UseFreshDatabase()
+        Assert.IsType(Of FrmStart)(StartMain().ActiveMdiChild)
         Assert.NotEqual("", Msg.MsgCode("E0315"))
         Assert.NotEmpty(IncomeInfo.GetIncomeDate("5", ""))
     End Sub

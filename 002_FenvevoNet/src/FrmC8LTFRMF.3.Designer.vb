@@ -1201,7 +1201,6 @@ Partial Class FrmC8LTFRMF
         'FrmC8LTFRMF
         '
         Me.AutoScroll = True
-        Me.AutoSize = True
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(220, Byte), Integer), CType(CType(249, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(932, 746)
         Me.Controls.Add(Me.FlowLayoutPanel1)
