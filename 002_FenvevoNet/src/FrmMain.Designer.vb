@@ -261,7 +261,7 @@ Partial Class FrmMain
         'FrmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1008, 527)
         Me.Controls.Add(Me.Button5)
         Me.Controls.Add(Me.lbMenuSwitch)
