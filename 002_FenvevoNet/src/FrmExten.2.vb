@@ -43,6 +43,18 @@ Partial Public Class FrmExten
                     ' Every change in a row reruns SumExp, so the totals follow each edit.
                     AddHandler Objct.ValueChange, AddressOf SumExp
 
+                    If Objct.ES.CodeID = "PriVate" Then
+                        Objct.txtExpInc.Text = TaxD_PmAllw
+                        If Objct.txtExpInc.TextLength > 0 Then Objct.txtExpInc.SetFormat("#,##0.00")
+                    End If
+
+                    If TypeCode = "TA" Then
+                        Objct.txtExpInc.Text = TaxD_PvdAmt
+                        Objct.txtExpSpo.Text = TaxD_PvdAmtSpo
+                        If Objct.txtExpInc.TextLength > 0 Then Objct.txtExpInc.SetFormat("#,##0.00")
+                        If Objct.txtExpSpo.TextLength > 0 Then Objct.txtExpSpo.SetFormat("#,##0.00")
+                    End If
+
                     If Objct.ES.CodeID = "Insurance" Then
                         Objct.txtExpInc.Text = TaxD_InsAmt
                         Objct.txtExpSpo.Text = TaxD_InsAmtSpo

@@ -21,14 +21,13 @@ Partial Public Class FrmExten
                             AddHandler .LeavePinMSpo, AddressOf ChkPinMotherSpo
                             If .ES.CodeID = "65y" Then
                                 ' Spouse income types 1, 3 and 6 also show the spouse's parent ID
-                                ' boxes. In that case the taxpayer's IDs come from the H fields
-                                ' rather than the plain ones.
+                                ' boxes.
                                 If Flag.SpoIncomeType = "1" Or Flag.SpoIncomeType = "3" Or Flag.SpoIncomeType = "6" Then
                                     .VisibleAllTxtF3 = True
                                     .txtPinDSpo.Text = TaxD_DadPinSpo
                                     .txtPinMSpo.Text = TaxD_MomPinSpo
-                                    .txtPinDInc.Text = TaxD_DadPinH
-                                    .txtPinMInc.Text = TaxD_MomPinH
+                                    .txtPinDInc.Text = TaxD_DadPin
+                                    .txtPinMInc.Text = TaxD_MomPin
                                 Else
                                     .VisibleAllTxtF3 = False
                                     .txtPinDInc.Text = TaxD_DadPin

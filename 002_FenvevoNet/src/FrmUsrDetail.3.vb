@@ -192,7 +192,6 @@ Partial Public Class FrmUsrDetail
         ' The alien checkbox state overrides any value set from a "SpoAlien" tag in the loop
         ' above.
         Flag.spo._alien = ChkBoxAlien.Checked 'True = ต่างชาติ
-        GAlien.Enabled = ChkBoxAlien.Checked
         If ChkBoxAlien.Checked = False Then
             ComboNation.SelectedIndex = -1
             txtPassPort.Clear()
@@ -219,6 +218,8 @@ Partial Public Class FrmUsrDetail
             ChkBoxAlien.Enabled = False
         End If
         PanelSpo1.Enabled = Enabled
+        ' After its panel: under Mono a filled box enabled inside a disabled panel clears itself.
+        GAlien.Enabled = ChkBoxAlien.Checked
         PanelSpo2.Enabled = Enabled
         ' Spouse status 9 is not kept together with IncType 2 and falls back to 0.
         If Flag.IncType = 2 And Flag.spo._status = 9 Then

@@ -297,7 +297,7 @@ Partial Public Class iControl1
 
                 RateInc = Conversion.CurFormat(dt.Rows(0)(ComboRateInc.DBFieldName).ToString)
                 For Each ItemInc In ComboRateInc.Items
-                    If Conversion.CurFormat(ItemInc) = RateInc Then
+                    If RateInc <> "" AndAlso Conversion.CurFormat(ItemInc) = RateInc Then
                         ComboRateInc.SelectedItem = ItemInc
                         Exit For
                     End If
@@ -306,7 +306,7 @@ Partial Public Class iControl1
                 If ComboRateSpo.Visible Then
                     RateSpo = Conversion.CurFormat(dt.Rows(0)(ComboRateSpo.DBFieldName).ToString)
                     For Each ItemSpo In ComboRateSpo.Items
-                        If Conversion.CurFormat(ItemSpo) = RateSpo Then
+                        If RateSpo <> "" AndAlso Conversion.CurFormat(ItemSpo) = RateSpo Then
                             ComboRateSpo.SelectedItem = ItemSpo
                             Exit For
                         End If
