@@ -32,7 +32,7 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub Rent40_5_TwoRowsSavedAndReadBackThroughTheViews()
-        NewReturnWithIncomes(False, "01012490", "ChkF5")
+        NewReturnWithIncomes("", "01012490", "ChkF5")
         Using page = OpenIncome(Of FrmC5)()
             Answering(DialogResult.OK, Sub()
                                            Dim house = Lines(page)(0)
@@ -64,7 +64,7 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub Business40_8_ActualExpenseSavedAndReadBackThroughTheViews()
-        NewReturnWithIncomes(False, "01012490", "ChkF8A")
+        NewReturnWithIncomes("", "01012490", "ChkF8A")
         Using page = OpenIncome(Of FrmC8)()
             Answering(DialogResult.OK, Sub()
                                            Dim shop = Lines(page)(0)
@@ -93,7 +93,7 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub Royalties40_3_SumRowTakesHalfUpToItsMaximum()
-        NewReturnWithIncomes(False, "01012490", "ChkF3")
+        NewReturnWithIncomes("", "01012490", "ChkF3")
         Using page = OpenIncome(Of FrmC3)()
             Answering(DialogResult.OK, Sub()
                                            Dim copyright = Lines(page)(0)
@@ -117,7 +117,7 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub Interest40_4_SavedAndReadBackThroughTheViews()
-        NewReturnWithIncomes(False, "01012490", "ChkF4A")
+        NewReturnWithIncomes("", "01012490", "ChkF4A")
         Using page = OpenIncome(Of FrmC4A)()
             Answering(DialogResult.OK, Sub()
                                            Dim deposit = Lines(page)(0)
@@ -138,7 +138,7 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub Contracting40_7_SharedWithTheSpouseWithActualExpenses()
-        NewReturnWithIncomes(True, "01012490", "ChkF7")
+        NewReturnWithIncomes("ChkBoxInSubSpo3", "01012490", "ChkF7")
         Using page = OpenIncome(Of FrmC7)()
             Answering(DialogResult.OK, Sub()
                                            Dim job = Lines(page)(0)
@@ -166,7 +166,7 @@ Public Class AbstractPagesTests
     ''' <summary>Enter stops the box's timer (on key down or key press) and moves on: the row follows the box as it is left.</summary>
     <Fact>
     Public Sub TypedShareAndChangedIncomeApplyWhenLeftWithEnter()
-        NewReturnWithIncomes(True, "01012490", "ChkF8A")
+        NewReturnWithIncomes("ChkBoxInSubSpo3", "01012490", "ChkF8A")
         Using page = OpenIncome(Of FrmC8)()
             Answering(DialogResult.OK, Sub()
                                            Dim shop = Lines(page)(0)
@@ -191,7 +191,7 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub ExpenseAtARateStopsAtTheMaximumOfTheIncomeType()
-        NewReturnWithIncomes(False, "01012490", "ChkF8A")
+        NewReturnWithIncomes("", "01012490", "ChkF8A")
         Using page = OpenIncome(Of FrmC8)()
             Answering(DialogResult.OK, Sub()
                                            Dim show = Lines(page)(0)
@@ -207,7 +207,7 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub ActualExpensesNeedAnAmountThatMatchesTheirBreakdown()
-        NewReturnWithIncomes(False, "01012490", "ChkF6")
+        NewReturnWithIncomes("", "01012490", "ChkF6")
         Using page = OpenIncome(Of FrmC6)()
             Answering(DialogResult.OK, Sub()
                                            Dim lawyer = Lines(page)(0)
@@ -236,7 +236,7 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub WithholdingAboveTheIncomeIsRefused()
-        NewReturnWithIncomes(False, "01012490", "ChkF5")
+        NewReturnWithIncomes("", "01012490", "ChkF5")
         Using page = OpenIncome(Of FrmC5)()
             Answering(DialogResult.OK, Sub()
                                            Dim house = Lines(page)(0)
@@ -254,7 +254,7 @@ Public Class AbstractPagesTests
 
     <Fact>
     Public Sub Over65ExemptionAbove190000OverAllPagesIsRefused()
-        NewReturnWithIncomes(False, "01012490", "ChkF5", "ChkF8A")
+        NewReturnWithIncomes("", "01012490", "ChkF5", "ChkF8A")
         Using rent = OpenIncome(Of FrmC5)()
             Answering(DialogResult.OK, Sub()
                                            Dim house = Lines(rent)(0)

@@ -2,23 +2,6 @@ Imports Fenvevo.Net
 
 ''' <summary>Step 3, 40(1)/40(2): the salary page (FrmC1C2) and the severance attachment (FrmC1C2_Attach).</summary>
 Public Class C1C2Tests
-    ''' <summary>Step 1 as FillMarriedTaxpayer but the spouse has income and files jointly; step 2 ticks; step 3 shown.</summary>
-    Private Shared Sub JointFiler(ByVal ticks As Func(Of FrmSelect_Income, Control()))
-        Dim frm = StartNewReturn()
-        FillMarriedTaxpayer(frm)
-        Answering(DialogResult.OK, Sub()
-                                       Click(frm.ChkBoxIncmSpo1)
-                                       Click(frm.ChkBoxInSubSpo1)
-                                   End Sub)
-        Assert.True(ToStep(2), String.Join(" | ", Messages))
-        For Each box In ticks(Pages.FrmSelect_Income)
-            Click(box)
-        Next
-        Assert.True(ToStep(3), String.Join(" | ", Messages))
-        Assert.Equal(1, Flag.SpoIncomeType)
-        Messages.Clear()
-    End Sub
-
     Private Shared Function Cols(ByVal sql As String) As String()
         Dim t = Rows(sql)
         Assert.Equal(1, t.Rows.Count)
@@ -32,7 +15,8 @@ Public Class C1C2Tests
     ''' </summary>
     <Fact>
     Public Sub SalaryPageCapsTheExpenseOnTheCombinedIncomeAndSavesPND4012()
-        JointFiler(Function(p) {p.ChkF1, p.ChkF2, p.ChkC1})
+        NewReturnWithIncomes("ChkBoxInSubSpo1", "01012510", "ChkF1", "ChkF2", "ChkC1")
+        Assert.Equal(1, Flag.SpoIncomeType)
         Dim c = Pages.FrmC1C2
         Assert.Same(c, Pages.FrmMain.ActiveMdiChild)
         Assert.True(c.txtPrvdFundSpo.Enabled)
@@ -71,7 +55,8 @@ Public Class C1C2Tests
     ''' </summary>
     <Fact>
     Public Sub SeveranceAttachmentIsSavedAndReachesForm91()
-        JointFiler(Function(p) {p.ChkF1, p.ChkFA})
+        NewReturnWithIncomes("ChkBoxInSubSpo1", "01012510", "ChkF1", "ChkFA")
+        Assert.Equal(1, Flag.SpoIncomeType)
         Answering(DialogResult.OK, Sub()
                                        Fill(Pages.FrmC1C2.txtSaIncomeInc, "600000")
                                        Fill(Pages.FrmC1C2.txtSaWthInc, "30000")

@@ -13,7 +13,7 @@ Public Class OtherIncomeTests
 
     <Fact>
     Public Sub RmfSaleSavesTheLtfRmfRow()
-        NewReturnWithIncomes(False, "01012510", "ChkFR")
+        NewReturnWithIncomes("", "01012510", "ChkFR")
         Using frm = OpenIncome(Of FrmC8LTFRMF)()
             Assert.False(frm.ITextCurrency2.Visible)
             Assert.False(frm.PanelLTF.Visible)
@@ -37,7 +37,7 @@ Public Class OtherIncomeTests
 
     <Fact>
     Public Sub RmfSpouseSideOnlyWhenFiledJointlyAndSplitMustMatchTheGain()
-        NewReturnWithIncomes(True, "01012510", "ChkFR")
+        NewReturnWithIncomes("ChkBoxInSubSpo3", "01012510", "ChkFR")
         Using frm = OpenIncome(Of FrmC8LTFRMF)()
             Assert.True(frm.ITextCurrency2.Visible)
             Answering(DialogResult.OK, Sub()
@@ -62,7 +62,7 @@ Public Class OtherIncomeTests
 
     <Fact>
     Public Sub LandSaleSavesPND409()
-        NewReturnWithIncomes(False, "01012510", "ChkF8B")
+        NewReturnWithIncomes("", "01012510", "ChkF8B")
         Using frm = OpenIncome(Of FrmC9)()
             Dim sale = frm.MainLayoutPanel.Controls.OfType(Of iUC9x)().Single()
             Answering(DialogResult.OK, Sub()
@@ -85,7 +85,7 @@ Public Class OtherIncomeTests
 
     <Fact>
     Public Sub LandSaleWithoutYearsIsRefused()
-        NewReturnWithIncomes(False, "01012510", "ChkF8B")
+        NewReturnWithIncomes("", "01012510", "ChkF8B")
         Using frm = OpenIncome(Of FrmC9)()
             Dim sale = frm.MainLayoutPanel.Controls.OfType(Of iUC9x)().Single()
             Answering(DialogResult.OK, Sub()
@@ -101,7 +101,7 @@ Public Class OtherIncomeTests
 
     <Fact>
     Public Sub GiftsFromParentsSaveIncomeC42AndTheProperty()
-        NewReturnWithIncomes(False, "01012510", "ChkFOther1")
+        NewReturnWithIncomes("", "01012510", "ChkFOther1")
         Using frm = OpenIncome(Of FrmC42)()
             Dim f1 = frm.MainLayoutPanel.Controls.OfType(Of iControlOtherIncomeN1)().Where(Function(c) CStr(c.Tag) = "F1").ToList()
             Dim prop = frm.MainLayoutPanel.Controls.OfType(Of iControlPropertyDetail)().Single()
@@ -137,7 +137,7 @@ Public Class OtherIncomeTests
 
     <Fact>
     Public Sub GiftWithoutWithholdingIsRefused()
-        NewReturnWithIncomes(False, "01012510", "ChkFOther1")
+        NewReturnWithIncomes("", "01012510", "ChkFOther1")
         Using frm = OpenIncome(Of FrmC42)()
             Dim f1 = frm.MainLayoutPanel.Controls.OfType(Of iControlOtherIncomeN1)().Where(Function(c) CStr(c.Tag) = "F1").ToList()
             Answering(DialogResult.OK, Sub()
@@ -151,7 +151,7 @@ Public Class OtherIncomeTests
 
     <Fact>
     Public Sub IncomeTaxedSeparatelySavesIncomeC42Other()
-        NewReturnWithIncomes(False, "01012510", "ChkFOtherWithoutTax")
+        NewReturnWithIncomes("", "01012510", "ChkFOtherWithoutTax")
         Using frm = OpenIncome(Of FrmCOtherIncWithOutTax)()
             Dim sum = frm.MainLayoutPanel.Controls.OfType(Of iControlOtherIncomeN1)().Single()
             Assert.False(sum.txtP2.Visible)

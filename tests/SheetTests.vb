@@ -3,7 +3,7 @@ Imports Fenvevo.Net
 ''' <summary>Step 3, 40(4)(b): the dividends worksheet (FrmC4_Sheet).</summary>
 Public Class SheetTests
     Private Shared Function NewSheet() As FrmC4_Sheet
-        NewReturnWithIncomes(False, "01012490", "ChkF4B")
+        NewReturnWithIncomes("", "01012490", "ChkF4B")
         Return OpenIncome(Of FrmC4_Sheet)()
     End Function
 

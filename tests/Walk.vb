@@ -41,13 +41,14 @@ Module Walk
     End Sub
 
     ''' <summary>
-    ''' Steps 1-3: a married filer born on born, the spouse without income or, when joint, with
-    ''' 40(2)-40(8) income taxed jointly; the named boxes of step 2 ticked; step 3 shown.
+    ''' Steps 1-3: a married filer born on born, the spouse without income or, when spouseIncome
+    ''' names a box of step 1 (ChkBoxInSubSpo3: 40(2)-40(8) taxed jointly), with that income; the
+    ''' named boxes of step 2 ticked; step 3 shown.
     ''' </summary>
-    Public Sub NewReturnWithIncomes(ByVal joint As Boolean, ByVal born As String, ParamArray boxes As String())
+    Public Sub NewReturnWithIncomes(ByVal spouseIncome As String, ByVal born As String, ParamArray boxes As String())
         Dim detail = StartNewReturn()
         FillMarriedTaxpayer(detail, born)
-        If joint Then Answering(DialogResult.OK, Sub() Click(detail.ChkBoxInSubSpo3))
+        If spouseIncome <> "" Then Answering(DialogResult.OK, Sub() Click(detail.Controls.Find(spouseIncome, True).Single()))
         Assert.True(ToStep(2), String.Join(" | ", Messages))
         Answering(DialogResult.OK, Sub()
                                        For Each box In boxes
