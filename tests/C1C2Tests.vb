@@ -11,7 +11,8 @@ Public Class C1C2Tests
     ''' <summary>
     ''' Taxpayer: 40(1) 600,000 less the provident fund above 10,000 (20,000), plus 40(2) 50,000 =
     ''' 630,000, expense capped at 100,000. Spouse: 150,000 + 80,000 = 230,000 reaches the cap only
-    ''' together. Unticking 40(2) on step 2 later drops its figures from the page and PND4012.
+    ''' together. Unticking 40(2) on step 2, after the page was left by its own button, drops its
+    ''' figures from the page and PND4012.
     ''' </summary>
     <Fact>
     Public Sub SalaryPageCapsTheExpenseOnTheCombinedIncomeAndSavesPND4012()
@@ -37,7 +38,9 @@ Public Class C1C2Tests
         Assert.Equal({"630,000.00", "100,000.00", "530,000.00", "25,000.00"}, {c.txtBalanceInc.Text, c.txtWthPayInc.Text, c.txtNetInc.Text, c.txtNetWthInc.Text})
         Assert.Equal({"230,000.00", "100,000.00", "130,000.00", "7,000.00"}, {c.txtBalanceSpo.Text, c.txtWthPaySpo.Text, c.txtNetSpo.Text, c.txtNetWthSpo.Text})
         Const totals As String = "select f402_Inc, f402_IncSpo, f4012_BfExp, f4012_Exp, f4012_TotNet, f4012_TotWth, f4012_BfExpSpo, f4012_ExpSpo, f4012_TotNetSpo, f4012_TotWthSpo from PND4012"
-        Assert.True(ToStep(4), String.Join(" | ", Messages))
+        Answering(DialogResult.OK, Sub() Press(c.IControlNaviUnder1.btnNext)) ' its own "ทำรายการต่อไป": step 4
+        Settle()
+        Assert.Equal(4, Pages.FrmMain.CurrentX)
         Assert.Equal({"50000", "80000", "630000", "100000", "530000", "25000", "230000", "100000", "130000", "7000"}, Cols(totals))
 
         Assert.True(ToStep(2))

@@ -111,6 +111,12 @@ Public Class CalTaxTests
         Assert.Equal(159000.0, frm.ITextExcept.ValueDbl)
         Assert.Equal(371000.0, frm.ITextTotalNo7.ValueDbl)
         Assert.Equal(14600.0, frm.ITextTotalNo8.ValueDbl)
+        ' A donation, then "ล้างข้อความ" answered OK: the figures without it come back.
+        Answering(DialogResult.OK, Sub() Fill(frm.ITextDonate, "1000"))
+        Assert.Equal({370000.0, 14500.0}, {frm.ITextTotalNo7.ValueDbl, frm.ITextTotalNo8.ValueDbl})
+        Answering(DialogResult.OK, Sub() frm.MainLayoutPanel.Controls.OfType(Of iControlNaviUnder)().Single().btnClear.PerformClick())
+        Assert.Equal("", frm.ITextDonate.Text)
+        Assert.Equal({371000.0, 14600.0}, {frm.ITextTotalNo7.ValueDbl, frm.ITextTotalNo8.ValueDbl})
         Assert.True(ToStep(6), String.Join(" | ", Messages))
         Dim saved = Rows("select * from TaxCal90")
         Assert.Equal(1, saved.Rows.Count)

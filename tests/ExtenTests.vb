@@ -62,6 +62,8 @@ Public Class ExtenTests
         ' The mother's allowance is shown beside her ID; only the spouse's boxes follow the spouse.
         Assert.Equal("30,000.00", Parents(frm, "65y").txtExp2Inc.Text)
         Assert.True(Parents(frm, "65y").txtExp2Inc.Visible)
+        ' One health-insurance amount covers both parents.
+        Assert.False(Parents(frm, "ParentIns").txtExp2Inc.Visible)
         Assert.False(Parents(frm, "ParentIns").txtExp2Spo.Visible)
         Assert.Equal(194000.0, total.txtExpInc.ValueDbl)
         Assert.True(ToStep(5), String.Join(" | ", Messages))

@@ -47,6 +47,12 @@ Module Typist
         Raise(box, "OnLeave", EventArgs.Empty)
     End Sub
 
+    ''' <summary>Presses a button as a mouse does: the button down, then the click.</summary>
+    Public Sub Press(ByVal button As Control)
+        Raise(button, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Click(button)
+    End Sub
+
     Public Sub Click(ByVal box As Control)
         Raise(box, "OnClick", EventArgs.Empty)
         Raise(box, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))

@@ -89,8 +89,7 @@ Partial Public Class FrmCalTax90
 
     Protected Overrides Sub OnEnabledChanged(e As EventArgs)
         MyBase.OnEnabledChanged(e)
-        ' Disabling the form clears only the entry fields. The derived totals stay until the next
-        ' recalculation.
+        ' Disabling the form ("ล้างข้อความ") clears the entry fields and works the totals out again.
         If Not Enabled And Not Material.Design.ToggledByDialog() Then
             ClearData()
         End If
@@ -151,6 +150,7 @@ Partial Public Class FrmCalTax90
         If IChkBox91.CheckState = CheckState.Checked Then
             IChkBox91.CheckState = CheckState.Unchecked
         End If
+        ITextDonate_Leave()
     End Sub
     Private Sub FrmCalTax90_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         InitializeComponent()

@@ -46,6 +46,8 @@ Partial Public Class FrmExten
                     If Objct.ES.CodeID = "PriVate" Then
                         Objct.txtExpInc.Text = TaxD_PmAllw
                         If Objct.txtExpInc.TextLength > 0 Then Objct.txtExpInc.SetFormat("#,##0.00")
+                        Objct.txtExpSpo.Text = TaxD_AllwSpo
+                        If Objct.txtExpSpo.TextLength > 0 Then Objct.txtExpSpo.SetFormat("#,##0.00")
                     End If
 
                     If TypeCode = "TA" Then

@@ -72,8 +72,9 @@ Partial Public Class FrmExten
         Dim SpoVisible As Boolean = Flag.SpoIncomeType = "1" Or Flag.SpoIncomeType = "3"
         CreateObjExtenSimple(T0L, "T0", False)
         CreateObjExtenChild7(T1L, "T1", False)
-        CreateObjExtenParent(T2L, "T2.1", SpoVisible, 30000)
-        CreateObjExtenParent(T2L, "T2.2", SpoVisible, 0)
+        ' 30,000 for each parent shows both amounts; one health amount covers both parents.
+        CreateObjExtenParent(T2L, "T2.1", True, 30000)
+        CreateObjExtenParent(T2L, "T2.2", False, 0)
         CreateObjExtenSimple(T3L, "T3", False)
         CreateObjExtenSimple(TAL, "TA", False)
         CreateObjRealEsate(TBL, "T5", False)

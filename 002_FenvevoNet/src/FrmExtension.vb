@@ -52,6 +52,7 @@ Partial Public Class FrmExten : Inherits Form
 #Region "Declare String"
 
     Private TaxD_PmAllw As String = ""
+    Private TaxD_AllwSpo As String = ""
     Private TaxD_ChdAmt As String
 
     Private TaxD_DadAmt As String = ""
@@ -160,6 +161,7 @@ Partial Public Class FrmExten : Inherits Form
                 TaxD_SumAmt = ChkNull(rowTaxD("TaxD_SumAmt"))
 
                 TaxD_PmAllw = ChkNull(rowTaxD("TaxD_PmAllw"))
+                TaxD_AllwSpo = ChkNull(rowTaxD("TaxD_AllwSpo"))
 
                 TaxD_ChdAmtSpo = ChkNull(rowTaxD("TaxD_ChdAmtSpo"))
                 'รายการยกเว้นภาษี คู่สมรส

@@ -127,8 +127,11 @@ Public Class FrmMain
 
         If Me.ActiveMdiChild IsNot Nothing Then
             LastActiveForm = Me.ActiveMdiChild
-            ' Mono deactivates the page it leaves only while that page holds the focus (a click on
-            ' the step bar takes it), and raises Activated again only for a deactivated page.
+            ' Mono raises Activated again only for a page it deactivated, and deactivates the page
+            ' it leaves only while that page holds the focus. The step bar first takes the focus
+            ' out of the page, as here, so that a button of the page (which took the focus on
+            ' mouse down) is not given it back when the page is shown again.
+            PanelMenu.Focus()
             ActiveControl = LastActiveForm
             Try
                 If LastActiveForm.ValueValidating Then

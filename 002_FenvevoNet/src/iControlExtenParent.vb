@@ -62,10 +62,10 @@ Public Class iControlExtenParent
 
     Public Property VisibleAllTxtF2() As Boolean
         Get
-            Return txtExp1Spo.Visible And txtExp2Spo.Visible
+            Return txtExp2Inc.Visible And txtExp2Spo.Visible
         End Get
         Set(ByVal Value As Boolean)
-            txtExp1Spo.Visible = Value
+            txtExp2Inc.Visible = Value
             txtExp2Spo.Visible = Value
         End Set
     End Property
