@@ -46,6 +46,8 @@ Public Class ExtenTests
         Assert.Equal({"EmtSpo", "PriVate", "Insurance", "Bamnan", "InsSpo", "SocialInsurance", Nothing}, simple.Select(Function(r) r.ES.CodeID).ToArray())
         Dim total = simple.Last()
         Assert.Same(total, frm.MainLayoutPanel.Controls(frm.MainLayoutPanel.Controls.Count - 1))
+        ' The total row holds its navigation bar whole, at the font's size.
+        Assert.InRange(total.IControlNaviUnder1.Bottom, 0, total.ClientSize.Height)
         Answering(DialogResult.OK, Sub()
                                        Fill(Row(frm, "PriVate").txtExpInc, "60000")
                                        Fill(Row(frm, "Insurance").txtExpInc, "150000")

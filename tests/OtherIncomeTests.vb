@@ -15,6 +15,7 @@ Public Class OtherIncomeTests
     Public Sub RmfSaleSavesTheLtfRmfRow()
         NewReturnWithIncomes("", "01012510", "ChkFR")
         Using frm = OpenIncome(Of FrmC8LTFRMF)()
+            Assert.IsType(Of iHeadControl)(frm.FlowLayoutPanel1.Controls(0))
             Assert.False(frm.ITextCurrency2.Visible)
             Assert.False(frm.PanelLTF.Visible)
             Answering(DialogResult.OK, Sub()
@@ -105,6 +106,11 @@ Public Class OtherIncomeTests
         Using frm = OpenIncome(Of FrmC42)()
             Dim f1 = frm.MainLayoutPanel.Controls.OfType(Of iControlOtherIncomeN1)().Where(Function(c) CStr(c.Tag) = "F1").ToList()
             Dim prop = frm.MainLayoutPanel.Controls.OfType(Of iControlPropertyDetail)().Single()
+            ' The panel holds the page's buttons, and scrolled to its end the page shows them.
+            Dim navi = frm.MainLayoutPanel.Controls.OfType(Of iControlNaviUnder)().Single()
+            Assert.InRange(navi.Bottom, 0, frm.MainLayoutPanel.ClientSize.Height)
+            frm.AutoScrollPosition = New Point(0, frm.DisplayRectangle.Height)
+            Assert.InRange(frm.PointToClient(navi.PointToScreen(New Point(0, navi.Height))).Y, navi.Height, frm.ClientSize.Height)
             Answering(DialogResult.OK, Sub()
                                            ' land from a parent, the part above the exemption, added to other income
                                            Fill(f1(0).txtP1, "25000000")
@@ -137,8 +143,14 @@ Public Class OtherIncomeTests
 
     <Fact>
     Public Sub GiftWithoutWithholdingIsRefused()
-        NewReturnWithIncomes("", "01012510", "ChkFOther1")
+        NewReturnWithIncomes("", "01012510", "ChkFOther2")
         Using frm = OpenIncome(Of FrmC42)()
+            ' The other gifts section, ticked on step 2 later, comes above the property list and the buttons.
+            Assert.True(ToStep(2), String.Join(" | ", Messages))
+            Answering(DialogResult.OK, Sub() Click(Pages.FrmSelect_Income.ChkFOther1))
+            Assert.True(ToStep(3), String.Join(" | ", Messages))
+            Assert.Same(frm, OpenIncome(Of FrmC42)())
+            Assert.IsType(Of iControlNaviUnder)(frm.MainLayoutPanel.Controls(frm.MainLayoutPanel.Controls.Count - 1))
             Dim f1 = frm.MainLayoutPanel.Controls.OfType(Of iControlOtherIncomeN1)().Where(Function(c) CStr(c.Tag) = "F1").ToList()
             Answering(DialogResult.OK, Sub()
                                            Fill(f1(0).txtP1, "25000000")

@@ -46,6 +46,19 @@ Public Class StepsTests
         Assert.Equal({"FrmC1C2", "FrmC8"}, SubMenu().Select(Function(n) n.Nav.FormName).ToArray())
         Assert.Contains(Flag.ExList, Function(x) x.EFlag AndAlso x.CodeID = sel.ChkE25.CodeID)
         Assert.Contains(Flag.ExList, Function(x) x.EFlag AndAlso x.CodeID = "EmtSpo")
+        ' Enough pages to wrap the sub-menu: both rows of tabs show whole, above the pages.
+        Assert.True(ToStep(2), String.Join(" | ", Messages))
+        Answering(DialogResult.OK, Sub()
+                                       For Each box In {sel.ChkF3, sel.ChkF4B, sel.ChkF5, sel.ChkF8B, sel.ChkFOther1, sel.ChkFOtherWithoutTax}
+                                           Click(box)
+                                       Next
+                                   End Sub)
+        Assert.True(ToStep(3), String.Join(" | ", Messages))
+        Dim mdi = Pages.FrmMain.Controls.OfType(Of MdiClient)().Single()
+        For Each entry In SubMenu()
+            Assert.True(Pages.FrmMain.PanelSubMenu.ClientRectangle.Contains(entry.Bounds), entry.LabelText & " " & entry.Bounds.ToString())
+            Assert.InRange(Pages.FrmMain.PointToClient(entry.PointToScreen(New Point(0, entry.Height))).Y, 0, mdi.Top)
+        Next
     End Sub
 
     ''' <summary>Coming back to steps 1 and 2 keeps what the user chose there, and the incomes and deductions follow.</summary>

@@ -432,6 +432,11 @@ Partial Public Class FrmC42
 
         MainLayoutPanel.Controls.Add(iCPropertyDetail)
         MainLayoutPanel.Controls.Add(iCtrlNaviUnder)
+        ' The property list and the buttons go last, below rows added on this activation, and the
+        ' panel ends below the buttons.
+        MainLayoutPanel.Controls.SetChildIndex(iCPropertyDetail, MainLayoutPanel.Controls.Count - 1)
+        MainLayoutPanel.Controls.SetChildIndex(iCtrlNaviUnder, MainLayoutPanel.Controls.Count - 1)
+        MainLayoutPanel.Height = iCtrlNaviUnder.Bottom + iCtrlNaviUnder.Margin.Bottom
         Return Loaded
 
     End Function

@@ -363,11 +363,12 @@ Partial Public Class FrmC8LTFRMF
             With .lbSpo2
                 .Left = 790
             End With
-            ' Panels flow in the order they are added: header, RMF, LTF, then the sums.
+            ' Panels flow in the order header, RMF, LTF, then the sums; the header is put first.
             FlowLayoutPanel1.Controls.Add(head)
             FlowLayoutPanel1.Controls.Add(PanelRMF)
             FlowLayoutPanel1.Controls.Add(PanelLTF)
             FlowLayoutPanel1.Controls.Add(PanelSum)
+            FlowLayoutPanel1.Controls.SetChildIndex(head, 0)
             If Edit Then
                 ' LoadData runs before the update below. The screen therefore shows the loaded
                 ' values while the stored over-65 columns are nulled. The update has no WHERE

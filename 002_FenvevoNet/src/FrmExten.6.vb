@@ -59,6 +59,7 @@ Partial Public Class FrmExten
     ''' for "0992" filers, and the total row tSum last.
     ''' </summary>
     Private Sub FrmExten_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        LoadThread.Join()
         SelectData()
         SelectDataAttach()
         ' The rows raise ValueChange (SumExp) while their saved amounts are filled in, so the

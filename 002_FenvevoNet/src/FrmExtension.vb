@@ -119,6 +119,7 @@ Partial Public Class FrmExten : Inherits Form
     Private TaxD_DebitCardSpo As String = ""
 
     Private inx_ictrl_acc As Integer = -1
+    Private LoadThread As Threading.Thread
 
 #End Region
 
@@ -274,9 +275,10 @@ Partial Public Class FrmExten : Inherits Form
         TAL = New List(Of iControlExtenSimple)
         TBL = New List(Of iControlExtenRealEstate)
 
-        ' SelectExc runs on this background thread, and nothing in the constructor waits for it.
-        ' Code that reads the TaxD_ fields or the limits must not assume the load has finished.
+        ' SelectExc runs on this background thread; the constructor does not wait for it, and
+        ' FrmExten_Activated joins it before it reads the TaxD_ fields or the limits.
         Dim t As New Threading.Thread(AddressOf SelectExc)
+        LoadThread = t
         ' The thread is set to STA before Start, because the apartment state cannot be changed
         ' once the thread is running.
         t.SetApartmentState(Threading.ApartmentState.STA)

@@ -666,13 +666,16 @@ Public Class FrmMain
             For Each c As iNaviControl In Me.PanelSubMenu.Controls
                 w += c.Width
             Next
-            ' If the controls plus a 20 pixel margin do not fit on one line, the strip is made 142
-            ' high instead of 119 to show the wrapped sub menu.
+            ' If the controls plus a 20 pixel margin do not fit on one line, the sub menu is made two
+            ' rows high instead of one to show the wrapped tabs. A row is a tab's height, which
+            ' scales to the font, and its 1 pixel margin; the strip ends 1 pixel below the sub menu.
+            Dim rowH As Integer = If(PanelSubMenu.Controls.Count = 0, 23, PanelSubMenu.Controls(0).Height + 1)
             If w + 20 > PanelSubMenu.Width Then
-                wid = 142
+                PanelSubMenu.Height = 2 * rowH
             Else
-                wid = 119
+                PanelSubMenu.Height = rowH
             End If
+            wid = PanelMenuBG.Top + PanelSubMenu.Bottom + 1
 
             MenuStrip1.Size = New Size(101, wid)
             PanelMenuBG.Height = MenuStrip1.Height - PanelMenuBG.Top

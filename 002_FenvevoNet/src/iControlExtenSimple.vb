@@ -132,9 +132,9 @@ Public Class iControlExtenSimple
         Set(value As Boolean)
             Flag_Menu = value
             IControlNaviUnder1.Visible = value
-            ' 67 leaves room for the navigation bar, which starts at y 30 and is 36 high; 21 shows
+            ' The row ends below the navigation bar, which is as high as the font makes it; 21 shows
             ' only the amount row.
-            If value Then Me.Height = 67 Else Me.Height = 21
+            If value Then Me.Height = IControlNaviUnder1.Bottom + 1 Else Me.Height = 21
         End Set
     End Property
 End Class
