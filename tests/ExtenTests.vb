@@ -46,8 +46,9 @@ Public Class ExtenTests
         Assert.Equal({"EmtSpo", "PriVate", "Insurance", "Bamnan", "InsSpo", "SocialInsurance", Nothing}, simple.Select(Function(r) r.ES.CodeID).ToArray())
         Dim total = simple.Last()
         Assert.Same(total, frm.MainLayoutPanel.Controls(frm.MainLayoutPanel.Controls.Count - 1))
-        ' The total row holds its navigation bar whole, at the font's size.
+        ' The total row holds its navigation bar, and the bar its buttons, whole at the font's size.
         Assert.InRange(total.IControlNaviUnder1.Bottom, 0, total.ClientSize.Height)
+        Assert.InRange(total.IControlNaviUnder1.btnNext.Bottom, 0, total.IControlNaviUnder1.ClientSize.Height)
         Answering(DialogResult.OK, Sub()
                                        Fill(Row(frm, "PriVate").txtExpInc, "60000")
                                        Fill(Row(frm, "Insurance").txtExpInc, "150000")

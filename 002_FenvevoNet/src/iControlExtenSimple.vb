@@ -132,8 +132,9 @@ Public Class iControlExtenSimple
         Set(value As Boolean)
             Flag_Menu = value
             IControlNaviUnder1.Visible = value
-            ' The row ends below the navigation bar, which is as high as the font makes it; 21 shows
-            ' only the amount row.
+            ' The navigation bar holds its buttons, which are as high as the font makes them, and the
+            ' row ends below the bar; 21 shows only the amount row.
+            IControlNaviUnder1.Height = IControlNaviUnder1.btnNext.Bottom + IControlNaviUnder1.btnNext.Top
             If value Then Me.Height = IControlNaviUnder1.Bottom + 1 Else Me.Height = 21
         End Set
     End Property
