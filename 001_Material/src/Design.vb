@@ -436,7 +436,7 @@ Public Class Design
             ' Refreshed here so the decimal limit also applies to text that was already in the
             ' box.
             ChrDotInx = InStr(Me.Text, ".")
-            MyBase.OnGotFocus(e)
+            If Not TabAuto Then MyBase.OnGotFocus(e)
         End Sub
         Protected Overrides Sub OnLostFocus(ByVal e As System.EventArgs)
             If Not IsNotting() Then
@@ -541,7 +541,7 @@ Public Class Design
             MyBase.OnKeyPress(e)
         End Sub
         Protected Overrides Sub OnGotFocus(ByVal e As System.EventArgs)
-            MyBase.OnGotFocus(e)
+            If Not TabAuto Then MyBase.OnGotFocus(e)
             If TabAuto Then
                 SendKeys.Send("{TAB}")
             Else
@@ -614,7 +614,7 @@ Public Class Design
             MyBase.OnKeyPress(e)
         End Sub
         Protected Overrides Sub OnGotFocus(ByVal e As System.EventArgs)
-            MyBase.OnGotFocus(e)
+            If Not TabAuto Then MyBase.OnGotFocus(e)
             If TabAuto Then
                 SendKeys.Send("{TAB}")
             Else
@@ -703,7 +703,7 @@ Public Class Design
             MyBase.OnKeyPress(e)
         End Sub
         Protected Overrides Sub OnGotFocus(ByVal e As System.EventArgs)
-            MyBase.OnGotFocus(e)
+            If Not TabAuto Then MyBase.OnGotFocus(e)
             If TabAuto Then
                 SendKeys.Send("{TAB}")
             Else
