@@ -109,6 +109,7 @@ Module FileMGR
             objReader.Close()
             Return True
         Catch ex As Exception
+            objReader.Close()
             Return False
         End Try
 
