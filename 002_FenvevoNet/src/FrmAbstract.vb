@@ -414,6 +414,9 @@ Public MustInherit Class FrmAbstract : Inherits Form
 
             .Controls.Remove(sender)
             iC.Remove(sender)
+            If sender IsNot SumControl_Type1 And sender IsNot SumControl_Type2 Then
+                sender.Dispose()
+            End If
             sender = Nothing
 
             CountIncome = iC.Count
@@ -450,6 +453,7 @@ Public MustInherit Class FrmAbstract : Inherits Form
                 .Controls.Remove(SumControl_Type1)
                 iC.Remove(SumControl_Type1)
                 SumControl_Type1.RemoveInDB()
+                SumControl_Type1.Dispose()
                 SumControl_Type1 = Nothing
                 good_Sum_Source = True
             End If
@@ -458,6 +462,7 @@ Public MustInherit Class FrmAbstract : Inherits Form
                 .Controls.Remove(SumControl_Type2)
                 iC.Remove(SumControl_Type2)
                 SumControl_Type2.RemoveInDB()
+                SumControl_Type2.Dispose()
                 SumControl_Type2 = Nothing
                 good_Sum_Source = True
             End If
@@ -855,6 +860,8 @@ Public MustInherit Class FrmAbstract : Inherits Form
                 ' because OnRemoveIC_Click changes iC while iC is being enumerated.
                 If ex.Message = "byPass" Then
                     byControl.Add(item)
+                Else
+                    Throw
                 End If
                 ' The exception is rethrown when every row has thrown, so at least one row always
                 ' remains on the form.
@@ -914,18 +921,18 @@ Public MustInherit Class FrmAbstract : Inherits Form
         Return True
     End Function
     ''' <summary>
-    ''' Totals are compared with exact equality. The spouse total is only checked when its field is
+    ''' Totals are compared after rounding to two decimal places. The spouse total is only checked when its field is
     ''' visible.
     ''' </summary>
     Protected Function ValidateCharges(ByVal IncSum As Double, SpoSum As Double) As Boolean
         Dim S65 As String = "ของคู่สมรส"
         If IControlCharges1 IsNot Nothing Then
             With IControlCharges1
-                If IncSum <> .txtTotInc.ValueDbl Then
+                If Math.Round(IncSum, 2) <> Math.Round(.txtTotInc.ValueDbl, 2) Then
                     Msg.Show("E0066", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                     Return False
                 End If
-                If .txtTotSpo.Visible AndAlso SpoSum <> .txtTotSpo.ValueDbl Then
+                If .txtTotSpo.Visible AndAlso Math.Round(SpoSum, 2) <> Math.Round(.txtTotSpo.ValueDbl, 2) Then
                     Msg.Show("E0066", S65, "ข้อความปฏิเสธ")
                     Return False
                 End If
@@ -933,11 +940,11 @@ Public MustInherit Class FrmAbstract : Inherits Form
         Else
             If IControlChargesEX IsNot Nothing Then
                 With IControlChargesEX
-                    If IncSum <> .txtTotInc.ValueDbl Then
+                    If Math.Round(IncSum, 2) <> Math.Round(.txtTotInc.ValueDbl, 2) Then
                         Msg.Show("E0066", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                         Return False
                     End If
-                    If .txtTotSpo.Visible AndAlso SpoSum <> .txtTotSpo.ValueDbl Then
+                    If .txtTotSpo.Visible AndAlso Math.Round(SpoSum, 2) <> Math.Round(.txtTotSpo.ValueDbl, 2) Then
                         Msg.Show("E0066", S65, "ข้อความปฏิเสธ")
                         Return False
                     End If
