@@ -180,6 +180,7 @@ Public Class FrmAccReport
 
         Catch ex As Exception
             Complete = False
+            MessageBox.Show(ex.Message, "ข้อความปฏิเสธ", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
         End Try
 
@@ -240,8 +241,7 @@ Public Class FrmAccReport
     End Sub
 
     Private Sub btnAccepted_Click(sender As Object, e As EventArgs) Handles btnAccepted.Click
-        If ValidateValue() Then
-            InsertData()
+        If ValidateValue() AndAlso InsertData() Then
             Complete = True
             Me.Hide()
             My.Forms.FrmMain.Show()
