@@ -227,6 +227,7 @@ Partial Public Class FrmC1C2
                     txtPrvdFundInc.Enabled = True
                 Else
                     txtPrvdFundInc.Enabled = False
+                    txtPrvdFundInc.Text = ""
                     txtModuleInc.Text = "" ' เลขเฉพาะ แบบสนง. พรก.
                 End If
 
@@ -234,18 +235,21 @@ Partial Public Class FrmC1C2
                     txtGBKInc.Enabled = True
                 Else
                     txtGBKInc.Enabled = False
+                    txtGBKInc.Text = ""
                 End If
 
                 If Flag.ExC3 = True Then
                     txtTeachInc.Enabled = True
                 Else
                     txtTeachInc.Enabled = False
+                    txtTeachInc.Text = ""
                 End If
 
                 If Flag.ExC4 = True Then
                     txtLaborLawInc.Enabled = True
                 Else
                     txtLaborLawInc.Enabled = False
+                    txtLaborLawInc.Text = ""
                 End If
 
                 If Flag.ExC1 = True And Flag.ExC2 = True And Flag.ExC3 = True And Flag.ExC4 = True And Flag.ExC5 = True Then
@@ -266,6 +270,7 @@ Partial Public Class FrmC1C2
             ' read-only rather than disabled, so its value stays readable.
             If Flag.SpoAgeOver = True Then
                 taxPayerSpo(12).Enabled = True
+                taxPayerSpo(12).ReadOnly = (taxPayerSpo(10).Text = "")
             Else
                 taxPayerSpo(12).ReadOnly = True
             End If
@@ -607,6 +612,7 @@ Partial Public Class FrmC1C2
 
                 Else
                     txtGBKInc.Enabled = False
+                    txtGBKInc.Text = ""
                 End If
 
                 If Flag.ExC3 = True Then
