@@ -252,19 +252,19 @@ Partial Public Class FrmC1C2
 
             Case 10, 12 'ภงด.2 หัก (12)
                 ' This is worked out before the check below. If slot 12 is larger than slot 10,
-                ' the result is negative, slot 12 is cleared, and the check further down shows it
-                ' as 0.00.
+                ' slot 12 is cleared and slot 13 is worked out again from slot 10 alone.
                 iFld(13).Text = iFld(10).ValueDbl - iFld(12).ValueDbl
 
                 If (iFld(10).Text <> "") Or (iFld(12).Text <> "") Then
                     If iFld(10).ValueDbl < iFld(12).ValueDbl Then
                         iFld(12).Text = ""
+                        iFld(13).Text = iFld(10).ValueDbl - iFld(12).ValueDbl
                         iFld(13).SetFormat()
                     Else
                         Util.SetNullValIsZero(iFld(13))
                     End If
 
-                    ' Example: 5000 - 8000 = -3000, which is shown as "0.00".
+                    ' A result of zero or less is shown as "0.00".
                     If iFld(13).ValueDbl <= 0 Then
                         iFld(13).Text = "0.00"
                     Else
