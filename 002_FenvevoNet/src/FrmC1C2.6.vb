@@ -183,16 +183,20 @@ Partial Public Class FrmC1C2
         Dim data2() As Object = {txtModuleSpo, txtGBKSpo, txtTeachSpo, txtLaborLawSpo, txtExpSaveingSpo}
 
         ' Totals are recalculated only when at least one of the five boxes has text. Otherwise the
-        ' total box keeps what it held before. For example, 10,000 and 2,500.50 with the other
+        ' total box is cleared. For example, 10,000 and 2,500.50 with the other
         ' three at zero show 12,502.50.
         If ObjectNotNull(data) = True Then
             txtTotalInc.Text = ObjectSumVal(data)
             txtTotalInc.SetFormat("#,##0.00")
+        Else
+            txtTotalInc.Text = ""
         End If
 
         If ObjectNotNull(data2) = True Then
             txtTotalSpo.Text = ObjectSumVal(data2)
             txtTotalSpo.SetFormat("#,##0.00")
+        Else
+            txtTotalSpo.Text = ""
         End If
 
         ' A key is added only when its box is not blank, so a blank box leaves its column out of
