@@ -181,9 +181,9 @@ Partial Public Class FrmC1C2
                     iFld(19).Text = ""
                 End If
             Else
-                ' chk is overwritten on each pass, so it reflects the last owner checked unless
-                ' the combined check below sets it.
-                chk = False
+                ' chk is cleared only on the first pass, so a failure from either owner is kept
+                ' through the remaining pass.
+                If n = 1 Then chk = False
             End If
 
             Dim amt As Decimal = 0
