@@ -4,7 +4,7 @@ Partial Public Class FrmC1C2
     ''' <summary>
     ''' Clearing an income field only locks its dependent fields. Nothing here unlocks them again.
     ''' </summary>
-    Private Sub txtSaIncomeInc_TextChanged(sender As Object, e As EventArgs) Handles txtEtcIncomeInc.TextChanged, txtSaIncomeInc.TextChanged, txtSaIncomeSpo.TextChanged
+    Private Sub txtSaIncomeInc_TextChanged(sender As Object, e As EventArgs) Handles txtEtcIncomeInc.TextChanged, txtSaIncomeInc.TextChanged, txtSaIncomeSpo.TextChanged, txtEtcIncomeSpo.TextChanged
         Dim fId As Integer = getIndex(sender.Name)
         ' The last three letters of the control name, "Inc" or "Spo", choose the taxpayer's or the
         ' spouse's fields.
