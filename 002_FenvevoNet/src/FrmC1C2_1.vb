@@ -125,20 +125,20 @@ Partial Public Class FrmC1C2
                 txtEtcWthSpo.ReadOnly = Not bkWth
                 txtNID40_2Spo.ReadOnly = Not bkWth
 
-                txtNetSpo.Text = txtBalanceSpo.ValueDec - txtWthPaySpo.ValueDec
-
-                If txtBalanceSpo.TextLength = 0 And txtWthPaySpo.TextLength = 0 Then
-                    txtNetSpo.Clear()
-                Else
-                    txtNetSpo.SetFormat("#,##0.00")
-                End If
-
                 If bkWth Then
                     C2_Summary(txtEtcIncomeSpo, e)
                 Else
                     ' Clearing the spouse income clears every spouse-tagged field in both panels.
                     ClrSideC2(Panel3, "Spo")
                     ClrSideC2(Panel4, "Spo")
+                End If
+
+                txtNetSpo.Text = txtBalanceSpo.ValueDec - txtWthPaySpo.ValueDec
+
+                If txtBalanceSpo.TextLength = 0 And txtWthPaySpo.TextLength = 0 Then
+                    txtNetSpo.Clear()
+                Else
+                    txtNetSpo.SetFormat("#,##0.00")
                 End If
 
             ElseIf sender Is txtEtcWthSpo Then
