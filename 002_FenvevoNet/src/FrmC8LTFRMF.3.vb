@@ -476,7 +476,7 @@ Partial Public Class FrmC8LTFRMF
                 Abt65 = 0
             End If
 
-            SumAmt = DeductAmt + IncAmt
+            SumAmt = Math.Round(DeductAmt + IncAmt, 2)
 
             ' The two amounts together may never exceed ITextCurrency5 (ITextCurrency24 for LTF).
             ' When they do, only the field that triggered the check is cleared. Any FldName other
@@ -543,7 +543,7 @@ Partial Public Class FrmC8LTFRMF
                 Abt65 = 0
             End If
 
-            SumAmt = DeductAmt + IncAmt
+            SumAmt = Math.Round(DeductAmt + IncAmt, 2)
 
             If SumAmt > NoExc Then
                 Msg.Show("E0076", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
