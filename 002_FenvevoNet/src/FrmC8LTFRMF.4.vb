@@ -40,7 +40,7 @@ Partial Public Class FrmC8LTFRMF
                 v4 = 0
             End If
 
-            v5 = v1 + v2
+            v5 = Math.Round(v1 + v2, 2)
             ' This check runs after either field is left. It clears the field named by FldName.
             ' Any name other than "ITextCurrency8" clears field 10.
             If v5 > v3 Then
@@ -100,7 +100,7 @@ Partial Public Class FrmC8LTFRMF
                 v4 = 0
             End If
 
-            v5 = v1 + v2
+            v5 = Math.Round(v1 + v2, 2)
             ' The same rule applies to the LTF fields, with field 21 as the first part and field
             ' 19 as the second.
             If v5 > v3 Then
@@ -376,7 +376,7 @@ Partial Public Class FrmC8LTFRMF
                 LoadData()
                 Dim db = New SQLiteDatabase("Config.ini")
                 db.SQLiteDatabase(DBPath)
-                db.ExecuteNonQuery("update LTFRMF set f408R_65Amt = null ,   f408L_65Amt = null ,f408R_65Amt = null ,   f408L_65Amt = null ")
+                db.ExecuteNonQuery("update LTFRMF set f408R_65Amt = null ,   f408L_65Amt = null ,f408R_65AmtSpo = null ,   f408L_65AmtSpo = null ")
             End If
 
         End With
@@ -466,6 +466,7 @@ Partial Public Class FrmC8LTFRMF
             ' The tax entered may not exceed the sold amount.
             If ITextTax1.ValueDbl > ITextCurrency1.ValueDbl Then
                 Msg.Show("E0055", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
+                ErrPage = False
                 ITextTax1.Text = ""
                 Exit Sub
             End If
@@ -504,7 +505,7 @@ Partial Public Class FrmC8LTFRMF
             ITextPinRMFSpo.Text = ""
             ITextTax1Spo.Text = ""
         ElseIf ITextCurrency2.ValueDbl = 0 Then
-            Msg.Show("E0172", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
+            Msg.Show("E0172", "ของคู่สมรส", "ข้อความปฏิเสธ")
             ITextCurrency2.Clear()
             ITextCurrency2.Focus()
         End If
