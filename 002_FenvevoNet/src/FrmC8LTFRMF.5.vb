@@ -124,7 +124,7 @@ Partial Public Class FrmC8LTFRMF
     Private Sub ITextCurrency27_Leave(sender As Object, e As System.EventArgs) Handles ITextCurrency27.Leave
         '=====หากกรอกเป็น 0 ให้แจ้งเตือน===========================================================
         If ITextCurrency27.TextLength > 0 And ITextCurrency27.ValueDec <= 0 Then
-            Msg.Show("E0172", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
+            Msg.Show("E0172", "ของคู่สมรส", "ข้อความปฏิเสธ")
             ITextCurrency27.Clear()
             ITextCurrency27.Focus()
         End If
@@ -298,7 +298,7 @@ Partial Public Class FrmC8LTFRMF
     Private Sub ITextPinLTF_Leave(sender As Object, e As System.EventArgs) Handles ITextPinLTF.Leave
         If ITextPinLTF.Text <> "" Then
             If ITextPinLTF.Text = Nid Then
-                Msg.Show("E0299", "คู่สมรส", "ข้อความปฏิเสธ")
+                Msg.Show("E0299", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                 ITextPinLTF.Text = ""
                 ErrPage = False
                 ChkPinRMF = False
@@ -361,7 +361,7 @@ Partial Public Class FrmC8LTFRMF
         If iText65L.Text <> "" And iText65L.ValueDbl > 0 Then
             amt65L = iText65L.ValueDbl
             If amt65L > ITextCurrency20.ValueDbl Then
-                Msg.Show("E0053", "คู่สมรส", "ข้อความปฏิเสธ")
+                Msg.Show("E0053", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                 iText65L.Text = ""
                 amt65L = 0
                 ErrPage = False
@@ -388,7 +388,7 @@ Partial Public Class FrmC8LTFRMF
         If iText65Spo.Text <> "" And iText65Spo.ValueDbl > 0 Then
             amt65 = iText65Spo.ValueDbl
             If amt65 > ITextCurrency10.ValueDbl Then
-                Msg.Show("E0053", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
+                Msg.Show("E0053", "คู่สมรส", "ข้อความปฏิเสธ")
                 iText65Spo.Text = ""
                 amt65 = 0
                 ErrPage = False
