@@ -478,6 +478,7 @@ Partial Public Class FrmCalTax90
         calNo10()
         calNo14()
         calNo16()
+        calNo18()
 
     End Sub
 
