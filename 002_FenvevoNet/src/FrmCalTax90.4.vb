@@ -86,6 +86,7 @@ Partial Public Class FrmCalTax90
         CalNo14()
         CalNo16()
         CalNo18()
+        Return True
     End Function
 
     Private Sub ITextCalBld_Leave()
@@ -449,7 +450,7 @@ Partial Public Class FrmCalTax90
         End If
     End Sub
 
-    Private Sub ITextBuildAmt_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ITextBuildAmt.Enter
+    Private Sub ITextBuildAmt_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ITextBuildAmt.Enter, ITextBuildAmtSpo.Enter
         If sender Is ITextBuildAmt Then
             ' The amount is saved on entry so that TextChanged clears the credit only when the
             ' amount really differs from this value.
@@ -474,7 +475,6 @@ Partial Public Class FrmCalTax90
 
     Private Sub ITextBuildAmtSpo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ITextBuildAmtSpo.TextChanged
         ITextCalBldSpo.ReadOnly = IIf(ITextBuildAmtSpo.Text = "", True, False)
-        ITextCalBldSpo.Clear()
         If ITextBuildAmtSpo.Text = "" Then
             ITextCalBldSpo.Clear()
         End If
