@@ -193,7 +193,7 @@ Partial Public Class FrmCalTax91
 
                     If ITextCalBldSpo.Text <> "" Then
                         Dim convBuildSpo2 As Decimal = ITextCalBldSpo.ValueDbl
-                        If convBuildSpo2 > convBuildSpo1 Then
+                        If convBuildSpo2 > convBuildSpo1 And ITextBuildAmtSpo.Text <> "" Then
                             Msg.Show("E0120", "คู่สมรส", "ข้อความปฏิเสธ")
                             ITextCalBldSpo.Text = ""
                             ITextCalBldSpo.Focus()
