@@ -56,11 +56,13 @@ Partial Public Class FrmCalTax91
         'ำของผู้มีเงินได้
         If DblBuilder > 5000000 Then
             Msg.Show("E0122", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
+            DblBuilder = 0
             ITextBuildAmt.Text = ""
             ITextBuildAmt.Focus()
         End If
         If DblBuilderSpo > 5000000 Then
             Msg.Show("E0122", "คู่สมรส", "ข้อความปฏิเสธ")
+            DblBuilderSpo = 0
             ITextBuildAmtSpo.Text = ""
             ITextBuildAmtSpo.Focus()
         End If
@@ -126,7 +128,7 @@ Partial Public Class FrmCalTax91
 
             Dim amt As Decimal = ITextCalBldSpo.ValueDbl
 
-            If amt > DecBuilder Then
+            If amt > DecBuilder And ITextBuildAmtSpo.Text <> "" Then
                 Msg.Show("E0120", "คู่สมรส", "ข้อความปฏิเสธ")
                 ITextCalBldSpo.Text = ""
                 ITextCalBldSpo.Focus()
@@ -315,6 +317,7 @@ Partial Public Class FrmCalTax91
         Else
             CalNo14()
             CalNo16()
+            Return True
         End If
     End Function
 
