@@ -289,8 +289,8 @@ Partial Public Class FrmExten
                 ' Nothing is done for a disabled entry that never had a row.
                 If GetObjList.Count > 0 Then
                     GetObjList(0).Clear()
-                    xList.Remove(GetObjList(0))
                     FlowSet.Controls.Remove(GetObjList(0))
+                    xList.Remove(GetObjList(0))
                 End If
             End If
         Next
@@ -337,8 +337,8 @@ Partial Public Class FrmExten
             Else '*** Remove Object
                 If GetObjList.Count > 0 Then
                     GetObjList(0).Clear()
-                    xList.Remove(GetObjList(0))
                     FlowSet.Controls.Remove(GetObjList(0))
+                    xList.Remove(GetObjList(0))
                 End If
             End If
         Next
