@@ -179,7 +179,7 @@ Partial Public Class FrmExten
                         T2L.Item(1).txtPinDSpo.Text = ""
                     End If
                     Exit Sub
-                ElseIf T2L.Item(1).txtPinDInc.Text = T2L.Item(0).txtPinDSpo.Text Then
+                ElseIf T2L.Item(1).txtPinDSpo.Text = T2L.Item(0).txtPinDInc.Text Then
                     Msg.Show("E0142", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                     T2L.Item(0).ChkErr = True
                     If CodeID = "65y" Then
@@ -216,7 +216,7 @@ Partial Public Class FrmExten
                         T2L.Item(1).txtPinDSpo.Text = ""
                     End If
                     Exit Sub
-                ElseIf T2L.Item(0).txtPinDInc.Text = T2L.Item(1).txtPinDSpo.Text Then
+                ElseIf T2L.Item(0).txtPinDSpo.Text = T2L.Item(1).txtPinDInc.Text Then
                     Msg.Show("E0142", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                     T2L.Item(0).ChkErr = True
                     If CodeID = "65y" Then
