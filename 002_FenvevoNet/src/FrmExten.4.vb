@@ -5,7 +5,7 @@ Partial Public Class FrmExten
         With MainLayoutPanel
             ' Boxes are added in Index order.
             For Each cd In Flag.ExList.Where(Function(te As ExtenClass) te.Type = TypeCode).OrderBy(Function(x) x.Index)
-                Dim Tmp = xList.Where(Function(i) i.ES.CodeID = cd.CodeID)
+                Dim Tmp = xList.Where(Function(i) i.ES.CodeID = cd.CodeID).ToList()
 
                 If cd.EFlag Then
                     ' Boxes are matched by CodeID, so an enabled code never gets a second box.
