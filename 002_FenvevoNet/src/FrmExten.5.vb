@@ -230,12 +230,12 @@ Partial Public Class FrmExten
                             Return False
                         End If
 
-                        If CType(iControl, iControlExtenParent).txtPinDInc.Text <> PersonDBirthDate And iControl.ES.CodeID = "65y" Then
+                        If CType(iControl, iControlExtenParent).txtPinDInc.Text <> PersonDBirthDate And PersonDBirthDate <> "" And CType(iControl, iControlExtenParent).txtPinDInc.Text <> "" Then
                             Msg.Show("E0142", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
 
-                        If CType(iControl, iControlExtenParent).txtPinMInc.Text <> PersonMBirthDate And iControl.ES.CodeID = "65y" Then
+                        If CType(iControl, iControlExtenParent).txtPinMInc.Text <> PersonMBirthDate And PersonMBirthDate <> "" And CType(iControl, iControlExtenParent).txtPinMInc.Text <> "" Then
                             Msg.Show("E0142", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
@@ -292,6 +292,8 @@ Partial Public Class FrmExten
             BLeLoanWife = True
 
             BLeLTFPerson = True
+            BLeLTFWife = True
+            BLeBuyHealthSpo = True
 
             BLeMoneyBamnanPerson = True
             BLeMoneyBamnanWife = True
@@ -307,6 +309,8 @@ Partial Public Class FrmExten
 
             For Each iControl In T3L
                 If iControl.ES.CodeID = "BuyHealthInsurance" Then
+                    Dim hadInc As Boolean = CType(iControl, iControlExtenSimple).txtExpInc.Text <> ""
+                    Dim hadSpo As Boolean = CType(iControl, iControlExtenSimple).txtExpSpo.Text <> ""
                     ChkBuyHealth()
                     ' Health insurance checks spouse columns only for types "1" and "3", not "7"
                     ' as the other items do.
@@ -326,6 +330,9 @@ Partial Public Class FrmExten
                             Msg.Show("E1113", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
+                    End If
+                    If (hadInc And BLeBuyHealth = False) Or (hadSpo And BLeBuyHealthSpo = False) Then
+                        Return False
                     End If
                 Else
                     BLeBuyHealth = True
@@ -349,6 +356,9 @@ Partial Public Class FrmExten
                             Msg.Show("E0099", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
+                    End If
+                    If BLeMoneyInsurancePerson = False Or BLeMoneyInsuranceWife = False Then
+                        Return False
                     End If
                 Else
                     BLeMoneyInsurancePerson = True
@@ -374,6 +384,9 @@ Partial Public Class FrmExten
                             Msg.Show("E1141", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
+                    End If
+                    If BLeMoneyBamnanPerson = False Or BLeMoneyBamnanWife = False Then
+                        Return False
                     End If
                 Else
                     BLeMoneyBamnanPerson = True
@@ -402,6 +415,9 @@ Partial Public Class FrmExten
 
                         End If
                     End If
+                    If BLeRMFPerson = False Or BLeRMFWife = False Then
+                        Return False
+                    End If
 
                 Else
                     BLeRMFPerson = True
@@ -423,6 +439,9 @@ Partial Public Class FrmExten
                             Msg.Show("E0104", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
+                    End If
+                    If BLeLTFPerson = False Or BLeLTFWife = False Then
+                        Return False
                     End If
                 Else
                     BLeLTFPerson = True
@@ -451,6 +470,9 @@ Partial Public Class FrmExten
                             Msg.Show("E0107", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
+                    End If
+                    If BLeSocialPerson = False Or BLeSocialWife = False Then
+                        Return False
                     End If
                 Else
                     BLeSocialPerson = True
@@ -485,6 +507,9 @@ Partial Public Class FrmExten
                             Msg.Show("E0105", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
+                    End If
+                    If BLeLoanPerson = False Or BLeLoanWife = False Then
+                        Return False
                     End If
                 Else
                     BLeLoanWife = True
@@ -527,6 +552,7 @@ Partial Public Class FrmExten
                         Else
                             CType(iControl, iControlExtenSimple).txtExpSpo.Focus()
                         End If
+                        Return False
                     End If
 
                 End If
@@ -559,6 +585,7 @@ Partial Public Class FrmExten
                         Else
                             CType(iControl, iControlExtenSimple).txtExpSpo.Focus()
                         End If
+                        Return False
                     End If
                 End If
 
