@@ -35,7 +35,7 @@ Partial Public Class FrmExten
         If DblBuyHealth = 0 Then
         End If
 
-        If temps.Count > 0 And temps(0).txtExpInc.Text <> "" And temps(0).txtExpInc.ValueDbl > 0 Then
+        If temps.Count > 0 AndAlso temps(0).txtExpInc.Text <> "" AndAlso temps(0).txtExpInc.ValueDbl > 0 Then
 
             ' Pension premium is accepted only once life insurance plus health insurance reach
             ' 100,000. This runs before the amount cap, so E0101 is shown ahead of E0102.
@@ -100,7 +100,7 @@ Partial Public Class FrmExten
 
         Dim Person As Decimal = 0
 
-        If temps.Count > 0 And Util.ChkNull(temps(0).txtExpInc.Text) <> "" Then
+        If temps.Count > 0 AndAlso Util.ChkNull(temps(0).txtExpInc.Text) <> "" Then
             Person = temps(0).txtExpInc.ValueDbl
 
             ' Cap is DblSumPerson plus 10,000, never above 100,000. A sum of 50,000 allows 60,000.
@@ -168,7 +168,7 @@ Partial Public Class FrmExten
             DblMaxMonWife = Convert.ToDecimal(Math.Round(Convert.ToDouble(DblPayWife) * 0.15, 2))
         End If
 
-        If temps.Count > 0 And temps(0).txtExpSpo.Text <> "" And temps(0).txtExpSpo.ValueDbl > 0 Then
+        If temps.Count > 0 AndAlso temps(0).txtExpSpo.Text <> "" AndAlso temps(0).txtExpSpo.ValueDbl > 0 Then
             If DblInsWife + DblBuyHealthSpo < 100000 Then
                 Msg.Show("E0101", "คู่สมรส", "ข้อความปฏิเสธ")
                 Me.DblBamnanWife = 0
@@ -222,7 +222,7 @@ Partial Public Class FrmExten
         Dim DblMaxSpo As Decimal = 0
 
         Dim temps = From recs In T3L Where Me.ix(recs)
-        If temps.Count > 0 And Util.ChkNull(temps(0).txtExpSpo.Text) <> "" Then
+        If temps.Count > 0 AndAlso Util.ChkNull(temps(0).txtExpSpo.Text) <> "" Then
             Spo = temps(0).txtExpSpo.ValueDbl
 
             If DblSumWife > 90000 Then
