@@ -245,8 +245,8 @@ Partial Public Class FrmExten
                 Else
                     If filterX.Count > 0 Then
                         filterX(0).Clear()
-                        xList.Remove(filterX(0))
                         .Controls.Remove(filterX(0))
+                        xList.Remove(filterX(0))
                     End If
 
                 End If
@@ -299,8 +299,8 @@ Partial Public Class FrmExten
                 Else
                     If filterX.Count > 0 Then
                         filterX(0).Clear()
-                        xList.Remove(filterX(0))
                         .Controls.Remove(filterX(0))
+                        xList.Remove(filterX(0))
                     End If
 
                 End If
