@@ -230,8 +230,8 @@ Public Class FrmMain
                             If cInc = 0 Then
                                 Call Msg.Show("E0048", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Else
-                                CurrentX = 3
                                 If Me.ActiveChildren(FrmPrototype) Then
+                                    CurrentX = 3
                                     IncomeMenuVisible(True)
                                     .BackgroundImage = My.Resources.menu_3
                                 End If
@@ -613,6 +613,7 @@ Public Class FrmMain
 
 
             If Flag.NaviMenu.Count > 0 And SF = 0 Then
+                DisposeSubMenu()
 
 
                 Dim CurNaviMenu As New ArrayList
@@ -693,8 +694,15 @@ Public Class FrmMain
         Else
             ' Hiding the sub menu removes its controls. Showing it again rebuilds them from
             ' Flag.NaviMenu.
+            DisposeSubMenu()
             Me.PanelSubMenu.Controls.Clear()
         End If
+    End Sub
+
+    Private Sub DisposeSubMenu()
+        For Each oldC As Control In Me.PanelSubMenu.Controls.Cast(Of Control)().ToList()
+            oldC.Dispose()
+        Next
     End Sub
 
 
