@@ -139,12 +139,10 @@ Partial Public Class FrmSave
                     TTotalSpo2 = 0
                 End If
 
-                ' The combined amount is shown only when the taxpayer's own total is present. If
-                ' only the spouse total exists, the sum is computed but the field is written
-                ' blank.
+                ' The combined amount is shown when the taxpayer's or the spouse's total is present.
                 TTotal = TTot2 + TTotalSpo2
                 TLength = TLength + 1
-                If ChkNull(DtRow.Item("tot")) <> "" Then
+                If ChkNull(DtRow.Item("tot")) <> "" Or ChkNull(DtRow.Item("totSpo")) <> "" Then
                     ' Amounts use the "##,##0.00" format, so 1234567.5 prints as 1,234,567.50.
                     AxCryRep2.Formulas(TLength) = Inc_101(I) + " = '" + Format(TTotal, "##,##0.00") + "'"
                 Else
@@ -392,7 +390,7 @@ Partial Public Class FrmSave
             If ChkNTO(DtRow.Item("f408_ExpRate")) <> 0 Then
                 AxCryRep2.Formulas(TLength) = "f408_ckb_r5 = '" + Format(dtH.Rows(0).Item("f408_ExpRate"), "##0") + "'"
             Else
-                AxCryRep2.Formulas(TLength) = "f408_304 = ' '"
+                AxCryRep2.Formulas(TLength) = "f408_ckb_r5 = ' '"
             End If
 
             TTot2 = 0
