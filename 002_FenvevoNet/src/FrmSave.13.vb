@@ -241,9 +241,8 @@ Partial Public Class FrmSave
             B_tot = Math.Abs(B_tot)
 
             I2 += 1
-            ' This checks only the filer's value. A spouse-only amount still leaves the field
-            ' blank.
-            If Util.ChkNull(dt2.Rows(0)("totNet")) <> "" Then
+            ' The field is left blank only when both the filer and spouse values are blank.
+            If (Util.ChkNull(dt2.Rows(0)("totNet")) <> "") Or (Util.ChkNull(dt2.Rows(0)("totNetSpo")) <> "") Then
                 AxCryRep2.Formulas(I2) = "fNo8_x2 = '" & Format(B_tot, "##,##0.00") & "'"
             Else
                 AxCryRep2.Formulas(I2) = "fNo8_x2 = ' '"
