@@ -70,8 +70,8 @@ Partial Public Class FrmSave
             ' is non-empty. That uses 8 slots; otherwise none are used, and every later field
             ' moves down by 8.
             If Util.ChkNull(dtTaxDeduct.Rows(0).Item("TaxD_ChdNum")) <> "" Then
-                ' The "##,##0" format has no decimals, e.g. 30000 prints as "30,000".
-                Me.AxCryRep2.Formulas(k) = "fNo9_NoChdStd = '" & Format(dtTaxDeduct.Rows(0).Item("TaxD_ChdAmt"), "##,##0") & "'"
+                ' The "##,##0" format has no decimals, e.g. 2 prints as "2".
+                Me.AxCryRep2.Formulas(k) = "fNo9_NoChdStd = '" & Format(dtTaxDeduct.Rows(0).Item("TaxD_ChdNum"), "##,##0") & "'"
 
                 For i As Integer = 1 To 7
                     Valuta = "TaxD_ChdPin" & (i).ToString
