@@ -189,7 +189,7 @@ Partial Public Class FrmSave
                     AxRptOver65.Formulas(InccodeLast) = "f403_126" & " = ' '"
                 End If
 
-                If ChkNull(dt.Rows(0).Item("totSpo")) <> "" Or ChkNull(dt.Rows(0).Item("amt65Spo")) <> "" Or ChkNull(dt.Rows(0).Item("totSpo")) <> "" Then
+                If ChkNull(dt.Rows(0).Item("incSpo")) <> "" Or ChkNull(dt.Rows(0).Item("amt65Spo")) <> "" Or ChkNull(dt.Rows(0).Item("totSpo")) <> "" Then
                     InccodeLast += 1 '///spaec
                     AxRptOver65.Formulas(InccodeLast) = "f403_ckb_6" & " = '0'"
                 End If
@@ -256,7 +256,7 @@ Partial Public Class FrmSave
                     AxRptOver65.Formulas(InccodeLast) = "f403_129" & " = ' '"
                 End If
 
-                If ChkNull(dt.Rows(0).Item("totSpo")) <> "" Or ChkNull(dt.Rows(0).Item("amt65Spo")) <> "" Or ChkNull(dt.Rows(0).Item("totSpo")) <> "" Then
+                If ChkNull(dt.Rows(0).Item("incSpo")) <> "" Or ChkNull(dt.Rows(0).Item("amt65Spo")) <> "" Or ChkNull(dt.Rows(0).Item("totSpo")) <> "" Then
                     InccodeLast += 1 '///spaec
                     AxRptOver65.Formulas(InccodeLast) = "f403_ckb_8" & " = '0'"
                 End If
