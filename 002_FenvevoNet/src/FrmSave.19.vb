@@ -137,12 +137,6 @@ Partial Public Class FrmSave
                     AxRptOver65.Formulas(i) = "f404_ckb_3 = '0'"
                 End If
 
-                ' This checks the same condition again for a second box. It uses its own slot, so
-                ' it does not replace the box written just above.
-                i += 1
-                If Util.ChkNull(dt.Rows(0).Item("Inc")) <> "" Or Util.ChkNull(dt.Rows(0).Item("Amt65")) <> "" Or Util.ChkNull(dt.Rows(0).Item("Tot")) <> "" Then
-                    AxRptOver65.Formulas(i) = "f404_ckb_5 = '0'"
-                End If
             End If
 
             If Flag.SpoAgeOver = True Then
@@ -182,6 +176,7 @@ Partial Public Class FrmSave
         If dt.Rows.Count > 0 Then
             If Flag.IncAgeOver = True Then
                 amt = ChkNTO(dt.Rows(0).Item("Inc"))
+                i += 1
                 If Util.ChkNull(dt.Rows(0).Item("Inc")) <> "" Then
                     AxRptOver65.Formulas(i) = "f404_105 = '" & Format(amt, "##,##0.00") & "'"
                 Else
