@@ -121,7 +121,7 @@ Partial Public Class FrmSave
                     AxRptOver65.Formulas(Box) = "f405_118 = ' '"
                 End If
                 Box = Box + 1
-                If ChkNull(dt.Rows(0).Item("totSpo")) <> "" Or ChkNull(dt.Rows(0).Item("amt65Spo")) <> "" Or ChkNull(dt.Rows(0).Item("totSpo")) <> "" Then
+                If ChkNull(dt.Rows(0).Item("incSpo")) <> "" Or ChkNull(dt.Rows(0).Item("amt65Spo")) <> "" Or ChkNull(dt.Rows(0).Item("totSpo")) <> "" Then
                     AxRptOver65.Formulas(5556) = "f405_ckb_2 = '0'"
                 End If
 
@@ -304,7 +304,7 @@ Partial Public Class FrmSave
                 Else
                     AxRptOver65.Formulas(Box) = "f405_124 = ' '"
                 End If
-                If ChkNull(dt.Rows(0).Item("totSpo")) <> "" Or ChkNull(dt.Rows(0).Item("amt65Spo")) <> "" Or ChkNull(dt.Rows(0).Item("totSpo")) <> "" Then
+                If ChkNull(dt.Rows(0).Item("incSpo")) <> "" Or ChkNull(dt.Rows(0).Item("amt65Spo")) <> "" Or ChkNull(dt.Rows(0).Item("totSpo")) <> "" Then
                     Box = Box + 1
                     AxRptOver65.Formulas(Box) = "f405_ckb_8 = '0'"
                 End If
