@@ -140,7 +140,7 @@ Partial Public Class FrmSave
 
                 iA += 1
 
-                If ChkNull(dt.Rows(0)("totSpo")) <> "" Or ChkNull(dt.Rows(0)("amt65Spo")) <> "" Or ChkNull(dt.Rows(0)("totSpo")) <> "" Then
+                If ChkNull(dt.Rows(0)("incSpo")) <> "" Or ChkNull(dt.Rows(0)("amt65Spo")) <> "" Or ChkNull(dt.Rows(0)("totSpo")) <> "" Then
                     AxRptOver65.Formulas(6666) = "f406_ckb_2 = '0'"
                 End If
 
@@ -314,7 +314,7 @@ Partial Public Class FrmSave
 
                 iA = iA + 1
 
-                If ChkNull(dt.Rows(0)("totSpo")) <> "" Or ChkNull(dt.Rows(0)("amt65Spo")) <> "" Or ChkNull(dt.Rows(0)("totSpo")) <> "" Then
+                If ChkNull(dt.Rows(0)("incSpo")) <> "" Or ChkNull(dt.Rows(0)("amt65Spo")) <> "" Or ChkNull(dt.Rows(0)("totSpo")) <> "" Then
                     iA = iA + 1
                     AxRptOver65.Formulas(iA) = "f407_ckb_2 = '0'"
                 End If
