@@ -203,8 +203,8 @@ Partial Public Class FrmSave
                 End If
                 ' This assigns rather than adds, so TotPay starts from this row's first sum.
                 TotPay = TotPay91
-                ' egg1 and egg2 print when either the taxpayer or the spouse value is present.
-                ' egg3 and egg5 test only the taxpayer value.
+                ' egg1, egg2, egg3 and egg5 print when either the taxpayer or the spouse value is
+                ' present.
                 If Util.ChkNull(dr4012("f401_ExpPd")) <> "" Or Util.ChkNull(dr4012("f401_ExpPdSpo")) <> "" Then
                     AxCrystalReport1.Formulas(39) = "egg1 = '" & Format(TotPay91, "##,##0.00") & "'"
                 Else
@@ -231,7 +231,7 @@ Partial Public Class FrmSave
                     TotPay93 = TotPay93 + (dr4012("f401_ExpPd2Spo"))
                 End If
                 TotPay = TotPay + TotPay93
-                If Util.ChkNull(dr4012("f401_ExpPd2")) <> "" Then
+                If Util.ChkNull(dr4012("f401_ExpPd2")) <> "" Or Util.ChkNull(dr4012("f401_ExpPd2Spo")) <> "" Then
                     AxCrystalReport1.Formulas(41) = "egg3 = '" & Format(TotPay93, "##,##0.00") & "'"
                 Else
                     AxCrystalReport1.Formulas(41) = "egg3 = ' '"
@@ -243,7 +243,7 @@ Partial Public Class FrmSave
                     TotPay94 = TotPay94 + (dr4012("f401_QpdIncSpo"))
                 End If
                 TotPay = TotPay + TotPay94
-                If Util.ChkNull(dr4012("f401_QpdInc")) <> "" Then
+                If Util.ChkNull(dr4012("f401_QpdInc")) <> "" Or Util.ChkNull(dr4012("f401_QpdIncSpo")) <> "" Then
                     AxCrystalReport1.Formulas(42) = "egg5 = '" & Format(TotPay94, "##,##0.00") & "'"
                 Else
                     AxCrystalReport1.Formulas(42) = "egg5 = ' '"
