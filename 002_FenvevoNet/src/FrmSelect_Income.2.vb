@@ -347,7 +347,7 @@ Partial Public Class FrmSelect_Income
                     Me.Label12.Enabled = True
                     Me.ChkFOtherWithoutTax.Enabled = True
                 Else
-                    Me.Label12.Enabled = True
+                    Me.Label12.Enabled = False
                     Me.ChkFOtherWithoutTax.Enabled = False
                 End If
             End If
