@@ -9,9 +9,8 @@ Partial Public Class FrmStart
         AddHandler Me.Activated, AddressOf FrmStart_Activated
     End Sub
     ''' <summary>
-    ''' Starts three background threads to empty the tables and returns without waiting for them, so
-    ''' rows may still be deleting after this returns. The in-memory income state is reset right
-    ''' away on this thread.
+    ''' Starts three background threads to empty the tables and waits for them to finish before
+    ''' returning. The in-memory income state is then reset on this thread.
     ''' </summary>
     Private Sub ClearAllDB()
         Dim C1thread As Threading.Thread
@@ -31,6 +30,9 @@ Partial Public Class FrmStart
         C1thread.Start()
         C2thread.Start()
         C3thread.Start()
+        C1thread.Join()
+        C2thread.Join()
+        C3thread.Join()
         Flag.I65Dic = New Dictionary(Of String, IncomeClass.x65)
         Flag.IncList.Clear()
     End Sub
@@ -97,10 +99,9 @@ Partial Public Class FrmStart
         If FileMGR.OpenFile() Then
             Dim XfileResult As String = Nothing
             Dim xFName As String = FileMGR.FileName
-            ' The folder is whatever precedes the first match of the file name, e.g.
-            ' "C:\data\a.zip" with "a.zip" gives "C:\data\". If the name also occurs earlier in
-            ' the path, the cut comes at that earlier match.
-            Dim xIndex As Integer = FileMGR.FullFilePath.IndexOf(xFName)
+            ' The folder is whatever precedes the last match of the file name, e.g.
+            ' "C:\data\a.zip" with "a.zip" gives "C:\data\".
+            Dim xIndex As Integer = FileMGR.FullFilePath.LastIndexOf(xFName)
             Dim xPath As String = FileMGR.FullFilePath.Substring(0, xIndex)
             C7Z.CompreesionFilePath = xPath
             C7Z.LoadExec()
