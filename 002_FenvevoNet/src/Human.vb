@@ -87,7 +87,7 @@ Module Human
                     Msg.Show("E0299", OwnPinSide, Flag.problem)
                 Case "EF099x"
                     Msg.Show("E0299", OwnPinSide, Flag.problem)
-                Case "EB"
+                Case "EB", "EC"
                     Msg.Show("E0299", OwnPinSide, Flag.problem)
                 Case "EL"
                     Msg.Show("E0253", OwnPinSide, Flag.problem)
