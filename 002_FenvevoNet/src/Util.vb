@@ -368,6 +368,8 @@ Module Util
                     Return True
                 End If
             End If
+        Else
+            Return True
         End If
 
     End Function
@@ -390,7 +392,7 @@ Module Util
 
 
         If Pin <> "" Then
-            pinx = Pin.Substring(0, 4)
+            pinx = Left(Pin, 4)
 
             If Pin = "0000000000000" Or Pin = "1111111111111" Or Pin = "2222222222222" Or Pin = "3333333333333" Or Pin = "4444444444444" Or Pin = "5555555555555" Or Pin = "6666666666666" Or Pin = "7777777777777" Or Pin = "8888888888888" Or Pin = "9999999999999" Then
                 Return False
