@@ -322,7 +322,7 @@ Partial Public Class iControl1
                 If ComboRateSpo.Visible Then
                     ComboRateSpo.Text = dt.Rows(0)(ComboRateSpo.DBFieldName).ToString
                     If ComboRateInc.ToDbl + ComboRateSpo.ToDbl > 100 Then
-                        NewRate = ComboRateSpo.ToDbl - ComboRateInc.ToDbl
+                        NewRate = 100 - ComboRateInc.ToDbl
                         ComboRateSpo.SelectedItem = Nothing
                         ComboRateSpo.SelectedIndex = -1
                         ComboRateSpo.Text = NewRate.ToString("0.00")
