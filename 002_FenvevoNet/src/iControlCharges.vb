@@ -78,7 +78,7 @@ Public Class iControlCharges
             Next
 
         End If
-
+        Return dt.Rows.Count > 0
     End Function
     Public Function RemoveInDB() As Boolean
         Dim db As New SQLiteDatabase(Flag.DBPath)
@@ -113,6 +113,7 @@ Public Class iControlCharges
         data.Add("CodeInc", CodeID)
         If data.Count > 0 Then
             Dim d = db.Insert(tbl, data)
+            Return d
         End If
         Return True
     End Function
