@@ -113,13 +113,14 @@ Public Class iControlChargesEX8
     End Sub
     Private Sub _KeyDown(sender As Object, e As KeyEventArgs)
         If e.KeyData = Keys.Enter Then
-            ' Enter on index 23 or above wraps to index 0. Every index below that must be in dict
-            ' for the jump to work.
-            If (sender.TabIndex + 1) >= 24 Then
-                dict(0).Focus()
-            Else
-                dict(sender.TabIndex + 1).Focus()
-            End If
+            ' Enter on index 23 or above wraps to index 0, and fields that cannot take focus are
+            ' skipped. Every index below that must be in dict for the jump to work.
+            Dim i As Integer = sender.TabIndex
+            Do
+                i += 1
+                If i >= 24 Then i = 0
+            Loop Until i = sender.TabIndex OrElse dict(i).CanFocus
+            dict(i).Focus()
 
         End If
     End Sub
@@ -184,7 +185,7 @@ Public Class iControlChargesEX8
                 DBPersonal.ExecuteNonQuery("delete from " & Tbl & " where CodeInc='" & Replace(CodeID, "'", "''") & "'")
             End If
             dict.Add("CodeInc", CodeID)
-            DBPersonal.Insert(Tbl, dict)
+            Return DBPersonal.Insert(Tbl, dict)
         End If
         Return True
     End Function
