@@ -197,8 +197,7 @@ Public Class iControlExtenChild
                     Msg99 = "E0155"
                 End If
             Catch ex As Exception
-                ' An exception whose message is not listed here leaves Msg99 empty, so the value
-                ' is kept.
+                ' An exception whose message is not listed here is refused as E0155.
                 Select Case ex.Message
                     Case "EF", "EF099x"
                         Msg99 = "E0313"
@@ -209,6 +208,8 @@ Public Class iControlExtenChild
                     Case "EC"
                         Msg99 = "E0155"
                     Case "Input string was not in a correct format."
+                        Msg99 = "E0155"
+                    Case Else
                         Msg99 = "E0155"
                 End Select
             End Try
@@ -246,6 +247,7 @@ Public Class iControlExtenChild
                     txt.Text = RowData(DirectCast(txt, iText).DBFieldName).ToString
                 Next
             Next
+            Return True
         End If
 
     End Function
