@@ -135,8 +135,8 @@ Public Class iControlExtenChild7
                     ObjectCode = "E0155"
                 End If
             Catch ex As Exception
-                ' Exceptions are mapped by exact message text. Any other message leaves
-                ' ObjectCode empty and the number is accepted.
+                ' Exceptions are mapped by exact message text. Any other message is refused
+                ' as E0155.
                 Select Case ex.Message
                     Case "EF", "EF099x"
                         ObjectCode = "E0313"
@@ -147,6 +147,8 @@ Public Class iControlExtenChild7
                     Case "EC"
                         ObjectCode = "E0155"
                     Case "Input string was not in a correct format."
+                        ObjectCode = "E0155"
+                    Case Else
                         ObjectCode = "E0155"
                 End Select
             End Try
@@ -199,5 +201,6 @@ Public Class iControlExtenChild7
                 Next
             Next
         End If
+        Return True
     End Function
 End Class
