@@ -71,7 +71,7 @@ Public Class iControlExtenParent
     End Property
     Public Property VisibleAllTxtF3() As Boolean
         Get
-            Return txtExp2Inc.Visible And txtExp2Spo.Visible
+            Return txtExp1Spo.Visible And txtExp2Spo.Visible
         End Get
         Set(ByVal Value As Boolean)
             ' Setting this hides both spouse amount boxes and locks both spouse PIN boxes when
@@ -84,7 +84,7 @@ Public Class iControlExtenParent
     End Property
     Public Property VisibleAllTxtF4() As Boolean
         Get
-            Return txtExp2Inc.Visible And txtExp2Spo.Visible
+            Return txtExp1Spo.Visible
         End Get
         Set(ByVal Value As Boolean)
             ' Only the first spouse amount box is hidden. The second keeps its visibility.
@@ -109,7 +109,7 @@ Public Class iControlExtenParent
 
     Public Property VisibleAllTxtF5() As Boolean
         Get
-            Return txtExp2Inc.Visible And txtExp2Spo.Visible
+            Return txtExp1Inc.ReadOnly And txtExp1Spo.ReadOnly And txtExp2Inc.ReadOnly And txtExp2Spo.ReadOnly
         End Get
         Set(ByVal Value As Boolean)
             ' This affects only the four amount boxes. The PIN boxes stay editable.
@@ -158,18 +158,19 @@ Public Class iControlExtenParent
     Private Sub SetObjParentInsValue(ByVal sender As Object)
         Dim UsageStatus As Boolean
         Dim P = (From i In Me.Controls.OfType(Of Material.Design.iTextNumber)() Where CBool(i.Tag = sender.tag And i.Text = ""))
+        Dim PAll = P
         UsageStatus = False
-        ' For SpoIncomeType 2, 4 or 6, the count covers all four PIN boxes. The clear below then
-        ' happens when exactly two of the four are empty.
+        ' For SpoIncomeType 2, 4 or 6, a second count covers all four PIN boxes. The filer's
+        ' amount is then cleared only when all four are empty.
         If Flag.SpoIncomeType = 2 Or Flag.SpoIncomeType = 4 Or Flag.SpoIncomeType = 6 Then
             UsageStatus = True
-            P = (From i In Me.Controls.OfType(Of Material.Design.iTextNumber)() Where i.Text = "")
+            PAll = (From i In Me.Controls.OfType(Of Material.Design.iTextNumber)() Where i.Text = "")
         End If
 
         If P.Count = 2 Then
             If sender.tag = "inc" Then
-                txtExp1Inc.Text = ""
-            ElseIf (UsageStatus) And P.Count = 4 Then
+                If (Not UsageStatus) Or PAll.Count = 4 Then txtExp1Inc.Text = ""
+            ElseIf (UsageStatus) And PAll.Count = 4 Then
                 txtExp1Spo.Text = ""
             Else
                 txtExp1Spo.Text = ""
@@ -234,8 +235,8 @@ Public Class iControlExtenParent
                 End If
 
             Catch EXPX As Exception
-                ' The exception is mapped by its exact message text. The last case matches the
-                ' English message of FormatException.
+                ' The exception is mapped by its exact message text. The case before the fallback
+                ' matches the English message of FormatException.
                 Select Case EXPX.Message
                     Case "EF", "EF099x" : ErrCode = "E0313"
                     Case "EB" : ErrCode = "E0139"
@@ -243,6 +244,7 @@ Public Class iControlExtenParent
                     Case "EL" : ErrCode = "E0139"
                     Case "EC" : ErrCode = "E0139"
                     Case "Input string was not in a correct format." : ErrCode = "E0155"
+                    Case Else : ErrCode = "E0155"
                 End Select
             End Try
 
