@@ -137,7 +137,7 @@ Public Class iControlOtherIncomeN1
     End Property
     Public Property ShowUpperText As Boolean
         Get
-            Return Not txtP1Tax.Visible
+            Return txtP1Tax.Visible
         End Get
         Set(value As Boolean)
             txtP1Tax.Enabled = False
@@ -212,6 +212,7 @@ Public Class iControlOtherIncomeN1
         ' Text that parses to zero is rejected after the total has already been written.
         If sender.TextLength > 0 And sender.ValueDec = 0 Then
             Msg.Show("E0172", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
+            target.Clear()
             sender.Text = ""
             sender.Focus()
         End If
@@ -309,7 +310,7 @@ Public Class iControlOtherIncomeN1
             If Not sender.ReadOnly Then
                 ' Remaining income is income minus exemption. For example, 500,000 − 190,000 shows
                 ' 310,000.00.
-                total.Text = (y65.ValueDec - sender.ValueDec).ToString("#,##.00")
+                total.Text = (y65.ValueDec - sender.ValueDec).ToString("#,##0.00")
             End If
         End If
 
