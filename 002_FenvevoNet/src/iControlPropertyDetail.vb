@@ -100,7 +100,7 @@ Public Class iControlPropertyDetail
       If ChkBox1.Checked = False And ChkBox2.Checked = True Then d.Add(ChkBox2.DBFieldName, 0)
     End If
 
-    If iDataTable.Rows.Count > 39 Then
+    If iDataTable.Rows.Count > 19 Then
       MsgBox("รับได้ไม่เกิน 20 รายการ")
       Exit Sub
     End If
@@ -170,10 +170,11 @@ Public Class iControlPropertyDetail
     If iDataGridView.Columns(e.ColumnIndex).CellType.ToString = "System.Windows.Forms.DataGridViewImageCell" And e.RowIndex > -1 Then
       Dim st As MsgBoxResult = MsgBox(Msg.MsgCode("W1138"), MsgBoxStyle.OkCancel, "W1138")
       If st = MsgBoxResult.Ok Then
-        ' The grid row index is used directly as the iDataTable row index, so the grid must list
-        ' the table rows unsorted and unfiltered.
-        db.Delete("Property_Detail", "ID=" & iDataTable.Rows(e.RowIndex).Item("ID"))
-        iDataTable.Rows.RemoveAt(e.RowIndex)
+        ' The row bound to the clicked grid row is used, so sorting the grid does not change which
+        ' record is removed.
+        Dim row As DataRow = CType(iDataGridView.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
+        db.Delete("Property_Detail", "ID=" & row.Item("ID"))
+        iDataTable.Rows.Remove(row)
       End If
 
     End If
