@@ -28,6 +28,8 @@ Public Class iUC9x
 
         AddHandler txt65Inc.KeyUp, AddressOf ChkExp65
         AddHandler txt65Spo.KeyUp, AddressOf ChkExp65
+        AddHandler txt65Inc.TextChanged, AddressOf Sync65
+        AddHandler txt65Spo.TextChanged, AddressOf Sync65
 
         AddHandler ComboRateInc.SelectedIndexChanged, AddressOf ValueTotChg
         AddHandler ComboRateSpo.SelectedIndexChanged, AddressOf ValueTotChg
@@ -425,6 +427,12 @@ Public Class iUC9x
 
 
     End Sub
+    Private Sub Sync65(ByVal sender As Object, ByVal e As EventArgs)
+        If Flag.I65Dic.ContainsKey(CStr(ObjId)) Then
+            Flag.I65Dic(CStr(ObjId))._65Inc = txt65Inc.ValueDec
+            Flag.I65Dic(CStr(ObjId))._65Spo = txt65Spo.ValueDec
+        End If
+    End Sub
     Private Sub ClearAll()
         Dim x = From v In Me.Controls.OfType(Of iText)() Order By v.TabIndex Descending
         For Each d As iText In x
@@ -462,7 +470,11 @@ Public Class iUC9x
         If ComboRateInc.Visible Then ComboRateInc.Text = r(ComboRateInc.DBFieldName).ToString
         If ComboRateSpo.Visible Then ComboRateSpo.Text = r(ComboRateSpo.DBFieldName).ToString
 
+        Dim y65 As IncomeClass.x65 = Flag.I65Dic(CStr(ObjId))
+        Flag.I65Dic.Remove(CStr(ObjId))
         ObjId = r("f409_No")
+        y65._objID = CStr(ObjId)
+        Flag.I65Dic.Add(CStr(ObjId), y65)
         ObjectID.Tag = ObjId
         ObjectID.Text = String.Format("Object ID : {0}", ObjId)
 
