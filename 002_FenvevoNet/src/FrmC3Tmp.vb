@@ -122,6 +122,7 @@ Partial Public Class FrmC3Tmp
     Private Sub OnRemoveIC_Click(sender As iControl1)
         MainLayoutPanel.Controls.Remove(sender)
         iC.Remove(sender)
+        sender.Dispose()
         Dim i As Integer = 1
         For Each child As iControl1 In MainLayoutPanel.Controls.OfType(Of iControl1)
             child.NoLable = i.ToString

@@ -220,6 +220,7 @@ Partial Public Class FrmC9
         With MainLayoutPanel
             .Controls.Remove(sender)
             iUI.Remove(sender)
+            sender.Dispose()
             Dim v = 1
             For Each itm As iUC9x In .Controls.OfType(Of iUC9x)()
                 itm.NoLable = v.ToString()
