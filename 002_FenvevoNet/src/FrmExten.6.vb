@@ -189,7 +189,7 @@ Partial Public Class FrmExten
     ''' </summary>
     Private Sub ChkInsSpo()
         Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "InsSpo"
-        If RowT.Count > 0 And RowT(0).txtExpInc.Text <> "" Then
+        If RowT.Count > 0 AndAlso RowT(0).txtExpInc.Text <> "" Then
             ' A rejection here only clears the field. No stored amount is zeroed, and an empty
             ' field leaves BLeInsSpo unchanged.
             If RowT(0).txtExpInc.ValueDbl > 10000 Then
@@ -206,7 +206,7 @@ Partial Public Class FrmExten
     Private Sub ChkSocialPerson()
         Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "SocialInsurance"
         Dim DblSocial As Decimal = 0D
-        If RowT.Count > 0 And RowT(0).txtExpInc.Text <> "" Then
+        If RowT.Count > 0 AndAlso RowT(0).txtExpInc.Text <> "" Then
             ' The section 401 income rule takes precedence. The 432 to 5,184 range is used only
             ' when Dbl401Person is zero and Dbl4028Person is positive. With neither income, any
             ' amount is accepted.
@@ -260,7 +260,7 @@ Partial Public Class FrmExten
     Private Sub ChkSocialWife()
         Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "SocialInsurance"
         Dim DblSocial As Decimal = 0D
-        If RowT.Count > 0 And RowT(0).txtExpSpo.Text <> "" Then
+        If RowT.Count > 0 AndAlso RowT(0).txtExpSpo.Text <> "" Then
             ' Same rule as the taxpayer: 5% of Dbl401Wife up to 9,000, otherwise the 432 to 5,184
             ' range when only Dbl4028Wife is positive.
             If Dbl401Wife > 0 Then
@@ -304,7 +304,7 @@ Partial Public Class FrmExten
 
     Private Sub ChkLoanPerson()
         Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "HomeLoan"
-        If RowT.Count > 0 And RowT(0).txtExpInc.Text <> "" Then
+        If RowT.Count > 0 AndAlso RowT(0).txtExpInc.Text <> "" Then
             ' The loan interest cap is 100,000 per person. Amounts equal to the cap are accepted.
             If RowT(0).txtExpInc.ValueDbl > 100000 Then
                 Msg.Show("E0106", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
@@ -324,7 +324,7 @@ Partial Public Class FrmExten
 
     Private Sub ChkLoanWife()
         Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "HomeLoan"
-        If RowT.Count > 0 And RowT(0).txtExpSpo.Text <> "" Then
+        If RowT.Count > 0 AndAlso RowT(0).txtExpSpo.Text <> "" Then
             If RowT(0).txtExpSpo.ValueDbl > 100000 Then
                 Msg.Show("E0106", "คู่สมรส", "ข้อความปฏิเสธ")
                 DblLoanWife = 0
@@ -348,7 +348,7 @@ Partial Public Class FrmExten
         Dim DblFund As Decimal = Math.Round(DblPayPerson * 0.15, 2)
         ' An empty field leaves DblLTFPerson and BLeLTFPerson as they were, because there is no
         ' Else branch here.
-        If RowT.Count > 0 And Util.ChkNull(RowT(0).txtExpInc.Text) <> "" Then
+        If RowT.Count > 0 AndAlso Util.ChkNull(RowT(0).txtExpInc.Text) <> "" Then
             If RowT(0).txtExpInc.ValueDbl > DblFund Or RowT(0).txtExpInc.ValueDbl > 500000 Then
                 Msg.Show("E0179", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                 DblLTFPerson = 0
@@ -367,7 +367,7 @@ Partial Public Class FrmExten
         Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "RMF"
         Dim DblRMF As Decimal = Math.Round(DblPayPerson * 0.15, 2)
         Dim DblLTF As Decimal = Math.Round(DblPayPerson * 0.03, 2)
-        If RowT.Count > 0 And Util.ChkNull(RowT(0).txtExpInc.Text) <> "" Then
+        If RowT.Count > 0 AndAlso Util.ChkNull(RowT(0).txtExpInc.Text) <> "" Then
 
             ' The minimum is the smaller of 3% of DblPayPerson and 5,000, and a zero amount is
             ' allowed. With pay 100,000 the floor is 3,000, so 2,000 is rejected and 4,000 passes.
@@ -410,7 +410,7 @@ Partial Public Class FrmExten
         Dim RowT As IEnumerable(Of iControlExtenSimple) = From k In T3L Where k.ES.CodeID = "LTF"
         Dim DblFund As Decimal = Math.Round(DblPayWife * 0.15, 2)
         ' An empty field leaves DblLTFWife and BLeLTFWife unchanged.
-        If RowT.Count > 0 And Util.ChkNull(RowT(0).txtExpSpo.Text) <> "" Then
+        If RowT.Count > 0 AndAlso Util.ChkNull(RowT(0).txtExpSpo.Text) <> "" Then
             If RowT(0).txtExpSpo.ValueDbl > DblFund Or RowT(0).txtExpSpo.ValueDbl > 500000 Then
                 Msg.Show("E0179", "คู่สมรส", "ข้อความปฏิเสธ")
                 DblLTFWife = 0
@@ -430,7 +430,7 @@ Partial Public Class FrmExten
         ' The spouse RMF uses the same 15%, 3% and 5,000 limits, based on DblPayWife.
         Dim DblRMF As Decimal = Math.Round(DblPayWife * 0.15, 2)
         Dim DblLTF As Decimal = Math.Round(DblPayWife * 0.03, 2)
-        If RowT.Count > 0 And Util.ChkNull(RowT(0).txtExpSpo.Text) <> "" Then
+        If RowT.Count > 0 AndAlso Util.ChkNull(RowT(0).txtExpSpo.Text) <> "" Then
             If RowT(0).txtExpSpo.ValueDbl < DblLTF And RowT(0).txtExpSpo.ValueDbl < 5000 And RowT(0).txtExpSpo.ValueDbl > 0 Then
                 Msg.Show("E0077", "คู่สมรส", "ข้อความปฏิเสธ")
                 DblRMFWife = 0

@@ -251,7 +251,7 @@ Partial Public Class FrmExten
         DblCCTV = 0.00
         Dim p = From elm In T3L Where elm.ES.CodeID = "BuyCCTV"
         ' Only the first BuyCCTV row is checked. A blank entry leaves the flags cleared.
-        If p.Count > 0 And Util.ChkNull(p(0).txtExpInc.Text) <> "" Then
+        If p.Count > 0 AndAlso Util.ChkNull(p(0).txtExpInc.Text) <> "" Then
             ' A zero limit rejects any entry except "0" or "0.00". For example, limit 0 and entry
             ' 500 shows E1117 and clears the box.
             If DblLimitCCTV = 0 And p(0).txtExpInc.Text <> "0" And p(0).txtExpInc.Text <> "0.00" Then
@@ -288,7 +288,7 @@ Partial Public Class FrmExten
         BLeCCTVSpo = False
         DblCCTVSpo = 0.00
         Dim p = From elm In T3L Where elm.ES.CodeID = "BuyCCTV"
-        If p.Count > 0 And Util.ChkNull(p(0).txtExpSpo.Text) <> "" Then
+        If p.Count > 0 AndAlso Util.ChkNull(p(0).txtExpSpo.Text) <> "" Then
             If DblLimitCCTVSpo = 0 And p(0).txtExpSpo.Text <> "0" And p(0).txtExpSpo.Text <> "0.00" Then
                 Msg.Show("E1117", "คู่สมรส", "ข้อความปฏิเสธ")
                 p(0).txtExpSpo.Clear()

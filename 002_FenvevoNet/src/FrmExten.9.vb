@@ -20,7 +20,7 @@ Partial Public Class FrmExten
     ''' </summary>
     Private Sub ChkSelfSpoSocialInsurance()
         Dim TL = From x In T3L Where x.ES.CodeID = "SelfSpoSocialInsurance"
-        If TL.Count > 0 And Util.ChkNull(TL(0).txtExpInc.Text) <> "" Then
+        If TL.Count > 0 AndAlso Util.ChkNull(TL(0).txtExpInc.Text) <> "" Then
             ' A zero entry returns before the range checks, so it is never rejected as below 432.
             If TL(0).txtExpInc.Text = "0.00" Or TL(0).txtExpInc.Text = "0" Then
                 Exit Sub
@@ -44,7 +44,7 @@ Partial Public Class FrmExten
         BLeDebitCard = False
         DblDebitCard = 0
         Dim TL = From x In T3L Where x.ES.CodeID = "DebitCard"
-        If TL.Count > 0 And Util.ChkNull(TL(0).txtExpInc.Text) <> "" Then
+        If TL.Count > 0 AndAlso Util.ChkNull(TL(0).txtExpInc.Text) <> "" Then
 
             ' The fixed 3,000,000,000 cap is checked before DblLimitDebitCard, so E1145 is shown
             ' when both are exceeded.
@@ -74,7 +74,7 @@ Partial Public Class FrmExten
         BLeDebitCardSpo = False
         DblDebitCardSpo = 0
         Dim TL = From x In T3L Where x.ES.CodeID = "DebitCard"
-        If TL.Count > 0 And Util.ChkNull(TL(0).txtExpSpo.Text) <> "" Then
+        If TL.Count > 0 AndAlso Util.ChkNull(TL(0).txtExpSpo.Text) <> "" Then
             ' Same order as ChkDebitCard, but it reads the spouse column and uses
             ' DblLimitDebitCardSpo.
             If TL(0).txtExpSpo.ValueDbl > 3000000000 Then
@@ -99,7 +99,7 @@ Partial Public Class FrmExten
         BLeBuyHealth = False
         DblBuyHealth = 0
         Dim TL = From x In T3L Where x.ES.CodeID = "BuyHealthInsurance"
-        If TL.Count > 0 And Util.ChkNull(TL(0).txtExpInc.Text) <> "" Then
+        If TL.Count > 0 AndAlso Util.ChkNull(TL(0).txtExpInc.Text) <> "" Then
 
             ' The item's own LimitMax is checked before the combined cap.
             If TL(0).txtExpInc.ValueDbl > TL(0).ES.LimitMax Then
@@ -125,7 +125,7 @@ Partial Public Class FrmExten
         BLeBuyHealthSpo = False
         DblBuyHealthSpo = 0
         Dim TL = From x In T3L Where x.ES.CodeID = "BuyHealthInsurance"
-        If TL.Count > 0 And Util.ChkNull(TL(0).txtExpSpo.Text) <> "" Then
+        If TL.Count > 0 AndAlso Util.ChkNull(TL(0).txtExpSpo.Text) <> "" Then
             If TL(0).txtExpSpo.ValueDbl > TL(0).ES.LimitMax Then
                 Msg.Show("E1114", "คู่สมรส", "ข้อความปฏิเสธ")
                 TL(0).txtExpSpo.Clear()
@@ -144,7 +144,7 @@ Partial Public Class FrmExten
     End Sub
     Private Sub ChkSaving()
         Dim TL = From x In T3L Where x.ES.CodeID = "saving"
-        If TL.Count > 0 And Util.ChkNull(TL(0).txtExpInc.Text) <> "" Then
+        If TL.Count > 0 AndAlso Util.ChkNull(TL(0).txtExpInc.Text) <> "" Then
 
             ' The four amounts together are capped at 500,000. For example, RMF 300,000 plus
             ' 150,000 plus saving 60,000 is 510,000 and is rejected. The other three fields must
@@ -169,7 +169,7 @@ Partial Public Class FrmExten
 
     Private Sub ChkSavingSpo()
         Dim TL = From x In T3L Where x.ES.CodeID = "saving"
-        If TL.Count > 0 And Util.ChkNull(TL(0).txtExpSpo.Text) <> "" Then
+        If TL.Count > 0 AndAlso Util.ChkNull(TL(0).txtExpSpo.Text) <> "" Then
 
             ' The same 500,000 cap, using the spouse totals.
             If TL(0).txtExpSpo.ValueDbl + DblExpWife + DblBamnanWife + DblRMFWife > 500000 Then
