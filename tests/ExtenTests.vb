@@ -107,6 +107,17 @@ Public Class ExtenTests
     End Sub
 
     <Fact>
+    Public Sub Step4DropsTheRowOfADeductionUntickedOnStep2()
+        Dim frm = ToDeductions(Sub(p) Click(p.ChkE5))
+        Assert.Contains(frm.MainLayoutPanel.Controls.OfType(Of iControlExtenSimple)(), Function(r) r.ES.CodeID = "Insurance")
+        Assert.True(ToStep(2), String.Join(" | ", Messages))
+        Click(Pages.FrmSelect_Income.ChkE5)
+        Assert.True(ToStep(3), String.Join(" | ", Messages))
+        Assert.True(ToStep(4), String.Join(" | ", Messages))
+        Assert.DoesNotContain(frm.MainLayoutPanel.Controls.OfType(Of iControlExtenSimple)(), Function(r) r.ES.CodeID = "Insurance")
+    End Sub
+
+    <Fact>
     Public Sub Step4AddsTheAccountReportForA0992FilerAndSavesIt()
         Dim detail = StartNewReturn()
         Answering(DialogResult.OK, Sub()

@@ -85,6 +85,30 @@ Public Class OtherIncomeTests
     End Sub
 
     <Fact>
+    Public Sub LandSaleOpenedAgainTakesTheExemptionOfAFilerOver65()
+        NewReturnWithIncomes("", "01012490", "ChkF8B")
+        Using frm = OpenIncome(Of FrmC9)()
+            Dim sale = frm.MainLayoutPanel.Controls.OfType(Of iUC9x)().Single()
+            Answering(DialogResult.OK, Sub()
+                                           Fill(sale.txtIncome, "1000000")
+                                           Fill(sale.txtExp, "200000")
+                                           Fill(sale.txtYearInc, "4")
+                                           Fill(sale.txtWth, "10000")
+                                           Assert.True(frm.ValueValidating())
+                                       End Sub)
+        End Using
+        ' The page is made again from PND409_DET, as after "เปิดไฟล์ข้อมูล" (FrmStart sets Edit).
+        Flag.Edit = True
+        Using frm = OpenIncome(Of FrmC9)()
+            Dim sale = frm.MainLayoutPanel.Controls.OfType(Of iUC9x)().Single()
+            Assert.Equal(1000000.0, sale.txtIncome.ValueDbl)
+            Answering(DialogResult.OK, Sub() Fill(sale.txt65Inc, "100000"))
+            Assert.Empty(Messages)
+            Assert.Equal("100,000.00", sale.txt65Inc.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LandSaleWithoutYearsIsRefused()
         NewReturnWithIncomes("", "01012510", "ChkF8B")
         Using frm = OpenIncome(Of FrmC9)()
@@ -121,23 +145,30 @@ Public Class OtherIncomeTests
                                            ' ticking the property list (its handler runs on MouseDown, before the tick)
                                            CallPrivate(prop, "ChkBX_CheckedChanged", prop.ChkBoxState, EventArgs.Empty)
                                            prop.ChkBoxState.Checked = True
-                                           Fill(prop.txtTranDate, "01062560")
-                                           Fill(prop.txtRecNo, "123")
-                                           Fill(prop.txtRecDate, "01062560")
-                                           Fill(prop.txtDeedNo, "4567")
-                                           Fill(prop.txtDeedPos, "12")
-                                           Fill(prop.txtTranDetail, "ที่ดิน")
-                                           Fill(prop.txtESTCost, "25000000")
-                                           Fill(prop.txtWthTax, "250000")
-                                           prop.ChkBox2.Checked = True
-                                           Click(prop.btn_add)
+                                           For Each deed In {"4567", "1234"}
+                                               Fill(prop.txtTranDate, "01062560")
+                                               Fill(prop.txtRecNo, "123")
+                                               Fill(prop.txtRecDate, "01062560")
+                                               Fill(prop.txtDeedNo, deed)
+                                               Fill(prop.txtDeedPos, "12")
+                                               Fill(prop.txtTranDetail, "ที่ดิน")
+                                               Fill(prop.txtESTCost, "25000000")
+                                               Fill(prop.txtWthTax, "125000")
+                                               prop.ChkBox2.Checked = True
+                                               Click(prop.btn_add)
+                                           Next
+                                           ' The list sorted by its header, newest first: the first line's delete icon takes deed 1234.
+                                           Dim grid = prop.iDataGridView
+                                           grid.Sort(grid.Columns("ID"), ComponentModel.ListSortDirection.Descending)
+                                           Dim icon = grid.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) TypeOf c Is DataGridViewImageColumn).Index
+                                           CallPrivate(prop, "iDataGridView_CellMouseClick", grid, New DataGridViewCellMouseEventArgs(icon, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
                                            Assert.Equal("OK", frm.ToString())
                                        End Sub)
-            Assert.Empty(Messages)
+            Assert.Equal({"ต้องการลบรายการโอนอสังหาริมทรัพย์นี้หรือไม่"}, Messages.ToArray())
         End Using
         Assert.Equal({"25000000", "250000", "25000000"},
                      Values("select InclIncomeInc26, InclWithInc26, InclIncomeIncSum from IncomeC42"))
-        Assert.Equal({"4567", "25000000", "250000"}, Values("select deed_no, est_cost, wth_tax from Property_Detail"))
+        Assert.Equal({"4567", "25000000", "125000"}, Values("select deed_no, est_cost, wth_tax from Property_Detail"))
         Assert.True(Complete())
     End Sub
 
