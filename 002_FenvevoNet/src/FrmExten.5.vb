@@ -9,13 +9,12 @@ Partial Public Class FrmExten
     ''' </summary>
     Public Function ValueValidating() As Boolean
 
-        ' Despite their names, these four locals hold parent ID text copied from the "65y" row,
-        ' not dates. They stay empty when there is no such row.
-        Dim PersonDBirthDate As String = ""
-        Dim PersonMBirthDate As String = ""
-        Dim SposeDBirthDate As String = ""
+        ' The parents' IDs of the "65y" row. They stay empty when there is no such row.
+        Dim PersonDadPin As String = ""
+        Dim PersonMomPin As String = ""
+        Dim SpouseDadPin As String = ""
 
-        Dim SposeMBirthDate As String = ""
+        Dim SpouseMomPin As String = ""
 
         ' Checks apply only while calculating or saving. Both flags are compared with 1.
         If Flag.InCal = 1 Or Flag.InSave = 1 Then
@@ -85,11 +84,11 @@ Partial Public Class FrmExten
                     ' branch below. This works only if the "65y" row comes before the "ParentIns"
                     ' row in T2L. If the order is reversed, the stored values are still empty and
                     ' every comparison is skipped.
-                    PersonDBirthDate = CType(iControl, iControlExtenParent).txtPinDInc.Text
-                    PersonMBirthDate = CType(iControl, iControlExtenParent).txtPinMInc.Text
+                    PersonDadPin = CType(iControl, iControlExtenParent).txtPinDInc.Text
+                    PersonMomPin = CType(iControl, iControlExtenParent).txtPinMInc.Text
 
-                    SposeDBirthDate = CType(iControl, iControlExtenParent).txtPinDSpo.Text
-                    SposeMBirthDate = CType(iControl, iControlExtenParent).txtPinMSpo.Text
+                    SpouseDadPin = CType(iControl, iControlExtenParent).txtPinDSpo.Text
+                    SpouseMomPin = CType(iControl, iControlExtenParent).txtPinMSpo.Text
 
                     ' Spouse parent IDs are checked for duplicates and counted only for spouse
                     ' income types "1", "3" and "7". For other types, the all-empty test still
@@ -108,18 +107,18 @@ Partial Public Class FrmExten
                             Msg.Show("E0138", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
-                        SposeDBirthDate = CType(iControl, iControlExtenParent).txtPinDSpo.Text
-                        SposeMBirthDate = CType(iControl, iControlExtenParent).txtPinMSpo.Text
+                        SpouseDadPin = CType(iControl, iControlExtenParent).txtPinDSpo.Text
+                        SpouseMomPin = CType(iControl, iControlExtenParent).txtPinMSpo.Text
                     Else
                         If CType(iControl, iControlExtenParent).txtPinDInc.Text = "" And CType(iControl, iControlExtenParent).txtPinMInc.Text = "" And (CType(iControl, iControlExtenParent).txtPinDSpo.Text = "" And CType(iControl, iControlExtenParent).txtPinMSpo.Text = "") Then
                             Msg.Show("E0138", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
-                        PersonDBirthDate = CType(iControl, iControlExtenParent).txtPinDInc.Text
-                        PersonMBirthDate = CType(iControl, iControlExtenParent).txtPinMInc.Text
+                        PersonDadPin = CType(iControl, iControlExtenParent).txtPinDInc.Text
+                        PersonMomPin = CType(iControl, iControlExtenParent).txtPinMInc.Text
 
-                        SposeDBirthDate = CType(iControl, iControlExtenParent).txtPinDSpo.Text
-                        SposeMBirthDate = CType(iControl, iControlExtenParent).txtPinMSpo.Text
+                        SpouseDadPin = CType(iControl, iControlExtenParent).txtPinDSpo.Text
+                        SpouseMomPin = CType(iControl, iControlExtenParent).txtPinMSpo.Text
 
                     End If
                 End If
@@ -159,23 +158,23 @@ Partial Public Class FrmExten
                         ' father ID "A" with "ParentIns" father ID "B" gives E0142, while an empty
                         ' "ParentIns" father ID passes.
                         If T2L.Count > 1 Then
-                            If CType(iControl, iControlExtenParent).txtPinDInc.Text <> PersonDBirthDate And PersonDBirthDate <> "" And CType(iControl, iControlExtenParent).txtPinDInc.Text <> "" Then
+                            If CType(iControl, iControlExtenParent).txtPinDInc.Text <> PersonDadPin And PersonDadPin <> "" And CType(iControl, iControlExtenParent).txtPinDInc.Text <> "" Then
                                 Msg.Show("E0142", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                                 Return False
                             End If
 
-                            If CType(iControl, iControlExtenParent).txtPinMInc.Text <> PersonMBirthDate And PersonMBirthDate <> "" And CType(iControl, iControlExtenParent).txtPinMInc.Text <> "" Then
+                            If CType(iControl, iControlExtenParent).txtPinMInc.Text <> PersonMomPin And PersonMomPin <> "" And CType(iControl, iControlExtenParent).txtPinMInc.Text <> "" Then
                                 Msg.Show("E0142", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                                 Return False
                             End If
 
-                            If CType(iControl, iControlExtenParent).txtPinDSpo.Text <> SposeDBirthDate And SposeDBirthDate <> "" And CType(iControl, iControlExtenParent).txtPinDSpo.Text <> "" Then
+                            If CType(iControl, iControlExtenParent).txtPinDSpo.Text <> SpouseDadPin And SpouseDadPin <> "" And CType(iControl, iControlExtenParent).txtPinDSpo.Text <> "" Then
                                 ' Spouse mismatches use the same code with the spouse label as the
                                 ' second argument.
                                 Msg.Show("E0142", "คู่สมรส", "ข้อความปฏิเสธ")
                                 Return False
                             End If
-                            If CType(iControl, iControlExtenParent).txtPinMSpo.Text <> SposeMBirthDate And SposeMBirthDate <> "" And CType(iControl, iControlExtenParent).txtPinMSpo.Text <> "" Then
+                            If CType(iControl, iControlExtenParent).txtPinMSpo.Text <> SpouseMomPin And SpouseMomPin <> "" And CType(iControl, iControlExtenParent).txtPinMSpo.Text <> "" Then
                                 Msg.Show("E0142", "คู่สมรส", "ข้อความปฏิเสธ")
                                 Return False
                             End If
@@ -230,12 +229,12 @@ Partial Public Class FrmExten
                             Return False
                         End If
 
-                        If CType(iControl, iControlExtenParent).txtPinDInc.Text <> PersonDBirthDate And PersonDBirthDate <> "" And CType(iControl, iControlExtenParent).txtPinDInc.Text <> "" Then
+                        If CType(iControl, iControlExtenParent).txtPinDInc.Text <> PersonDadPin And PersonDadPin <> "" And CType(iControl, iControlExtenParent).txtPinDInc.Text <> "" Then
                             Msg.Show("E0142", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
 
-                        If CType(iControl, iControlExtenParent).txtPinMInc.Text <> PersonMBirthDate And PersonMBirthDate <> "" And CType(iControl, iControlExtenParent).txtPinMInc.Text <> "" Then
+                        If CType(iControl, iControlExtenParent).txtPinMInc.Text <> PersonMomPin And PersonMomPin <> "" And CType(iControl, iControlExtenParent).txtPinMInc.Text <> "" Then
                             Msg.Show("E0142", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
