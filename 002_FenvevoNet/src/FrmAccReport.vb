@@ -260,9 +260,9 @@ Public Class FrmAccReport
     End Sub
 
     ''' <summary>
-    ''' This runs on Leave. It warns and refocuses but keeps the entered amount.
+    ''' It warns and refocuses but keeps the entered amount.
     ''' </summary>
-    Private Sub txtCash_TextChanged(sender As Object, e As EventArgs) Handles txtCash.Leave
+    Private Sub txtCash_Leave(sender As Object, e As EventArgs) Handles txtCash.Leave
         If txtCash.ValueDec() > txtSum.ValueDec Then
             Msg.Show("E1064", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
             txtCash.Focus()

@@ -492,7 +492,7 @@ Partial Public Class FrmCalTax90
 
     End Sub
 
-    Private Sub txtInputFloodDonate_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInputFloodDonate.Leave
+    Private Sub txtInputFloodDonate_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInputFloodDonate.Leave
         CalFloodDonate()
     End Sub
 End Class

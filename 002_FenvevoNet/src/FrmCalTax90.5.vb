@@ -1,7 +1,7 @@
 Partial Public Class FrmCalTax90
     Inherits System.Windows.Forms.Form
 
-    Private Sub txtInputFloodDonate_TextChanged_1(sender As Object, e As EventArgs) Handles txtInputFloodDonate.TextChanged
+    Private Sub txtInputFloodDonate_TextChanged(sender As Object, e As EventArgs) Handles txtInputFloodDonate.TextChanged
 
     End Sub
 

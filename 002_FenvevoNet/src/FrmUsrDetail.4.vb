@@ -162,10 +162,9 @@ Partial Public Class FrmUsrDetail
 
 #Region "Spouse Panel"
     ''' <summary>
-    ''' This handles MouseClick, not CheckedChanged. Setting Checked in code, as LoadData does, does
-    ''' not switch the PIN and nationality fields.
+    ''' Setting Checked in code, as LoadData does, does not switch the PIN and nationality fields.
     ''' </summary>
-    Private Sub ChkBoxAlien_CheckedChanged(sender As Object, e As EventArgs) Handles ChkBoxAlien.MouseClick
+    Private Sub ChkBoxAlien_MouseClick(sender As Object, e As EventArgs) Handles ChkBoxAlien.MouseClick
         txtPinSpo.Enabled = Not ChkBoxAlien.Checked
 
 

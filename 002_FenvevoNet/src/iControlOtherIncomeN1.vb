@@ -250,7 +250,7 @@ Public Class iControlOtherIncomeN1
             End If
         End If
     End Sub
-    Private Sub Y65LostFocus(sender As Material.Design.iTextCurrency, e As EventArgs)
+    Private Sub Y65KeyUp(sender As Material.Design.iTextCurrency, e As EventArgs)
         Dim y65 As Material.Design.iTextCurrency = IIf(sender.Tag = "Inc", txtP1, txtP2)
         Dim total As Material.Design.iTextCurrency = IIf(sender.Tag = "Inc", txtP1Total, txtP2Total)
         Dim mess As String = IIf(y65.Tag = "Inc", "ผู้มีเงินได้", "คู่สมรส")
@@ -404,10 +404,9 @@ Public Class iControlOtherIncomeN1
         AddHandler txtP2Tax.TextChanged, AddressOf TextChange
         AddHandler txtP1With.LostFocus, AddressOf WithLostFocus
         AddHandler txtP2With.LostFocus, AddressOf WithLostFocus
-        ' The Y65 handler is wired to KeyUp, so the limit checks and the total update run on every
-        ' key release, not only when focus leaves.
-        AddHandler txtP1Y65.KeyUp, AddressOf Y65LostFocus
-        AddHandler txtP2Y65.KeyUp, AddressOf Y65LostFocus
+        ' The limit checks and the total update run on every key release, not only when focus leaves.
+        AddHandler txtP1Y65.KeyUp, AddressOf Y65KeyUp
+        AddHandler txtP2Y65.KeyUp, AddressOf Y65KeyUp
         ' Running this here makes both exemption boxes start read-only unless the age flags are
         ' already set.
         Y65Setting()
