@@ -631,9 +631,9 @@ Public Class FrmReport
         If (DTx.Rows.Count > 0) Then
             C5SetParameter(ParaListRef, DTx, Para5, 2)
         End If
-        Dim ReadSQL As Integer = 2
+        Dim GroupSlots As Integer = 2
         ' ReadData 0 blanks slots 2 and 3; ReadData 1 blanks slot 3.
-        If (ReadSQL - ReadData) > 0 Then
+        If (GroupSlots - ReadData) > 0 Then
             For index = 2 + ReadData To 3
                 C5SetParameter(ParaListRef, Nothing, Para5, index)
             Next
@@ -685,9 +685,9 @@ Public Class FrmReport
         If (DTx.Rows.Count > 0) Then
             C5SetParameter(ParaListRef, DTx, Para5, 1)
         End If
-        Dim ReadSQL As Integer = 4
+        Dim GroupSlots As Integer = 4
         ' Pads up to slot 4, e.g. ReadData 1 blanks slots 2, 3 and 4.
-        If (ReadSQL - ReadData) > 0 Then
+        If (GroupSlots - ReadData) > 0 Then
             For index = 1 + ReadData To 4
                 C5SetParameter(ParaListRef, Nothing, Para5, index)
             Next

@@ -20,8 +20,8 @@ Partial Public Class FrmSave
 
         Dim Sum As Decimal
 
-        Dim Valuta As String
-        Dim KeyCode As String
+        Dim FormulaName As String
+        Dim ChildPin As String
 
         ' An empty table writes no formulas at all. Only row 0 is read; any further rows are
         ' ignored.
@@ -74,14 +74,14 @@ Partial Public Class FrmSave
                 Me.AxCryRep2.Formulas(k) = "fNo9_NoChdStd = '" & Format(dtTaxDeduct.Rows(0).Item("TaxD_ChdNum"), "##,##0") & "'"
 
                 For i As Integer = 1 To 7
-                    Valuta = "TaxD_ChdPin" & (i).ToString
+                    FormulaName = "TaxD_ChdPin" & (i).ToString
                     ' Columns TaxD_ChdPin1 to TaxD_ChdPin7 must all exist in the row, or the
                     ' lookup throws.
-                    KeyCode = dtTaxDeduct.Rows(0)(String.Format("TaxD_ChdPin{0}", i)).ToString()
+                    ChildPin = dtTaxDeduct.Rows(0)(String.Format("TaxD_ChdPin{0}", i)).ToString()
                     k += 1
                     ' The formula name is the column name itself, e.g. TaxD_ChdPin3. An empty ID
                     ' is sent as a single space.
-                    Me.AxCryRep2.Formulas(k) = Valuta & " = '" & IIf(KeyCode = "", " ", KeyCode) & "'"
+                    Me.AxCryRep2.Formulas(k) = FormulaName & " = '" & IIf(ChildPin = "", " ", ChildPin) & "'"
                 Next
 
 

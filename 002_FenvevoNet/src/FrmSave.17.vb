@@ -16,10 +16,10 @@ Partial Public Class FrmSave
         nameLn = ""
         Dim SpoTin As String = ""
 
-        Dim OleDb As New SQLiteDatabase(Flag.DBPath)
+        Dim db As New SQLiteDatabase(Flag.DBPath)
         Dim intF As Integer = 0
-        If OleDb.GetDataTable(StrSql).Rows.Count > 0 Then
-            For Each R1 As DataRow In OleDb.GetDataTable(StrSql).Rows
+        If db.GetDataTable(StrSql).Rows.Count > 0 Then
+            For Each R1 As DataRow In db.GetDataTable(StrSql).Rows
                 ' The value is placed between single quotes in the formula text.
                 AxRptOver65.Formulas(intF) = "100fp1_Pin   = '" & ChkNull(R1("fp1_Pin")) & "'"
 
@@ -72,7 +72,7 @@ Partial Public Class FrmSave
     ''' not written.
     ''' </summary>
     Private Sub AgeOver4012()
-        Dim OleDb As New SQLiteDatabase(Flag.DBPath)
+        Dim db As New SQLiteDatabase(Flag.DBPath)
         Dim dt As New DataTable
         Dim StrSql As String
         Dim curr As Decimal
@@ -80,7 +80,7 @@ Partial Public Class FrmSave
         ' 5 that AgeOver65 fills for one Firstpage row.
         Dim intF As Integer = 10
         StrSql = "Select * From PND4012 "
-        dt = OleDb.GetDataTable(StrSql)
+        dt = db.GetDataTable(StrSql)
         If dt.Rows.Count > 0 Then
             If Flag.IncAgeOver = True Then
                 curr = ChkNTO(dt.Rows(0)("f401_Inc"))

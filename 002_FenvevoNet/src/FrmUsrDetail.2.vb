@@ -185,7 +185,7 @@ Partial Public Class FrmUsrDetail
             ' SpoHave is set.
             Dim Msgt As Integer = MsgBox(String.Format("W0022:" + Msg.MsgCode("W0022"), Chr(10), IDSpo), MsgBoxStyle.OkCancel, "ข้อความแจ้งเตือน")
             If Msgt = MsgBoxResult.Ok Then
-                ' With False, fields stay editable. The default BlockPin still makes the PIN boxes
+                ' With False, fields stay editable. The default LockPin still makes the PIN boxes
                 ' read-only and disables the nationality list.
                 BlockEdit(False)
                 Insert2DB()
@@ -202,11 +202,7 @@ Partial Public Class FrmUsrDetail
         PagePass = True
         Return allow
     End Function
-    ''' <summary>
-    ''' Inside this method, Flag is the Boolean parameter, not the shared Flag object used
-    ''' elsewhere.
-    ''' </summary>
-    Private Sub BlockEdit(ByVal Flag As Boolean, Optional BlockPin As Boolean = True)
+    Private Sub BlockEdit(ByVal Locked As Boolean, Optional LockPin As Boolean = True)
 
         Dim itemcol = From pnX As Panel In MainPanel.Controls.OfType(Of Panel)()
                       From itx As Object In pnX.Controls
@@ -221,34 +217,34 @@ Partial Public Class FrmUsrDetail
         ' below.
         For Each item In itemcol
             If item.itx.GetType.Name = "iChkBox" Then
-                item.itx.AutoCheck = Not Flag
+                item.itx.AutoCheck = Not Locked
             End If
             If item.itx.GetType.Name = "iText" Then
-                item.itx.ReadOnly = Flag
+                item.itx.ReadOnly = Locked
             End If
             If item.itx.GetType.Name = "iTextDate" Then
-                item.itx.ReadOnly = Flag
+                item.itx.ReadOnly = Locked
             End If
             If item.itx.GetType.Name = "iTextNumber" Then
-                item.itx.ReadOnly = Flag
+                item.itx.ReadOnly = Locked
             End If
         Next
         For Each iChk In iChkAll
-            iChk.AutoCheck = Not Flag
+            iChk.AutoCheck = Not Locked
         Next
         For Each iChk In iChkAll2
-            iChk.AutoCheck = Not Flag
+            iChk.AutoCheck = Not Locked
         Next
 
-        txtPassPort.ReadOnly = Flag
-        ' The nationality list is disabled whatever Flag is.
+        txtPassPort.ReadOnly = Locked
+        ' The nationality list is disabled whatever Locked is.
         ComboNation.Enabled = False
 
 
-        txtPinInc.ReadOnly = BlockPin
+        txtPinInc.ReadOnly = LockPin
         ' An empty spouse PIN is left as it is, so it can still be filled in.
         If txtPinSpo.Text <> "" Then
-            txtPinSpo.ReadOnly = BlockPin
+            txtPinSpo.ReadOnly = LockPin
         End If
     End Sub
     Private Sub Me_Resize(sender As Object, e As EventArgs) Handles Me.Resize

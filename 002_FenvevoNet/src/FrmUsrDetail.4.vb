@@ -37,10 +37,10 @@ Partial Public Class FrmUsrDetail
                 Console.WriteLine(i.Name)
                 For Each j As iChkBox In i.Controls.OfType(Of iChkBox)()
                     Console.WriteLine(j.Name)
-                    Dim IsChecked As Double = j.TagDbl
+                    Dim StatusTag As Double = j.TagDbl
                     ' The tag is compared as text. A tag of 1.0 prints as "1" and so matches
                     ' status code "1".
-                    If IsChecked.ToString = FIRST_OF_STATUS Then j.CheckState = CheckState.Checked
+                    If StatusTag.ToString = FIRST_OF_STATUS Then j.CheckState = CheckState.Checked
                 Next
             Next
 

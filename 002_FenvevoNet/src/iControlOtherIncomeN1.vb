@@ -251,17 +251,17 @@ Public Class iControlOtherIncomeN1
         End If
     End Sub
     Private Sub Y65KeyUp(sender As Material.Design.iTextCurrency, e As EventArgs)
-        Dim y65 As Material.Design.iTextCurrency = IIf(sender.Tag = "Inc", txtP1, txtP2)
+        Dim incomeBox As Material.Design.iTextCurrency = IIf(sender.Tag = "Inc", txtP1, txtP2)
         Dim total As Material.Design.iTextCurrency = IIf(sender.Tag = "Inc", txtP1Total, txtP2Total)
-        Dim mess As String = IIf(y65.Tag = "Inc", "ผู้มีเงินได้", "คู่สมรส")
+        Dim mess As String = IIf(incomeBox.Tag = "Inc", "ผู้มีเงินได้", "คู่สมรส")
         ' Read-only boxes exit before any check, so the dictionary update at the end is skipped as
         ' well.
         If sender.ReadOnly = True Then
             Exit Sub
         End If
 
-        ' Here y65 holds the same person's income box. The exemption may not exceed that income.
-        If sender.ValueDec > y65.ValueDec Then
+        ' The exemption may not exceed the same person's income.
+        If sender.ValueDec > incomeBox.ValueDec Then
             Msg.Show(sender.ErrorCode, mess, "ข้อความปฏิเสธ")
             sender.Clear()
             sender.Focus()
@@ -306,11 +306,11 @@ Public Class iControlOtherIncomeN1
                 End If
             End If
         End If
-        If Not (sender.Text = "" And y65.Text = "") Then
+        If Not (sender.Text = "" And incomeBox.Text = "") Then
             If Not sender.ReadOnly Then
                 ' Remaining income is income minus exemption. For example, 500,000 − 190,000 shows
                 ' 310,000.00.
-                total.Text = (y65.ValueDec - sender.ValueDec).ToString("#,##0.00")
+                total.Text = (incomeBox.ValueDec - sender.ValueDec).ToString("#,##0.00")
             End If
         End If
 
