@@ -405,7 +405,7 @@ Public MustInherit Class FrmAbstract : Inherits Form
     End Sub
     Protected Sub OnRemoveIC_Click(ByVal sender As iControl1)
         Dim s65Count As Integer
-        Dim good_Sum_Source As Boolean
+        Dim sumRowRemoved As Boolean
         Dim SumC1 = 0 : Dim SumC2 = 0
 
         With MainLayoutPanel
@@ -447,7 +447,7 @@ Public MustInherit Class FrmAbstract : Inherits Form
             Next
             '----------------------------------------------
 
-            good_Sum_Source = False
+            sumRowRemoved = False
             If SumC1 = 0 And SumControl_Type1 IsNot Nothing Then
                 SumControl_Type1.ClearSide(0)
                 .Controls.Remove(SumControl_Type1)
@@ -455,7 +455,7 @@ Public MustInherit Class FrmAbstract : Inherits Form
                 SumControl_Type1.RemoveInDB()
                 SumControl_Type1.Dispose()
                 SumControl_Type1 = Nothing
-                good_Sum_Source = True
+                sumRowRemoved = True
             End If
             If SumC2 = 0 And SumControl_Type2 IsNot Nothing Then
                 SumControl_Type2.ClearSide(0)
@@ -464,9 +464,9 @@ Public MustInherit Class FrmAbstract : Inherits Form
                 SumControl_Type2.RemoveInDB()
                 SumControl_Type2.Dispose()
                 SumControl_Type2 = Nothing
-                good_Sum_Source = True
+                sumRowRemoved = True
             End If
-            If good_Sum_Source Then
+            If sumRowRemoved Then
                 ThinkSumWith()
                 ThinkSum()
             End If
@@ -591,10 +591,10 @@ Public MustInherit Class FrmAbstract : Inherits Form
                 mytagCount = True
                 Dim oTag As String = sender.tag
                 sender.tag = cTag
-                Dim xted = From x In iC Where x.Tag = oTag And x IsNot SumControl_Type1 And x IsNot SumControl_Type2
+                Dim oldGroupRows = From x In iC Where x.Tag = oTag And x IsNot SumControl_Type1 And x IsNot SumControl_Type2
                 ' The old group has no member left, so its sum row is removed the same way as a
                 ' deleted row.
-                If xted.Count = 0 Then
+                If oldGroupRows.Count = 0 Then
                     Dim xSide = IIf(oTag = "300X", SumControl_Type2, SumControl_Type1)
                     SAL.Remove(xSide)
                     If oTag = "30X" Then
@@ -1082,12 +1082,12 @@ Public MustInherit Class FrmAbstract : Inherits Form
         End If
         Dim exSum = From q In iC Where q.Tag = "30X"
         Dim totalSum As Decimal
-        Dim snc As Integer
+        Dim rowCount As Integer
         Dim totalIncSum As Decimal
         Dim totalSpoSum As Decimal
         Dim p1, p2 As Double
         For Each n In exSum
-            snc += 1
+            rowCount += 1
             p1 += n.ComboRateInc.ToDbl
             p2 += n.ComboRateSpo.ToDbl
 
@@ -1098,7 +1098,7 @@ Public MustInherit Class FrmAbstract : Inherits Form
 
         ' Average the taxpayer rate over the grouped rows and give the spouse the rest. For
         ' example, rows with rates 50 and 70 give p1 = (120 / 200) * 100 = 60 and p2 = 40.
-        p1 = (p1 / (snc * 100)) * 100
+        p1 = (p1 / (rowCount * 100)) * 100
         p2 = 100 - p1
 
         With SumControl_Type1

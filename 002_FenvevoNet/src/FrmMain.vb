@@ -436,7 +436,7 @@ Public Class FrmMain
     ''' Handler for sub menu clicks. CurrentIncome moves only when the page switch succeeds.
     ''' CurrentX is set to 3 either way.
     ''' </summary>
-    Sub kkk(n As Object, indexCurrent As Integer)
+    Sub SubMenu_Click(n As Object, indexCurrent As Integer)
         If ActiveChildren(n) Then
             CurrentIncome = indexCurrent
             reColorSubmenu(n.FormName)
@@ -447,7 +447,7 @@ Public Class FrmMain
     ''' When the switch is refused, CurrentIncome is stepped back by one. CurrentIncome is a String,
     ''' so it must hold a number.
     ''' </summary>
-    Sub kkk(n As Object)
+    Sub SubMenu_Click(n As Object)
 
         If ActiveChildren(n) Then
             reColorSubmenu(n.FormName)
@@ -622,8 +622,8 @@ Public Class FrmMain
 
                 ' Sub menu entries are numbered 0, 1, 2… in index order. That number is what
                 ' CurrentIncome and NextStep match against.
-                Dim Canav = From i In Flag.NaviMenu Where i.Status Order By i.index Select i
-                For Each NavigatorData In Canav
+                Dim activeSteps = From i In Flag.NaviMenu Where i.Status Order By i.index Select i
+                For Each NavigatorData In activeSteps
                     ' Only the first entry for a form gets a sub menu control. Later entries with
                     ' the same form only relabel the existing control, for example appending "(2)"
                     ' for FrmC1C2.
@@ -633,7 +633,7 @@ Public Class FrmMain
                         Dim MenuControlAdd As New iNaviControl With {.index = KK}
                         With MenuControlAdd
                             .AddNavi(NavigatorData)
-                            AddHandler .MenuClick, AddressOf Me.kkk
+                            AddHandler .MenuClick, AddressOf Me.SubMenu_Click
                             Me.PanelSubMenu.Controls.Add(MenuControlAdd)
                         End With
                         SubMenuOpen(True)

@@ -180,13 +180,13 @@ Partial Public Class FrmSelect_Income
                 ' The unticked boxes of the income panel have their pages closed and their data
                 ' removed.
 
-                Dim iHack = From iCheck In fPanel.ElementAtOrDefault(0).Controls.OfType(Of iChkBox)() Where iCheck.CheckState = CheckState.Unchecked
+                Dim uncheckedBoxes = From iCheck In fPanel.ElementAtOrDefault(0).Controls.OfType(Of iChkBox)() Where iCheck.CheckState = CheckState.Unchecked
 
                 ' Tags FrmC1C2, FrmC8LTFRMF and FrmC42 are each shared by two checkboxes, so their
                 ' form and data are cleared only at the second unticked box with that tag. For
                 ' example, with one of the two FrmC1C2 boxes still ticked, c1c2 reaches 1 and the
                 ' box is skipped.
-                For Each chk In iHack
+                For Each chk In uncheckedBoxes
                     If chk.Tag = "FrmC1C2" Then
                         c1c2 = c1c2 + 1
                         If c1c2 < 2 Then

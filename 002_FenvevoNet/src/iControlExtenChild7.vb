@@ -168,7 +168,7 @@ Public Class iControlExtenChild7
         Dim ObjVal As Double = txtSonNum.ValueDbl
         ' Only 13-digit child numbers count. The count must match the child count unless
         ' either number starts with "0991" or the spouse is flagged alien.
-        Dim Sumxx = (From i As iTextNumber In Me.Controls.OfType(Of iTextNumber)() Where i.TagID = "sonpin" And i.Text.Length = 13)
+        Dim filledSonPins = (From i As iTextNumber In Me.Controls.OfType(Of iTextNumber)() Where i.TagID = "sonpin" And i.Text.Length = 13)
         Dim PinInc As String = Flag.inc._id
         Dim PinSpo As String = Flag.spo._id
         Dim Pinx, Pinx2, AlienSpo As Boolean
@@ -182,7 +182,7 @@ Public Class iControlExtenChild7
         If Pinx Or Pinx2 Or AlienSpo Then
             Return True
         Else
-            If ObjVal = Sumxx.Count Then Return True
+            If ObjVal = filledSonPins.Count Then Return True
         End If
 
         Return False

@@ -182,8 +182,8 @@ Public Class iControlOtherIncomeN1
     Private Sub IncomeLostFocus(sender As Material.Design.iTextCurrency, e As EventArgs)
         ' Tag "Inc" routes the shared handler to the taxpayer's boxes. Any other tag means the
         ' spouse.
-        Dim keepSetO As Material.Design.iTextCurrency = IIf(sender.Tag = "Inc", txtP1Tax, txtP2Tax)
-        Dim keepMathO As Material.Design.iTextCurrency = IIf(sender.Tag = "Inc", txtP1With, txtP2With)
+        Dim keepTax As Material.Design.iTextCurrency = IIf(sender.Tag = "Inc", txtP1Tax, txtP2Tax)
+        Dim keepWith As Material.Design.iTextCurrency = IIf(sender.Tag = "Inc", txtP1With, txtP2With)
         Dim y65 As Material.Design.iTextCurrency = IIf(sender.Tag = "Inc", txtP1Y65, txtP2Y65)
         Dim target As Material.Design.iTextCurrency = IIf(sender.Tag = "Inc", txtP1Total, txtP2Total)
         ' Income from 1,000,000,000 to 3,000,000,000 only triggers a warning. Anything above that
@@ -218,19 +218,19 @@ Public Class iControlOtherIncomeN1
         End If
 
         If sender.Text <> "" Then
-            If keepMathO.Visible And ReadOnlyAll = False Then
-                keepMathO.ReadOnly = False
+            If keepWith.Visible And ReadOnlyAll = False Then
+                keepWith.ReadOnly = False
             End If
         Else
-            If keepMathO.Visible And ReadOnlyAll = False Then
-                keepMathO.ReadOnly = False
+            If keepWith.Visible And ReadOnlyAll = False Then
+                keepWith.ReadOnly = False
             End If
             ' With no income, the withheld box ends read-only and empty unless the whole panel is
             ' disabled.
             If ReadOnlyAll = False Then
-                keepMathO.ReadOnly = True
+                keepWith.ReadOnly = True
             End If
-            keepMathO.Clear()
+            keepWith.Clear()
         End If
 
         ' This reapplies the age flags after each edit, which clears an exemption for a person not

@@ -573,8 +573,8 @@ Public Class iUC9x
     End Sub
     Public Sub ClearBySite(ByVal Site As String)
         ' Clears every field tagged "Inc" or "Spo" for one side, then that side's combo.
-        Dim Zx = From nx In Me.Controls.OfType(Of iText)() Where nx.Tag = Site
-        For Each za As iText In Zx
+        Dim siteFields = From nx In Me.Controls.OfType(Of iText)() Where nx.Tag = Site
+        For Each za As iText In siteFields
             za.Clear()
         Next
         If Site = "Inc" Then ComboRateInc.ClearValue()
