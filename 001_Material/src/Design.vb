@@ -644,8 +644,7 @@ Public Class Design
             End If
         End Sub
         Private Function ClearFormatStr() As String
-            Dim strTotal As String = MyBase.Text.Replace("/", "")
-            Return strTotal
+            Return MyBase.Text.Replace("/", "")
         End Function
 #End Region
 #Region "Methods"

@@ -145,8 +145,7 @@ Partial Public Class FrmC42
                     SumF1.txtP2With.Text = IIf(SumTextLength > 0, CurFormat(SumValueDec), "")
                 End If
 
-                Dim t2 As Decimal = WithSum()
-                iCPropertyDetail._SumTax = t2
+                iCPropertyDetail._SumTax = WithSum()
 
         End Select
     End Sub
@@ -200,8 +199,7 @@ Partial Public Class FrmC42
                 Else
                     SumF2.txtP2With.Text = IIf(SumTextLength > 0, CurFormat(SumValueDec), "")
                 End If
-                Dim t2 As Decimal = WithSum()
-                iCPropertyDetail._SumTax = t2
+                iCPropertyDetail._SumTax = WithSum()
 
         End Select
     End Sub

@@ -88,9 +88,9 @@ Partial Public Class FrmC8LTFRMF
             ' 30,000 + 20,000 must match a total of 50,000. A total of 50,000.01 fails.
             sumAmount = amount1 + amount2
             ' Joins the text of every iText in the panel. Any non-empty field turns on the RMF
-            ' checks. The cast requires every iText here to be a TextBox.
+            ' checks.
             For Each ic As Material.Design.iText In PanelRMF.Controls.OfType(Of Material.Design.iText)()
-                textspo = textspo & CType(ic, TextBox).Text
+                textspo = textspo & ic.Text
             Next
             If textspo.Length > 0 Then
                 TextChg = True
@@ -364,7 +364,7 @@ Partial Public Class FrmC8LTFRMF
             End If
             ' Same rule as the RMF panel: any non-empty text in PanelLTF enables the LTF checks.
             For Each ic As Material.Design.iText In PanelLTF.Controls.OfType(Of Material.Design.iText)()
-                textreinv = textreinv & CType(ic, TextBox).Text
+                textreinv = textreinv & ic.Text
             Next
 
             If textreinv.Length > 0 Then

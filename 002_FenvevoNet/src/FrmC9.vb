@@ -245,7 +245,7 @@ Partial Public Class FrmC9
         Me.WindowState = FormWindowState.Maximized
         MainLayoutPanel.Top = 0
         MainLayoutPanel.Left = Me.Width / 2 - MainLayoutPanel.Width / 2
-        With DirectCast(FrmMain, FrmMain)
+        With FrmMain
             If .Submenu_Outside.Visible Then .Submenu_Outside.Left = MainLayoutPanel.Left - .Submenu_Outside.Width + 1
         End With
 

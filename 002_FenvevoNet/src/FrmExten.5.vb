@@ -60,35 +60,35 @@ Partial Public Class FrmExten
 
             For Each iControl In T2L
                 If iControl.ES.CodeID = "65y" Then
-                    ChkPinFatherPerson(CType(iControl, iControlExtenParent).txtPinDInc, Nothing)
+                    ChkPinFatherPerson(iControl.txtPinDInc, Nothing)
                     ' Helper outcome is read from the ChkErr flag of the first T2L entry, not from
                     ' a return value and not from iControl.
                     If T2L(0).ChkErr Then
                         Return False
                     End If
 
-                    ChkPinMotherPerson(CType(iControl, iControlExtenParent).txtPinMInc, Nothing)
+                    ChkPinMotherPerson(iControl.txtPinMInc, Nothing)
                     If T2L(0).ChkErr Then
                         Return False
                     End If
 
                     ' An amount whose parent ID is blank is cleared, so no amount stays on screen
                     ' without its ID.
-                    If CType(iControl, iControlExtenParent).txtPinDInc.Text = "" Then CType(iControl, iControlExtenParent).txtExp1Inc.Text = ""
-                    If CType(iControl, iControlExtenParent).txtPinMInc.Text = "" Then CType(iControl, iControlExtenParent).txtExp2Inc.Text = ""
+                    If iControl.txtPinDInc.Text = "" Then iControl.txtExp1Inc.Text = ""
+                    If iControl.txtPinMInc.Text = "" Then iControl.txtExp2Inc.Text = ""
 
-                    If CType(iControl, iControlExtenParent).txtPinDSpo.Text = "" Then CType(iControl, iControlExtenParent).txtExp1Spo.Text = ""
-                    If CType(iControl, iControlExtenParent).txtPinMSpo.Text = "" Then CType(iControl, iControlExtenParent).txtExp2Spo.Text = ""
+                    If iControl.txtPinDSpo.Text = "" Then iControl.txtExp1Spo.Text = ""
+                    If iControl.txtPinMSpo.Text = "" Then iControl.txtExp2Spo.Text = ""
 
                     ' Keeps this row's four parent IDs for the comparison in the "ParentIns"
                     ' branch below. This works only if the "65y" row comes before the "ParentIns"
                     ' row in T2L. If the order is reversed, the stored values are still empty and
                     ' every comparison is skipped.
-                    PersonDadPin = CType(iControl, iControlExtenParent).txtPinDInc.Text
-                    PersonMomPin = CType(iControl, iControlExtenParent).txtPinMInc.Text
+                    PersonDadPin = iControl.txtPinDInc.Text
+                    PersonMomPin = iControl.txtPinMInc.Text
 
-                    SpouseDadPin = CType(iControl, iControlExtenParent).txtPinDSpo.Text
-                    SpouseMomPin = CType(iControl, iControlExtenParent).txtPinMSpo.Text
+                    SpouseDadPin = iControl.txtPinDSpo.Text
+                    SpouseMomPin = iControl.txtPinMSpo.Text
 
                     ' Spouse parent IDs are checked for duplicates and counted only for spouse
                     ' income types "1", "3" and "7". For other types, the all-empty test still
@@ -96,29 +96,29 @@ Partial Public Class FrmExten
                     If Flag.SpoIncomeType = "1" Or Flag.SpoIncomeType = "3" Or Flag.SpoIncomeType = "7" Then
                         ' A False from ChkPinDup stops validation here without a message being
                         ' shown at this point.
-                        If Not ChkPinDup(CType(iControl, iControlExtenParent).txtPinDSpo, iControl.ES.CodeID) Then
+                        If Not ChkPinDup(iControl.txtPinDSpo, iControl.ES.CodeID) Then
                             Return False
                         End If
-                        If Not ChkPinDup(CType(iControl, iControlExtenParent).txtPinMSpo, iControl.ES.CodeID) Then
+                        If Not ChkPinDup(iControl.txtPinMSpo, iControl.ES.CodeID) Then
                             Return False
                         End If
                         ' At least one of the four parent IDs must be filled for this row (E0138).
-                        If CType(iControl, iControlExtenParent).txtPinDInc.Text = "" And CType(iControl, iControlExtenParent).txtPinDSpo.Text = "" And CType(iControl, iControlExtenParent).txtPinMInc.Text = "" And CType(iControl, iControlExtenParent).txtPinMSpo.Text = "" Then
+                        If iControl.txtPinDInc.Text = "" And iControl.txtPinDSpo.Text = "" And iControl.txtPinMInc.Text = "" And iControl.txtPinMSpo.Text = "" Then
                             Msg.Show("E0138", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
-                        SpouseDadPin = CType(iControl, iControlExtenParent).txtPinDSpo.Text
-                        SpouseMomPin = CType(iControl, iControlExtenParent).txtPinMSpo.Text
+                        SpouseDadPin = iControl.txtPinDSpo.Text
+                        SpouseMomPin = iControl.txtPinMSpo.Text
                     Else
-                        If CType(iControl, iControlExtenParent).txtPinDInc.Text = "" And CType(iControl, iControlExtenParent).txtPinMInc.Text = "" And (CType(iControl, iControlExtenParent).txtPinDSpo.Text = "" And CType(iControl, iControlExtenParent).txtPinMSpo.Text = "") Then
+                        If iControl.txtPinDInc.Text = "" And iControl.txtPinMInc.Text = "" And (iControl.txtPinDSpo.Text = "" And iControl.txtPinMSpo.Text = "") Then
                             Msg.Show("E0138", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
-                        PersonDadPin = CType(iControl, iControlExtenParent).txtPinDInc.Text
-                        PersonMomPin = CType(iControl, iControlExtenParent).txtPinMInc.Text
+                        PersonDadPin = iControl.txtPinDInc.Text
+                        PersonMomPin = iControl.txtPinMInc.Text
 
-                        SpouseDadPin = CType(iControl, iControlExtenParent).txtPinDSpo.Text
-                        SpouseMomPin = CType(iControl, iControlExtenParent).txtPinMSpo.Text
+                        SpouseDadPin = iControl.txtPinDSpo.Text
+                        SpouseMomPin = iControl.txtPinMSpo.Text
 
                     End If
                 End If
@@ -126,12 +126,12 @@ Partial Public Class FrmExten
                 ' Same father/mother ID checks as the "65y" row, but an empty row reports E0124.
                 If iControl.ES.CodeID = "ParentIns" Then
 
-                    ChkPinFatherPerson(CType(iControl, iControlExtenParent).txtPinDInc, Nothing)
+                    ChkPinFatherPerson(iControl.txtPinDInc, Nothing)
                     If T2L(0).ChkErr Then
                         Return False
                     End If
 
-                    ChkPinMotherPerson(CType(iControl, iControlExtenParent).txtPinMInc, Nothing)
+                    ChkPinMotherPerson(iControl.txtPinMInc, Nothing)
                     If T2L(0).ChkErr Then
                         Return False
                     End If
@@ -140,14 +140,14 @@ Partial Public Class FrmExten
                     If Flag.SpoIncomeType = "1" Or Flag.SpoIncomeType = "3" Or Flag.SpoIncomeType = "7" Then
 
 
-                        If Not ChkPinDup(CType(iControl, iControlExtenParent).txtPinDSpo, iControl.ES.CodeID) Then
+                        If Not ChkPinDup(iControl.txtPinDSpo, iControl.ES.CodeID) Then
                             Return False
                         End If
-                        If Not ChkPinDup(CType(iControl, iControlExtenParent).txtPinMSpo, iControl.ES.CodeID) Then
+                        If Not ChkPinDup(iControl.txtPinMSpo, iControl.ES.CodeID) Then
                             Return False
                         End If
                         ' At least one of the four IDs is needed, otherwise E0124.
-                        If CType(iControl, iControlExtenParent).txtPinDInc.Text = "" And CType(iControl, iControlExtenParent).txtPinDSpo.Text = "" And CType(iControl, iControlExtenParent).txtPinMInc.Text = "" And CType(iControl, iControlExtenParent).txtPinMSpo.Text = "" Then
+                        If iControl.txtPinDInc.Text = "" And iControl.txtPinDSpo.Text = "" And iControl.txtPinMInc.Text = "" And iControl.txtPinMSpo.Text = "" Then
                             Msg.Show("E0124", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
@@ -158,23 +158,23 @@ Partial Public Class FrmExten
                         ' father ID "A" with "ParentIns" father ID "B" gives E0142, while an empty
                         ' "ParentIns" father ID passes.
                         If T2L.Count > 1 Then
-                            If CType(iControl, iControlExtenParent).txtPinDInc.Text <> PersonDadPin And PersonDadPin <> "" And CType(iControl, iControlExtenParent).txtPinDInc.Text <> "" Then
+                            If iControl.txtPinDInc.Text <> PersonDadPin And PersonDadPin <> "" And iControl.txtPinDInc.Text <> "" Then
                                 Msg.Show("E0142", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                                 Return False
                             End If
 
-                            If CType(iControl, iControlExtenParent).txtPinMInc.Text <> PersonMomPin And PersonMomPin <> "" And CType(iControl, iControlExtenParent).txtPinMInc.Text <> "" Then
+                            If iControl.txtPinMInc.Text <> PersonMomPin And PersonMomPin <> "" And iControl.txtPinMInc.Text <> "" Then
                                 Msg.Show("E0142", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                                 Return False
                             End If
 
-                            If CType(iControl, iControlExtenParent).txtPinDSpo.Text <> SpouseDadPin And SpouseDadPin <> "" And CType(iControl, iControlExtenParent).txtPinDSpo.Text <> "" Then
+                            If iControl.txtPinDSpo.Text <> SpouseDadPin And SpouseDadPin <> "" And iControl.txtPinDSpo.Text <> "" Then
                                 ' Spouse mismatches use the same code with the spouse label as the
                                 ' second argument.
                                 Msg.Show("E0142", "คู่สมรส", "ข้อความปฏิเสธ")
                                 Return False
                             End If
-                            If CType(iControl, iControlExtenParent).txtPinMSpo.Text <> SpouseMomPin And SpouseMomPin <> "" And CType(iControl, iControlExtenParent).txtPinMSpo.Text <> "" Then
+                            If iControl.txtPinMSpo.Text <> SpouseMomPin And SpouseMomPin <> "" And iControl.txtPinMSpo.Text <> "" Then
                                 Msg.Show("E0142", "คู่สมรส", "ข้อความปฏิเสธ")
                                 Return False
                             End If
@@ -183,40 +183,40 @@ Partial Public Class FrmExten
                         ' An amount with neither taxpayer parent ID is rejected, and the amount is
                         ' cleared before returning. The next attempt therefore fails on E0145 only
                         ' if an ID is entered without re-entering the amount.
-                        If CType(iControl, iControlExtenParent).txtPinDInc.Text = "" And CType(iControl, iControlExtenParent).txtPinMInc.Text = "" And CType(iControl, iControlExtenParent).txtExp1Inc.Text <> "" Then
+                        If iControl.txtPinDInc.Text = "" And iControl.txtPinMInc.Text = "" And iControl.txtExp1Inc.Text <> "" Then
                             Msg.Show("E0543", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
-                            CType(iControl, iControlExtenParent).txtExp1Inc.Text = ""
+                            iControl.txtExp1Inc.Text = ""
                             Return False
                         End If
                         ' Text that parses to zero, such as "0", is refused separately from empty
                         ' text. Empty text is allowed when no parent ID is given.
-                        If CType(iControl, iControlExtenParent).txtExp1Inc.Text <> "" And CType(iControl, iControlExtenParent).txtExp1Inc.ValueDbl = 0 Then
+                        If iControl.txtExp1Inc.Text <> "" And iControl.txtExp1Inc.ValueDbl = 0 Then
                             Msg.Show("E0173", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
 
                         ' Upper limit is 15000 per side. Exactly 15000 passes; 15000.01 gives
                         ' E0147.
-                        If CType(iControl, iControlExtenParent).txtExp1Inc.ValueDbl > 15000 Then
+                        If iControl.txtExp1Inc.ValueDbl > 15000 Then
                             Msg.Show("E0147", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
 
                         ' A spouse amount with no spouse parent ID gives E0542. The amount is
                         ' cleared the same way as on the taxpayer side.
-                        If CType(iControl, iControlExtenParent).txtPinDSpo.Text = "" And CType(iControl, iControlExtenParent).txtPinMSpo.Text = "" And CType(iControl, iControlExtenParent).txtExp1Spo.Text <> "" Then
+                        If iControl.txtPinDSpo.Text = "" And iControl.txtPinMSpo.Text = "" And iControl.txtExp1Spo.Text <> "" Then
                             Msg.Show("E0542", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
-                            CType(iControl, iControlExtenParent).txtExp1Spo.Text = ""
+                            iControl.txtExp1Spo.Text = ""
                             Return False
                         End If
 
 
-                        If CType(iControl, iControlExtenParent).txtExp1Spo.Text <> "" And CType(iControl, iControlExtenParent).txtExp1Spo.ValueDbl = 0 Then
+                        If iControl.txtExp1Spo.Text <> "" And iControl.txtExp1Spo.ValueDbl = 0 Then
                             Msg.Show("E0173", "คู่สมรส", "ข้อความปฏิเสธ")
                             Return False
                         End If
 
-                        If CType(iControl, iControlExtenParent).txtExp1Spo.ValueDbl > 15000 Then
+                        If iControl.txtExp1Spo.ValueDbl > 15000 Then
                             Msg.Show("E0147", "คู่สมรส", "ข้อความปฏิเสธ")
                             Return False
                         End If
@@ -224,39 +224,39 @@ Partial Public Class FrmExten
                     Else
 
                         ' For other spouse types, all four IDs empty is still refused with E0124.
-                        If CType(iControl, iControlExtenParent).txtPinDInc.Text = "" And CType(iControl, iControlExtenParent).txtPinMInc.Text = "" And CType(iControl, iControlExtenParent).txtPinDSpo.Text = "" And CType(iControl, iControlExtenParent).txtPinMSpo.Text = "" Then
+                        If iControl.txtPinDInc.Text = "" And iControl.txtPinMInc.Text = "" And iControl.txtPinDSpo.Text = "" And iControl.txtPinMSpo.Text = "" Then
                             Msg.Show("E0124", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
 
-                        If CType(iControl, iControlExtenParent).txtPinDInc.Text <> PersonDadPin And PersonDadPin <> "" And CType(iControl, iControlExtenParent).txtPinDInc.Text <> "" Then
+                        If iControl.txtPinDInc.Text <> PersonDadPin And PersonDadPin <> "" And iControl.txtPinDInc.Text <> "" Then
                             Msg.Show("E0142", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
 
-                        If CType(iControl, iControlExtenParent).txtPinMInc.Text <> PersonMomPin And PersonMomPin <> "" And CType(iControl, iControlExtenParent).txtPinMInc.Text <> "" Then
+                        If iControl.txtPinMInc.Text <> PersonMomPin And PersonMomPin <> "" And iControl.txtPinMInc.Text <> "" Then
                             Msg.Show("E0142", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
 
-                        If CType(iControl, iControlExtenParent).txtPinDInc.Text = "" And CType(iControl, iControlExtenParent).txtPinMInc.Text = "" And CType(iControl, iControlExtenParent).txtExp1Inc.Text <> "" Then
+                        If iControl.txtPinDInc.Text = "" And iControl.txtPinMInc.Text = "" And iControl.txtExp1Inc.Text <> "" Then
                             ' Exception to E0543: an amount with no taxpayer parent ID is accepted
                             ' for spouse income types 6, 4 and 2 when either spouse parent ID has
                             ' exactly 13 characters. The string type is converted to a number for
                             ' these comparisons, unlike the "1"/"3"/"7" string tests elsewhere.
-                            If (Flag.SpoIncomeType = 6 Or Flag.SpoIncomeType = 4 Or Flag.SpoIncomeType = 2) And (CType(iControl, iControlExtenParent).txtPinDSpo.TextLength = 13 Or CType(iControl, iControlExtenParent).txtPinMSpo.TextLength = 13) Then
+                            If (Flag.SpoIncomeType = 6 Or Flag.SpoIncomeType = 4 Or Flag.SpoIncomeType = 2) And (iControl.txtPinDSpo.TextLength = 13 Or iControl.txtPinMSpo.TextLength = 13) Then
 
                             Else
                                 Msg.Show("E0543", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                                 Return False
                             End If
                         Else
-                            If CType(iControl, iControlExtenParent).txtExp1Inc.Text <> "" And CType(iControl, iControlExtenParent).txtExp1Inc.ValueDbl = 0 Then
+                            If iControl.txtExp1Inc.Text <> "" And iControl.txtExp1Inc.ValueDbl = 0 Then
                                 Msg.Show("E0173", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                                 Return False
                             End If
 
-                            If CType(iControl, iControlExtenParent).txtExp1Inc.ValueDbl > 15000 Then
+                            If iControl.txtExp1Inc.ValueDbl > 15000 Then
                                 Msg.Show("E0147", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                                 Return False
                             End If
@@ -265,8 +265,8 @@ Partial Public Class FrmExten
 
                     ' The reverse rule: once either taxpayer parent ID is filled, the amount must
                     ' not be empty (E0145).
-                    If Not CType(iControl, iControlExtenParent).txtPinDInc.Text = "" Or Not CType(iControl, iControlExtenParent).txtPinMInc.Text = "" Then
-                        If CType(iControl, iControlExtenParent).txtExp1Inc.Text = "" Then
+                    If Not iControl.txtPinDInc.Text = "" Or Not iControl.txtPinMInc.Text = "" Then
+                        If iControl.txtExp1Inc.Text = "" Then
                             Msg.Show("E0145", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
@@ -275,8 +275,8 @@ Partial Public Class FrmExten
                     ' The same ID-requires-amount rule applies to the spouse, but only for spouse
                     ' income types "1", "3" and "7".
                     If Flag.SpoIncomeType = "1" Or Flag.SpoIncomeType = "3" Or Flag.SpoIncomeType = "7" Then
-                        If Not CType(iControl, iControlExtenParent).txtPinDSpo.Text = "" Or Not CType(iControl, iControlExtenParent).txtPinMSpo.Text = "" Then
-                            If CType(iControl, iControlExtenParent).txtExp1Spo.Text = "" Then
+                        If Not iControl.txtPinDSpo.Text = "" Or Not iControl.txtPinMSpo.Text = "" Then
+                            If iControl.txtExp1Spo.Text = "" Then
                                 Msg.Show("E0145", "คู่สมรส", "ข้อความปฏิเสธ")
                                 Return False
                             End If
@@ -308,13 +308,13 @@ Partial Public Class FrmExten
 
             For Each iControl In T3L
                 If iControl.ES.CodeID = "BuyHealthInsurance" Then
-                    Dim hadInc As Boolean = CType(iControl, iControlExtenSimple).txtExpInc.Text <> ""
-                    Dim hadSpo As Boolean = CType(iControl, iControlExtenSimple).txtExpSpo.Text <> ""
+                    Dim hadInc As Boolean = iControl.txtExpInc.Text <> ""
+                    Dim hadSpo As Boolean = iControl.txtExpSpo.Text <> ""
                     ChkBuyHealth()
                     ' Health insurance checks spouse columns only for types "1" and "3", not "7"
                     ' as the other items do.
                     If Flag.SpoIncomeType = "1" Or Flag.SpoIncomeType = "3" Then
-                        If CType(iControl, iControlExtenSimple).txtExpInc.Text = "" And CType(iControl, iControlExtenSimple).txtExpSpo.Text = "" Then
+                        If iControl.txtExpInc.Text = "" And iControl.txtExpSpo.Text = "" Then
 
                             Msg.Show("E1113", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
@@ -324,7 +324,7 @@ Partial Public Class FrmExten
                             ChkBuyHealthSpo()
                         End If
                     Else
-                        If CType(iControl, iControlExtenSimple).txtExpInc.Text = "" Then
+                        If iControl.txtExpInc.Text = "" Then
 
                             Msg.Show("E1113", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
@@ -342,7 +342,7 @@ Partial Public Class FrmExten
                 If iControl.ES.CodeID = "Insurance" Then
                     ChkMoneyInsurancePerson()
                     If Flag.SpoIncomeType = "1" Or Flag.SpoIncomeType = "3" Or Flag.SpoIncomeType = "7" Then
-                        If CType(iControl, iControlExtenSimple).txtExpInc.Text = "" And CType(iControl, iControlExtenSimple).txtExpSpo.Text = "" Then
+                        If iControl.txtExpInc.Text = "" And iControl.txtExpSpo.Text = "" Then
 
                             Msg.Show("E0099", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
@@ -351,7 +351,7 @@ Partial Public Class FrmExten
                         End If
 
                     Else
-                        If CType(iControl, iControlExtenSimple).txtExpInc.Text = "" Then
+                        If iControl.txtExpInc.Text = "" Then
                             Msg.Show("E0099", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
@@ -368,7 +368,7 @@ Partial Public Class FrmExten
                 If iControl.ES.CodeID = "Bamnan" Then
                     ChkMoneyBamnanPerson()
                     If Flag.SpoIncomeType = "1" Or Flag.SpoIncomeType = "3" Or Flag.SpoIncomeType = "7" Then
-                        If CType(iControl, iControlExtenSimple).txtExpInc.Text = "" And CType(iControl, iControlExtenSimple).txtExpSpo.Text = "" Then
+                        If iControl.txtExpInc.Text = "" And iControl.txtExpSpo.Text = "" Then
 
                             Msg.Show("E1141", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
@@ -379,7 +379,7 @@ Partial Public Class FrmExten
 
                     Else
 
-                        If CType(iControl, iControlExtenSimple).txtExpInc.Text = "" Then
+                        If iControl.txtExpInc.Text = "" Then
                             Msg.Show("E1141", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
@@ -398,7 +398,7 @@ Partial Public Class FrmExten
                     ChkRMFPerson()
                     If Flag.SpoIncomeType = "1" Or Flag.SpoIncomeType = "3" Or Flag.SpoIncomeType = "7" Then
 
-                        If CType(iControl, iControlExtenSimple).txtExpInc.Text = "" And CType(iControl, iControlExtenSimple).txtExpSpo.Text = "" Then
+                        If iControl.txtExpInc.Text = "" And iControl.txtExpSpo.Text = "" Then
 
                             Msg.Show("E0103", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
@@ -407,7 +407,7 @@ Partial Public Class FrmExten
                         End If
 
                     Else
-                        If CType(iControl, iControlExtenSimple).txtExpInc.Text = "" Then
+                        If iControl.txtExpInc.Text = "" Then
 
                             Msg.Show("E0103", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
@@ -426,7 +426,7 @@ Partial Public Class FrmExten
                 If iControl.ES.CodeID = "LTF" Then
                     ChkLTFPerson()
                     If Flag.SpoIncomeType = "1" Or Flag.SpoIncomeType = "3" Or Flag.SpoIncomeType = "7" Then
-                        If CType(iControl, iControlExtenSimple).txtExpInc.Text = "" And CType(iControl, iControlExtenSimple).txtExpSpo.Text = "" Then
+                        If iControl.txtExpInc.Text = "" And iControl.txtExpSpo.Text = "" Then
 
                             Msg.Show("E0104", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
@@ -434,7 +434,7 @@ Partial Public Class FrmExten
                             ChkLTFWife()
                         End If
                     Else
-                        If CType(iControl, iControlExtenSimple).txtExpInc.Text = "" Then
+                        If iControl.txtExpInc.Text = "" Then
                             Msg.Show("E0104", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
@@ -456,7 +456,7 @@ Partial Public Class FrmExten
                     ChkSocialPerson()
                     If Flag.SpoIncomeType = "1" Or Flag.SpoIncomeType = "3" Or Flag.SpoIncomeType = "7" Then
 
-                        If CType(iControl, iControlExtenSimple).txtExpInc.Text = "" And CType(iControl, iControlExtenSimple).txtExpSpo.Text = "" Then
+                        If iControl.txtExpInc.Text = "" And iControl.txtExpSpo.Text = "" Then
 
                             Msg.Show("E0107", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
@@ -464,7 +464,7 @@ Partial Public Class FrmExten
                             ChkSocialWife()
                         End If
                     Else
-                        If CType(iControl, iControlExtenSimple).txtExpInc.Text = "" Then
+                        If iControl.txtExpInc.Text = "" Then
 
                             Msg.Show("E0107", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
@@ -483,9 +483,9 @@ Partial Public Class FrmExten
                 ' the empty field so the user lands on it.
                 If iControl.ES.CodeID = "SelfSpoSocialInsurance" Then
                     If Flag.SpoIncomeType = "6" Then
-                        If CType(iControl, iControlExtenSimple).txtExpInc.Text = "" Then
+                        If iControl.txtExpInc.Text = "" Then
                             Msg.Show("E1120", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
-                            CType(iControl, iControlExtenSimple).txtExpInc.Focus()
+                            iControl.txtExpInc.Focus()
                             Return False
                         End If
                     End If
@@ -495,14 +495,14 @@ Partial Public Class FrmExten
                     ChkLoanPerson()
                     If Flag.SpoIncomeType = "1" Or Flag.SpoIncomeType = "3" Or Flag.SpoIncomeType = "7" Then
 
-                        If CType(iControl, iControlExtenSimple).txtExpInc.Text = "" And CType(iControl, iControlExtenSimple).txtExpSpo.Text = "" Then
+                        If iControl.txtExpInc.Text = "" And iControl.txtExpSpo.Text = "" Then
                             Msg.Show("E0105", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         Else
                             ChkLoanWife()
                         End If
                     Else
-                        If CType(iControl, iControlExtenSimple).txtExpInc.Text = "" Then
+                        If iControl.txtExpInc.Text = "" Then
                             Msg.Show("E0105", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                             Return False
                         End If
@@ -525,18 +525,18 @@ Partial Public Class FrmExten
 
                     ' A hidden spouse field is ignored. With it visible, the item counts as blank
                     ' only when both sides are empty, and one filled side is enough.
-                    If CType(iControl, iControlExtenSimple).txtExpSpo.Visible = True Then
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0 And CType(iControl, iControlExtenSimple).txtExpSpo.TextLength = 0, True, False)
+                    If iControl.txtExpSpo.Visible = True Then
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0 And iControl.txtExpSpo.TextLength = 0, True, False)
                     Else
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0, True, False)
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0, True, False)
                     End If
 
                     ' The limit comes from the row's own ES.LimitMax. A value equal to the limit
                     ' passes. ChkMaxPassSpo stays False while the spouse field is hidden.
-                    ChkMaxPassPerson = IIf(CType(iControl, iControlExtenSimple).txtExpInc.ValueDec > CType(iControl, iControlExtenSimple).ES.LimitMax, True, False)
+                    ChkMaxPassPerson = IIf(iControl.txtExpInc.ValueDec > iControl.ES.LimitMax, True, False)
 
-                    If CType(iControl, iControlExtenSimple).txtExpSpo.Visible = True Then
-                        ChkMaxPassSpo = IIf(CType(iControl, iControlExtenSimple).txtExpSpo.ValueDec > CType(iControl, iControlExtenSimple).ES.LimitMax, True, False)
+                    If iControl.txtExpSpo.Visible = True Then
+                        ChkMaxPassSpo = IIf(iControl.txtExpSpo.ValueDec > iControl.ES.LimitMax, True, False)
                     End If
 
                     If chkBlankPass = True Then
@@ -547,9 +547,9 @@ Partial Public Class FrmExten
                         Msg.Show("E0342", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                         ' When both sides exceed the limit, focus goes to the taxpayer field.
                         If ChkMaxPassPerson = True Then
-                            CType(iControl, iControlExtenSimple).txtExpInc.Focus()
+                            iControl.txtExpInc.Focus()
                         Else
-                            CType(iControl, iControlExtenSimple).txtExpSpo.Focus()
+                            iControl.txtExpSpo.Focus()
                         End If
                         Return False
                     End If
@@ -561,16 +561,16 @@ Partial Public Class FrmExten
                     Dim ChkMaxPassPerson As Boolean
                     Dim ChkMaxPassSpo As Boolean
 
-                    If CType(iControl, iControlExtenSimple).txtExpSpo.Visible = True Then
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0 And CType(iControl, iControlExtenSimple).txtExpSpo.TextLength = 0, True, False)
+                    If iControl.txtExpSpo.Visible = True Then
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0 And iControl.txtExpSpo.TextLength = 0, True, False)
                     Else
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0, True, False)
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0, True, False)
                     End If
 
-                    ChkMaxPassPerson = IIf(CType(iControl, iControlExtenSimple).txtExpInc.ValueDec > CType(iControl, iControlExtenSimple).ES.LimitMax, True, False)
+                    ChkMaxPassPerson = IIf(iControl.txtExpInc.ValueDec > iControl.ES.LimitMax, True, False)
 
-                    If CType(iControl, iControlExtenSimple).txtExpSpo.Visible = True Then
-                        ChkMaxPassSpo = IIf(CType(iControl, iControlExtenSimple).txtExpSpo.ValueDec > CType(iControl, iControlExtenSimple).ES.LimitMax, True, False)
+                    If iControl.txtExpSpo.Visible = True Then
+                        ChkMaxPassSpo = IIf(iControl.txtExpSpo.ValueDec > iControl.ES.LimitMax, True, False)
                     End If
 
                     If chkBlankPass = True Then
@@ -580,9 +580,9 @@ Partial Public Class FrmExten
                     If ChkMaxPassPerson = True Or ChkMaxPassSpo = True Then
                         Msg.Show("E1100", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
                         If ChkMaxPassPerson = True Then
-                            CType(iControl, iControlExtenSimple).txtExpInc.Focus()
+                            iControl.txtExpInc.Focus()
                         Else
-                            CType(iControl, iControlExtenSimple).txtExpSpo.Focus()
+                            iControl.txtExpSpo.Focus()
                         End If
                         Return False
                     End If
@@ -594,10 +594,10 @@ Partial Public Class FrmExten
                 If iControl.ES.CodeID = "saving" Then
                     Dim chkBlankPass As Boolean = False
 
-                    If CType(iControl, iControlExtenSimple).txtExpSpo.Visible = True Then
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0 And CType(iControl, iControlExtenSimple).txtExpSpo.TextLength = 0, True, False)
+                    If iControl.txtExpSpo.Visible = True Then
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0 And iControl.txtExpSpo.TextLength = 0, True, False)
                     Else
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0, True, False)
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0, True, False)
                     End If
                     If chkBlankPass = True Then
                         Msg.Show("E1092", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
@@ -609,10 +609,10 @@ Partial Public Class FrmExten
                 If iControl.ES.CodeID = "Songkran" Then
                     Dim chkBlankPass As Boolean = False
 
-                    If CType(iControl, iControlExtenSimple).txtExpSpo.Visible = True Then
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0 And CType(iControl, iControlExtenSimple).txtExpSpo.TextLength = 0, True, False)
+                    If iControl.txtExpSpo.Visible = True Then
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0 And iControl.txtExpSpo.TextLength = 0, True, False)
                     Else
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0, True, False)
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0, True, False)
                     End If
                     If chkBlankPass = True Then
                         Msg.Show("E1090", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
@@ -623,10 +623,10 @@ Partial Public Class FrmExten
                 If iControl.ES.CodeID = "OTop" Then
                     Dim chkBlankPass As Boolean = False
 
-                    If CType(iControl, iControlExtenSimple).txtExpSpo.Visible = True Then
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0 And CType(iControl, iControlExtenSimple).txtExpSpo.TextLength = 0, True, False)
+                    If iControl.txtExpSpo.Visible = True Then
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0 And iControl.txtExpSpo.TextLength = 0, True, False)
                     Else
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0, True, False)
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0, True, False)
                     End If
                     If chkBlankPass = True Then
                         Msg.Show("E1095", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
@@ -637,10 +637,10 @@ Partial Public Class FrmExten
                 If iControl.ES.CodeID = "DECTravel" Then
                     Dim chkBlankPass As Boolean = False
 
-                    If CType(iControl, iControlExtenSimple).txtExpSpo.Visible = True Then
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0 And CType(iControl, iControlExtenSimple).txtExpSpo.TextLength = 0, True, False)
+                    If iControl.txtExpSpo.Visible = True Then
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0 And iControl.txtExpSpo.TextLength = 0, True, False)
                     Else
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0, True, False)
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0, True, False)
                     End If
                     If chkBlankPass = True Then
                         Msg.Show("E1097", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
@@ -651,10 +651,10 @@ Partial Public Class FrmExten
                 If iControl.ES.CodeID = "BuyCCTV" Then
                     Dim chkBlankPass As Boolean = False
 
-                    If CType(iControl, iControlExtenSimple).txtExpSpo.Visible = True Then
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0 And CType(iControl, iControlExtenSimple).txtExpSpo.TextLength = 0, True, False)
+                    If iControl.txtExpSpo.Visible = True Then
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0 And iControl.txtExpSpo.TextLength = 0, True, False)
                     Else
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0, True, False)
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0, True, False)
                     End If
                     If chkBlankPass = True Then
                         Msg.Show("E1116", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
@@ -666,10 +666,10 @@ Partial Public Class FrmExten
                 If iControl.ES.CodeID = "DebitCard" Then
                     Dim chkBlankPass As Boolean = False
 
-                    If CType(iControl, iControlExtenSimple).txtExpSpo.Visible = True Then
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0 And CType(iControl, iControlExtenSimple).txtExpSpo.TextLength = 0, True, False)
+                    If iControl.txtExpSpo.Visible = True Then
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0 And iControl.txtExpSpo.TextLength = 0, True, False)
                     Else
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0, True, False)
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0, True, False)
                     End If
                     If chkBlankPass = True Then
                         Msg.Show("E1125", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
@@ -680,10 +680,10 @@ Partial Public Class FrmExten
                 If iControl.ES.CodeID = "HomeRepairFlood" Then
                     Dim chkBlankPass As Boolean = False
 
-                    If CType(iControl, iControlExtenSimple).txtExpSpo.Visible = True Then
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0 And CType(iControl, iControlExtenSimple).txtExpSpo.TextLength = 0, True, False)
+                    If iControl.txtExpSpo.Visible = True Then
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0 And iControl.txtExpSpo.TextLength = 0, True, False)
                     Else
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0, True, False)
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0, True, False)
                     End If
                     If chkBlankPass = True Then
                         Msg.Show("E1103", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")
@@ -695,10 +695,10 @@ Partial Public Class FrmExten
                 If iControl.ES.CodeID = "CarRepairFlood" Then
                     Dim chkBlankPass As Boolean = False
 
-                    If CType(iControl, iControlExtenSimple).txtExpSpo.Visible = True Then
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0 And CType(iControl, iControlExtenSimple).txtExpSpo.TextLength = 0, True, False)
+                    If iControl.txtExpSpo.Visible = True Then
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0 And iControl.txtExpSpo.TextLength = 0, True, False)
                     Else
-                        chkBlankPass = IIf(CType(iControl, iControlExtenSimple).txtExpInc.TextLength = 0, True, False)
+                        chkBlankPass = IIf(iControl.txtExpInc.TextLength = 0, True, False)
                     End If
                     If chkBlankPass = True Then
                         Msg.Show("E1104", "ของผู้มีเงินได้", "ข้อความปฏิเสธ")

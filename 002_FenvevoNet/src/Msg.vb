@@ -26,8 +26,7 @@ Module Msg
                     Dim f As New ms()
                     f._code = r(0)
                     f._message = r(1)
-                    Dim g = f
-                    x.Add(g)
+                    x.Add(f)
                 Next
             End If
         Catch ex As Exception

@@ -112,8 +112,7 @@ Public Class iControlCharges
         End If
         data.Add("CodeInc", CodeID)
         If data.Count > 0 Then
-            Dim d = db.Insert(tbl, data)
-            Return d
+            Return db.Insert(tbl, data)
         End If
         Return True
     End Function

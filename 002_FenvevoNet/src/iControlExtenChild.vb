@@ -241,10 +241,10 @@ Public Class iControlExtenChild
             Query = "select TaxD_ChdNoStdPin1,TaxD_ChdNoStdPin2,TaxD_ChdNoStdPin3,TaxD_ChdStdPin1,TaxD_ChdStdPin2,TaxD_ChdStdPin3 from taxdeduction "
             For Each RowData As System.Data.DataRow In db.GetDataTable(Query).Rows
                 For Each txt As iTextNumber In uuTextNumber
-                    If RowData(DirectCast(txt, iTextNumber).DBFieldName) Is Nothing Then
+                    If RowData(txt.DBFieldName) Is Nothing Then
                         MsgBox("Nothing")
                     End If
-                    txt.Text = RowData(DirectCast(txt, iText).DBFieldName).ToString
+                    txt.Text = RowData(txt.DBFieldName).ToString
                 Next
             Next
             Return True

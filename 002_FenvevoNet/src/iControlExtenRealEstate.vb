@@ -59,7 +59,7 @@ Public Class iControlExtenRealEstate
     End Function
 
     Public Sub Clear()
-        For Each textbox As iText In Me.Controls.OfType(Of iText).Select(Function(i) CType(i, iText))
+        For Each textbox As iText In Me.Controls.OfType(Of iText)
             textbox.Text = ""
         Next
     End Sub
@@ -212,7 +212,7 @@ exit1:
     Public Function ChkInputNotNull() As Boolean
 
         Dim Chktext As String = ""
-        For Each obj As iText In Me.Controls.OfType(Of iText).Select(Function(i) CType(i, iText))
+        For Each obj As iText In Me.Controls.OfType(Of iText)
             Chktext &= obj.Text.Trim
         Next
 
@@ -227,7 +227,7 @@ exit1:
     End Function
 
     Public Function ChkInputData() As Boolean
-        For Each obj As iText In Me.Controls.OfType(Of iText).Select(Function(i) CType(i, iText))
+        For Each obj As iText In Me.Controls.OfType(Of iText)
 
         Next
     End Function
