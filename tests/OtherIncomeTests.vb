@@ -82,22 +82,8 @@ Public Class OtherIncomeTests
                      Values("select f409_BfInc, f409_Exp, f409_Tax, f409_Wth, f409_NetTax from PND409_DET"))
         Assert.Equal({"T900", "30000", "0"}, Values("select f409_No, f409_TotNet, f409_StatusNet from PND409_MAS"))
         Assert.True(Complete())
-    End Sub
-
-    <Fact>
-    Public Sub LandSaleOpenedAgainTakesTheExemptionOfAFilerOver65()
-        NewReturnWithIncomes("", "01012490", "ChkF8B")
-        Using frm = OpenIncome(Of FrmC9)()
-            Dim sale = frm.MainLayoutPanel.Controls.OfType(Of iUC9x)().Single()
-            Answering(DialogResult.OK, Sub()
-                                           Fill(sale.txtIncome, "1000000")
-                                           Fill(sale.txtExp, "200000")
-                                           Fill(sale.txtYearInc, "4")
-                                           Fill(sale.txtWth, "10000")
-                                           Assert.True(frm.ValueValidating())
-                                       End Sub)
-        End Using
-        ' The page is made again from PND409_DET, as after "เปิดไฟล์ข้อมูล" (FrmStart sets Edit).
+        ' The page is made again from PND409_DET, as after "เปิดไฟล์ข้อมูล" (FrmStart sets Edit),
+        ' and the saved line takes an over-65 exemption.
         Flag.Edit = True
         Using frm = OpenIncome(Of FrmC9)()
             Dim sale = frm.MainLayoutPanel.Controls.OfType(Of iUC9x)().Single()
