@@ -75,8 +75,8 @@ Partial Public Class FrmC1x
         If tx2.Trim = "" Then Return tx1
 
         Dim x1, x2 As Decimal
-        If tx1.Trim = "" Then x1 = 0 Else Decimal.TryParse(tx1, Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, x1)
-        If tx2.Trim = "" Then x2 = 0 Else Decimal.TryParse(tx2, Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, x2)
+        If tx1.Trim = "" Then x1 = 0 Else Decimal.TryParse(tx1, x1)
+        If tx2.Trim = "" Then x2 = 0 Else Decimal.TryParse(tx2, x2)
 
         ' oper scales the second value. The default of 1 adds it, and -1 would subtract it, e.g.
         ' 500 and 100 give 400.
