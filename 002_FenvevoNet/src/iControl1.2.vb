@@ -62,11 +62,11 @@ Partial Public Class iControl1
 					Console.WriteLine(" group= " & Lists(0).incGroup)
 						Dim checkFlag As Boolean = False
 						Dim ListExprent = From p In Flag.IncList
-											Where p.Value.IncCode = Lists(0).incCode
+											Where p.Value.Group = Lists(0).incGroup
 											Select p.Value
 
 						' A code already registered with Exp set is always accepted; otherwise the
-						' distinct codes found must stay below incMaxChoose, or E0538 cancels the
+						' distinct codes of the group must stay below incMaxChoose, or E0538 cancels the
 						' selection.
 						If ListExprent.Count > 0 Then
 							Dim ListCode = From p In ListExprent
